@@ -1,0 +1,712 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmAssignTasksCategories
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim DataGridViewCellStyle1 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle2 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Me.SplitContainer1 = New System.Windows.Forms.SplitContainer()
+        Me.GroupBox3 = New System.Windows.Forms.GroupBox()
+        Me.chkSummaryTasksOrganized = New System.Windows.Forms.CheckBox()
+        Me.chkSummaryTasksLeft = New System.Windows.Forms.CheckBox()
+        Me.GroupBox4 = New System.Windows.Forms.GroupBox()
+        Me.txtTitle = New System.Windows.Forms.TextBox()
+        Me.txtDescription = New System.Windows.Forms.TextBox()
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox()
+        Me.Label7 = New System.Windows.Forms.Label()
+        Me.lbxCategories = New System.Windows.Forms.ListBox()
+        Me.TblCategoriesTasksBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.TaskDBDataSet = New DraroRel.TaskDBDataSet()
+        Me.lblGridCategories = New System.Windows.Forms.Label()
+        Me.btnTaskAssignCategory = New System.Windows.Forms.Button()
+        Me.lblGridTasks = New System.Windows.Forms.Label()
+        Me.dgvTasks = New System.Windows.Forms.DataGridView()
+        Me.CtgryDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgcTaskTtl = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.dgcTaskPlanDate = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.csTasks = New System.Windows.Forms.ContextMenuStrip(Me.components)
+        Me.csiTaskInfo = New System.Windows.Forms.ToolStripMenuItem()
+        Me.csiTaskEdit = New System.Windows.Forms.ToolStripMenuItem()
+        Me.csiTaskAdd = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
+        Me.ToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.csiTaskImportanceHigh = New System.Windows.Forms.ToolStripMenuItem()
+        Me.csiTaskImportanceMedium = New System.Windows.Forms.ToolStripMenuItem()
+        Me.csiTaskImportanceLow = New System.Windows.Forms.ToolStripMenuItem()
+        Me.csiTaskCompleted = New System.Windows.Forms.ToolStripMenuItem()
+        Me.csiTaskInactive = New System.Windows.Forms.ToolStripMenuItem()
+        Me.csiTaskActive = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator()
+        Me.csiTaskPrint = New System.Windows.Forms.ToolStripMenuItem()
+        Me.csiTaskPreview = New System.Windows.Forms.ToolStripMenuItem()
+        Me.csiTaskExcel = New System.Windows.Forms.ToolStripMenuItem()
+        Me.csiTaskExcelList = New System.Windows.Forms.ToolStripMenuItem()
+        Me.csiTaskExcelRows = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator()
+        Me.csiTaskDelete = New System.Windows.Forms.ToolStripMenuItem()
+        Me.TasksBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.GroupBox2 = New System.Windows.Forms.GroupBox()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.csCategoriesTasks = New System.Windows.Forms.ContextMenuStrip(Me.components)
+        Me.csiCategoryEdit = New System.Windows.Forms.ToolStripMenuItem()
+        Me.csiCategoryAdd = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripSeparator4 = New System.Windows.Forms.ToolStripSeparator()
+        Me.ToolStripMenuItem4 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.csiCategoryPrintList = New System.Windows.Forms.ToolStripMenuItem()
+        Me.csiCategoryPrintSelected = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripMenuItem5 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.csiCategoryPreviewList = New System.Windows.Forms.ToolStripMenuItem()
+        Me.csiCategoryPreviewSelected = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripMenuItem6 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.csiCategoryExcelList = New System.Windows.Forms.ToolStripMenuItem()
+        Me.csiCategoryExcelRows = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripSeparator5 = New System.Windows.Forms.ToolStripSeparator()
+        Me.ToolStripMenuItem7 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.TasksTableAdapter = New DraroRel.TaskDBDataSetTableAdapters.TasksTableAdapter()
+        Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
+        Me.TblCategoriesTasksTableAdapter = New DraroRel.TaskDBDataSetTableAdapters.tblCategoriesTasksTableAdapter()
+        Me.Label1 = New System.Windows.Forms.Label()
+        CType(Me.SplitContainer1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SplitContainer1.Panel1.SuspendLayout()
+        Me.SplitContainer1.Panel2.SuspendLayout()
+        Me.SplitContainer1.SuspendLayout()
+        Me.GroupBox3.SuspendLayout()
+        Me.GroupBox4.SuspendLayout()
+        Me.GroupBox1.SuspendLayout()
+        CType(Me.TblCategoriesTasksBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TaskDBDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dgvTasks, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.csTasks.SuspendLayout()
+        CType(Me.TasksBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox2.SuspendLayout()
+        Me.csCategoriesTasks.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'SplitContainer1
+        '
+        Me.SplitContainer1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.SplitContainer1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.SplitContainer1.FixedPanel = System.Windows.Forms.FixedPanel.Panel1
+        Me.SplitContainer1.Location = New System.Drawing.Point(0, 0)
+        Me.SplitContainer1.Margin = New System.Windows.Forms.Padding(4)
+        Me.SplitContainer1.Name = "SplitContainer1"
+        '
+        'SplitContainer1.Panel1
+        '
+        Me.SplitContainer1.Panel1.Controls.Add(Me.GroupBox3)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.GroupBox4)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.GroupBox1)
+        '
+        'SplitContainer1.Panel2
+        '
+        Me.SplitContainer1.Panel2.AutoScroll = True
+        Me.SplitContainer1.Panel2.Controls.Add(Me.Label1)
+        Me.SplitContainer1.Panel2.Controls.Add(Me.lbxCategories)
+        Me.SplitContainer1.Panel2.Controls.Add(Me.lblGridCategories)
+        Me.SplitContainer1.Panel2.Controls.Add(Me.btnTaskAssignCategory)
+        Me.SplitContainer1.Panel2.Controls.Add(Me.lblGridTasks)
+        Me.SplitContainer1.Panel2.Controls.Add(Me.dgvTasks)
+        Me.SplitContainer1.Panel2.Controls.Add(Me.GroupBox2)
+        Me.SplitContainer1.Size = New System.Drawing.Size(614, 327)
+        Me.SplitContainer1.SplitterDistance = 200
+        Me.SplitContainer1.SplitterWidth = 5
+        Me.SplitContainer1.TabIndex = 0
+        '
+        'GroupBox3
+        '
+        Me.GroupBox3.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.GroupBox3.Controls.Add(Me.chkSummaryTasksOrganized)
+        Me.GroupBox3.Controls.Add(Me.chkSummaryTasksLeft)
+        Me.GroupBox3.Location = New System.Drawing.Point(10, 122)
+        Me.GroupBox3.Name = "GroupBox3"
+        Me.GroupBox3.Size = New System.Drawing.Size(185, 94)
+        Me.GroupBox3.TabIndex = 1
+        Me.GroupBox3.TabStop = False
+        Me.GroupBox3.Text = "Summary"
+        '
+        'chkSummaryTasksOrganized
+        '
+        Me.chkSummaryTasksOrganized.AutoSize = True
+        Me.chkSummaryTasksOrganized.Font = New System.Drawing.Font("Georgia", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.chkSummaryTasksOrganized.Location = New System.Drawing.Point(6, 47)
+        Me.chkSummaryTasksOrganized.Name = "chkSummaryTasksOrganized"
+        Me.chkSummaryTasksOrganized.Size = New System.Drawing.Size(145, 20)
+        Me.chkSummaryTasksOrganized.TabIndex = 1
+        Me.chkSummaryTasksOrganized.Text = "Tasks Organized"
+        Me.chkSummaryTasksOrganized.UseVisualStyleBackColor = True
+        '
+        'chkSummaryTasksLeft
+        '
+        Me.chkSummaryTasksLeft.AutoSize = True
+        Me.chkSummaryTasksLeft.Checked = True
+        Me.chkSummaryTasksLeft.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.chkSummaryTasksLeft.Font = New System.Drawing.Font("Georgia", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.chkSummaryTasksLeft.Location = New System.Drawing.Point(6, 21)
+        Me.chkSummaryTasksLeft.Name = "chkSummaryTasksLeft"
+        Me.chkSummaryTasksLeft.Size = New System.Drawing.Size(101, 20)
+        Me.chkSummaryTasksLeft.TabIndex = 0
+        Me.chkSummaryTasksLeft.Text = "Tasks Left"
+        Me.chkSummaryTasksLeft.UseVisualStyleBackColor = True
+        '
+        'GroupBox4
+        '
+        Me.GroupBox4.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
+        Me.GroupBox4.Controls.Add(Me.txtTitle)
+        Me.GroupBox4.Controls.Add(Me.txtDescription)
+        Me.GroupBox4.Location = New System.Drawing.Point(10, 222)
+        Me.GroupBox4.Name = "GroupBox4"
+        Me.GroupBox4.Size = New System.Drawing.Size(185, 98)
+        Me.GroupBox4.TabIndex = 2
+        Me.GroupBox4.TabStop = False
+        Me.GroupBox4.Text = "Details"
+        '
+        'txtTitle
+        '
+        Me.txtTitle.BackColor = System.Drawing.SystemColors.Control
+        Me.txtTitle.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.txtTitle.Dock = System.Windows.Forms.DockStyle.Top
+        Me.txtTitle.Font = New System.Drawing.Font("Georgia", 9.75!, System.Drawing.FontStyle.Bold)
+        Me.txtTitle.Location = New System.Drawing.Point(3, 16)
+        Me.txtTitle.MaxLength = 150
+        Me.txtTitle.Multiline = True
+        Me.txtTitle.Name = "txtTitle"
+        Me.txtTitle.ReadOnly = True
+        Me.txtTitle.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.txtTitle.Size = New System.Drawing.Size(179, 40)
+        Me.txtTitle.TabIndex = 0
+        Me.txtTitle.TabStop = False
+        '
+        'txtDescription
+        '
+        Me.txtDescription.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
+        Me.txtDescription.BackColor = System.Drawing.SystemColors.Control
+        Me.txtDescription.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.txtDescription.Location = New System.Drawing.Point(3, 70)
+        Me.txtDescription.Multiline = True
+        Me.txtDescription.Name = "txtDescription"
+        Me.txtDescription.ReadOnly = True
+        Me.txtDescription.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.txtDescription.Size = New System.Drawing.Size(179, 25)
+        Me.txtDescription.TabIndex = 1
+        Me.txtDescription.TabStop = False
+        '
+        'GroupBox1
+        '
+        Me.GroupBox1.Controls.Add(Me.Label7)
+        Me.GroupBox1.Location = New System.Drawing.Point(10, 10)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Size = New System.Drawing.Size(185, 106)
+        Me.GroupBox1.TabIndex = 0
+        Me.GroupBox1.TabStop = False
+        Me.GroupBox1.Text = "Objective"
+        '
+        'Label7
+        '
+        Me.Label7.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.Label7.Font = New System.Drawing.Font("Georgia", 9.75!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label7.Location = New System.Drawing.Point(3, 18)
+        Me.Label7.Name = "Label7"
+        Me.Label7.Size = New System.Drawing.Size(179, 85)
+        Me.Label7.TabIndex = 0
+        Me.Label7.Text = "Group similar tasks based on how and where you would complete them."
+        '
+        'lbxCategories
+        '
+        Me.lbxCategories.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lbxCategories.DataSource = Me.TblCategoriesTasksBindingSource
+        Me.lbxCategories.DisplayMember = "Ctgry"
+        Me.lbxCategories.FormattingEnabled = True
+        Me.lbxCategories.ItemHeight = 16
+        Me.lbxCategories.Location = New System.Drawing.Point(177, 174)
+        Me.lbxCategories.Name = "lbxCategories"
+        Me.lbxCategories.Size = New System.Drawing.Size(200, 132)
+        Me.lbxCategories.TabIndex = 5
+        Me.lbxCategories.ValueMember = "Ctgry"
+        '
+        'TblCategoriesTasksBindingSource
+        '
+        Me.TblCategoriesTasksBindingSource.DataMember = "tblCategoriesTasks"
+        Me.TblCategoriesTasksBindingSource.DataSource = Me.TaskDBDataSet
+        Me.TblCategoriesTasksBindingSource.Sort = "Ctgry"
+        '
+        'TaskDBDataSet
+        '
+        Me.TaskDBDataSet.DataSetName = "TaskDBDataSet"
+        Me.TaskDBDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'lblGridCategories
+        '
+        Me.lblGridCategories.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblGridCategories.AutoSize = True
+        Me.lblGridCategories.Font = New System.Drawing.Font("Georgia", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblGridCategories.Location = New System.Drawing.Point(173, 158)
+        Me.lblGridCategories.Margin = New System.Windows.Forms.Padding(3, 25, 3, 0)
+        Me.lblGridCategories.Name = "lblGridCategories"
+        Me.lblGridCategories.Size = New System.Drawing.Size(84, 16)
+        Me.lblGridCategories.TabIndex = 4
+        Me.lblGridCategories.Text = "Categories"
+        '
+        'btnTaskAssignCategory
+        '
+        Me.btnTaskAssignCategory.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnTaskAssignCategory.Font = New System.Drawing.Font("Georgia", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnTaskAssignCategory.Location = New System.Drawing.Point(92, 174)
+        Me.btnTaskAssignCategory.Name = "btnTaskAssignCategory"
+        Me.btnTaskAssignCategory.Size = New System.Drawing.Size(75, 23)
+        Me.btnTaskAssignCategory.TabIndex = 3
+        Me.btnTaskAssignCategory.Text = "Assign"
+        Me.ToolTip1.SetToolTip(Me.btnTaskAssignCategory, "Assign: Assign selected category")
+        Me.btnTaskAssignCategory.UseVisualStyleBackColor = True
+        '
+        'lblGridTasks
+        '
+        Me.lblGridTasks.AutoSize = True
+        Me.lblGridTasks.Font = New System.Drawing.Font("Georgia", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblGridTasks.Location = New System.Drawing.Point(5, 158)
+        Me.lblGridTasks.Margin = New System.Windows.Forms.Padding(3, 25, 3, 0)
+        Me.lblGridTasks.Name = "lblGridTasks"
+        Me.lblGridTasks.Size = New System.Drawing.Size(111, 16)
+        Me.lblGridTasks.TabIndex = 1
+        Me.lblGridTasks.Text = "Current Tasks"
+        '
+        'dgvTasks
+        '
+        Me.dgvTasks.AllowUserToAddRows = False
+        Me.dgvTasks.AllowUserToResizeRows = False
+        DataGridViewCellStyle1.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.dgvTasks.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle1
+        Me.dgvTasks.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
+        Me.dgvTasks.AutoGenerateColumns = False
+        Me.dgvTasks.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.dgvTasks.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.dgvTasks.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.CtgryDataGridViewTextBoxColumn, Me.dgcTaskTtl, Me.dgcTaskPlanDate})
+        Me.dgvTasks.ContextMenuStrip = Me.csTasks
+        Me.dgvTasks.DataSource = Me.TasksBindingSource
+        Me.dgvTasks.GridColor = System.Drawing.Color.LightGray
+        Me.dgvTasks.Location = New System.Drawing.Point(8, 177)
+        Me.dgvTasks.Name = "dgvTasks"
+        Me.dgvTasks.ReadOnly = True
+        Me.dgvTasks.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        Me.dgvTasks.Size = New System.Drawing.Size(78, 134)
+        Me.dgvTasks.TabIndex = 2
+        '
+        'CtgryDataGridViewTextBoxColumn
+        '
+        Me.CtgryDataGridViewTextBoxColumn.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.AllCells
+        Me.CtgryDataGridViewTextBoxColumn.DataPropertyName = "Ctgry"
+        Me.CtgryDataGridViewTextBoxColumn.HeaderText = "Category"
+        Me.CtgryDataGridViewTextBoxColumn.MaxInputLength = 50
+        Me.CtgryDataGridViewTextBoxColumn.Name = "CtgryDataGridViewTextBoxColumn"
+        Me.CtgryDataGridViewTextBoxColumn.ReadOnly = True
+        Me.CtgryDataGridViewTextBoxColumn.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.CtgryDataGridViewTextBoxColumn.Width = 70
+        '
+        'dgcTaskTtl
+        '
+        Me.dgcTaskTtl.DataPropertyName = "Ttl"
+        Me.dgcTaskTtl.HeaderText = "Title"
+        Me.dgcTaskTtl.MaxInputLength = 150
+        Me.dgcTaskTtl.Name = "dgcTaskTtl"
+        Me.dgcTaskTtl.ReadOnly = True
+        Me.dgcTaskTtl.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        '
+        'dgcTaskPlanDate
+        '
+        Me.dgcTaskPlanDate.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.AllCells
+        Me.dgcTaskPlanDate.DataPropertyName = "PlanDate"
+        DataGridViewCellStyle2.Format = "ddd M/d yyyy"
+        Me.dgcTaskPlanDate.DefaultCellStyle = DataGridViewCellStyle2
+        Me.dgcTaskPlanDate.HeaderText = "Date Planned"
+        Me.dgcTaskPlanDate.MaxInputLength = 10
+        Me.dgcTaskPlanDate.Name = "dgcTaskPlanDate"
+        Me.dgcTaskPlanDate.ReadOnly = True
+        Me.dgcTaskPlanDate.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+        Me.dgcTaskPlanDate.Width = 95
+        '
+        'csTasks
+        '
+        Me.csTasks.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.csiTaskInfo, Me.csiTaskEdit, Me.csiTaskAdd, Me.ToolStripSeparator1, Me.ToolStripMenuItem3, Me.csiTaskCompleted, Me.csiTaskInactive, Me.csiTaskActive, Me.ToolStripSeparator2, Me.csiTaskPrint, Me.csiTaskPreview, Me.csiTaskExcel, Me.ToolStripSeparator3, Me.csiTaskDelete})
+        Me.csTasks.Name = "cmsTasks"
+        Me.csTasks.Size = New System.Drawing.Size(159, 264)
+        '
+        'csiTaskInfo
+        '
+        Me.csiTaskInfo.Name = "csiTaskInfo"
+        Me.csiTaskInfo.Size = New System.Drawing.Size(158, 22)
+        Me.csiTaskInfo.Text = "&Info"
+        '
+        'csiTaskEdit
+        '
+        Me.csiTaskEdit.Name = "csiTaskEdit"
+        Me.csiTaskEdit.Size = New System.Drawing.Size(158, 22)
+        Me.csiTaskEdit.Text = "&Edit"
+        '
+        'csiTaskAdd
+        '
+        Me.csiTaskAdd.Name = "csiTaskAdd"
+        Me.csiTaskAdd.Size = New System.Drawing.Size(158, 22)
+        Me.csiTaskAdd.Text = "&Add new"
+        '
+        'ToolStripSeparator1
+        '
+        Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
+        Me.ToolStripSeparator1.Size = New System.Drawing.Size(155, 6)
+        '
+        'ToolStripMenuItem3
+        '
+        Me.ToolStripMenuItem3.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.csiTaskImportanceHigh, Me.csiTaskImportanceMedium, Me.csiTaskImportanceLow})
+        Me.ToolStripMenuItem3.Name = "ToolStripMenuItem3"
+        Me.ToolStripMenuItem3.Size = New System.Drawing.Size(158, 22)
+        Me.ToolStripMenuItem3.Text = "I&mportance"
+        '
+        'csiTaskImportanceHigh
+        '
+        Me.csiTaskImportanceHigh.Name = "csiTaskImportanceHigh"
+        Me.csiTaskImportanceHigh.Size = New System.Drawing.Size(121, 22)
+        Me.csiTaskImportanceHigh.Text = "&High"
+        '
+        'csiTaskImportanceMedium
+        '
+        Me.csiTaskImportanceMedium.Name = "csiTaskImportanceMedium"
+        Me.csiTaskImportanceMedium.Size = New System.Drawing.Size(121, 22)
+        Me.csiTaskImportanceMedium.Text = "&Medium"
+        '
+        'csiTaskImportanceLow
+        '
+        Me.csiTaskImportanceLow.Name = "csiTaskImportanceLow"
+        Me.csiTaskImportanceLow.Size = New System.Drawing.Size(121, 22)
+        Me.csiTaskImportanceLow.Text = "&Low"
+        '
+        'csiTaskCompleted
+        '
+        Me.csiTaskCompleted.Name = "csiTaskCompleted"
+        Me.csiTaskCompleted.Size = New System.Drawing.Size(158, 22)
+        Me.csiTaskCompleted.Text = "&Completed"
+        '
+        'csiTaskInactive
+        '
+        Me.csiTaskInactive.Name = "csiTaskInactive"
+        Me.csiTaskInactive.Size = New System.Drawing.Size(158, 22)
+        Me.csiTaskInactive.Text = "&Inactive"
+        '
+        'csiTaskActive
+        '
+        Me.csiTaskActive.Name = "csiTaskActive"
+        Me.csiTaskActive.Size = New System.Drawing.Size(158, 22)
+        Me.csiTaskActive.Text = "Acti&ve"
+        '
+        'ToolStripSeparator2
+        '
+        Me.ToolStripSeparator2.Name = "ToolStripSeparator2"
+        Me.ToolStripSeparator2.Size = New System.Drawing.Size(155, 6)
+        '
+        'csiTaskPrint
+        '
+        Me.csiTaskPrint.Name = "csiTaskPrint"
+        Me.csiTaskPrint.Size = New System.Drawing.Size(158, 22)
+        Me.csiTaskPrint.Text = "&Print"
+        '
+        'csiTaskPreview
+        '
+        Me.csiTaskPreview.Name = "csiTaskPreview"
+        Me.csiTaskPreview.Size = New System.Drawing.Size(158, 22)
+        Me.csiTaskPreview.Text = "Print previe&w"
+        '
+        'csiTaskExcel
+        '
+        Me.csiTaskExcel.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.csiTaskExcelList, Me.csiTaskExcelRows})
+        Me.csiTaskExcel.Name = "csiTaskExcel"
+        Me.csiTaskExcel.Size = New System.Drawing.Size(158, 22)
+        Me.csiTaskExcel.Text = "E&xport to Excel"
+        '
+        'csiTaskExcelList
+        '
+        Me.csiTaskExcelList.Name = "csiTaskExcelList"
+        Me.csiTaskExcelList.Size = New System.Drawing.Size(152, 22)
+        Me.csiTaskExcelList.Text = "&Entire list"
+        '
+        'csiTaskExcelRows
+        '
+        Me.csiTaskExcelRows.Name = "csiTaskExcelRows"
+        Me.csiTaskExcelRows.Size = New System.Drawing.Size(152, 22)
+        Me.csiTaskExcelRows.Text = "&Selected rows"
+        '
+        'ToolStripSeparator3
+        '
+        Me.ToolStripSeparator3.Name = "ToolStripSeparator3"
+        Me.ToolStripSeparator3.Size = New System.Drawing.Size(155, 6)
+        '
+        'csiTaskDelete
+        '
+        Me.csiTaskDelete.Name = "csiTaskDelete"
+        Me.csiTaskDelete.Size = New System.Drawing.Size(158, 22)
+        Me.csiTaskDelete.Text = "&Delete"
+        '
+        'TasksBindingSource
+        '
+        Me.TasksBindingSource.DataMember = "Tasks"
+        Me.TasksBindingSource.DataSource = Me.TaskDBDataSet
+        Me.TasksBindingSource.Sort = "Ctgry, Ttl"
+        '
+        'GroupBox2
+        '
+        Me.GroupBox2.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.GroupBox2.Controls.Add(Me.Label2)
+        Me.GroupBox2.Location = New System.Drawing.Point(8, 35)
+        Me.GroupBox2.Name = "GroupBox2"
+        Me.GroupBox2.Size = New System.Drawing.Size(365, 95)
+        Me.GroupBox2.TabIndex = 0
+        Me.GroupBox2.TabStop = False
+        Me.GroupBox2.Text = "Instructions"
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Location = New System.Drawing.Point(6, 18)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(295, 64)
+        Me.Label2.TabIndex = 1
+        Me.Label2.Text = "1. Select one or more tasks below." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "2. Select a related category." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "3. Click the Assign button." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "4. After no tasks are left below" & _
+            ", close this page."
+        '
+        'csCategoriesTasks
+        '
+        Me.csCategoriesTasks.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.csiCategoryEdit, Me.csiCategoryAdd, Me.ToolStripSeparator4, Me.ToolStripMenuItem4, Me.ToolStripMenuItem5, Me.ToolStripMenuItem6, Me.ToolStripSeparator5, Me.ToolStripMenuItem7})
+        Me.csCategoriesTasks.Name = "cmsTasks"
+        Me.csCategoriesTasks.Size = New System.Drawing.Size(159, 148)
+        '
+        'csiCategoryEdit
+        '
+        Me.csiCategoryEdit.Name = "csiCategoryEdit"
+        Me.csiCategoryEdit.Size = New System.Drawing.Size(158, 22)
+        Me.csiCategoryEdit.Text = "&Edit"
+        '
+        'csiCategoryAdd
+        '
+        Me.csiCategoryAdd.Name = "csiCategoryAdd"
+        Me.csiCategoryAdd.Size = New System.Drawing.Size(158, 22)
+        Me.csiCategoryAdd.Text = "&Add new"
+        '
+        'ToolStripSeparator4
+        '
+        Me.ToolStripSeparator4.Name = "ToolStripSeparator4"
+        Me.ToolStripSeparator4.Size = New System.Drawing.Size(155, 6)
+        '
+        'ToolStripMenuItem4
+        '
+        Me.ToolStripMenuItem4.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.csiCategoryPrintList, Me.csiCategoryPrintSelected})
+        Me.ToolStripMenuItem4.Name = "ToolStripMenuItem4"
+        Me.ToolStripMenuItem4.Size = New System.Drawing.Size(158, 22)
+        Me.ToolStripMenuItem4.Text = "&Print"
+        '
+        'csiCategoryPrintList
+        '
+        Me.csiCategoryPrintList.Name = "csiCategoryPrintList"
+        Me.csiCategoryPrintList.Size = New System.Drawing.Size(152, 22)
+        Me.csiCategoryPrintList.Text = "&Entire list"
+        '
+        'csiCategoryPrintSelected
+        '
+        Me.csiCategoryPrintSelected.Name = "csiCategoryPrintSelected"
+        Me.csiCategoryPrintSelected.Size = New System.Drawing.Size(152, 22)
+        Me.csiCategoryPrintSelected.Text = "&Selected rows"
+        '
+        'ToolStripMenuItem5
+        '
+        Me.ToolStripMenuItem5.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.csiCategoryPreviewList, Me.csiCategoryPreviewSelected})
+        Me.ToolStripMenuItem5.Name = "ToolStripMenuItem5"
+        Me.ToolStripMenuItem5.Size = New System.Drawing.Size(158, 22)
+        Me.ToolStripMenuItem5.Text = "Print previe&w"
+        '
+        'csiCategoryPreviewList
+        '
+        Me.csiCategoryPreviewList.Name = "csiCategoryPreviewList"
+        Me.csiCategoryPreviewList.Size = New System.Drawing.Size(152, 22)
+        Me.csiCategoryPreviewList.Text = "&Entire list"
+        '
+        'csiCategoryPreviewSelected
+        '
+        Me.csiCategoryPreviewSelected.Name = "csiCategoryPreviewSelected"
+        Me.csiCategoryPreviewSelected.Size = New System.Drawing.Size(152, 22)
+        Me.csiCategoryPreviewSelected.Text = "&Selected rows"
+        '
+        'ToolStripMenuItem6
+        '
+        Me.ToolStripMenuItem6.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.csiCategoryExcelList, Me.csiCategoryExcelRows})
+        Me.ToolStripMenuItem6.Name = "ToolStripMenuItem6"
+        Me.ToolStripMenuItem6.Size = New System.Drawing.Size(158, 22)
+        Me.ToolStripMenuItem6.Text = "E&xport to Excel"
+        '
+        'csiCategoryExcelList
+        '
+        Me.csiCategoryExcelList.Name = "csiCategoryExcelList"
+        Me.csiCategoryExcelList.Size = New System.Drawing.Size(152, 22)
+        Me.csiCategoryExcelList.Text = "&Entire list"
+        '
+        'csiCategoryExcelRows
+        '
+        Me.csiCategoryExcelRows.Name = "csiCategoryExcelRows"
+        Me.csiCategoryExcelRows.Size = New System.Drawing.Size(152, 22)
+        Me.csiCategoryExcelRows.Text = "&Selected rows"
+        '
+        'ToolStripSeparator5
+        '
+        Me.ToolStripSeparator5.Name = "ToolStripSeparator5"
+        Me.ToolStripSeparator5.Size = New System.Drawing.Size(155, 6)
+        '
+        'ToolStripMenuItem7
+        '
+        Me.ToolStripMenuItem7.Name = "ToolStripMenuItem7"
+        Me.ToolStripMenuItem7.Size = New System.Drawing.Size(158, 22)
+        Me.ToolStripMenuItem7.Text = "&Delete"
+        '
+        'TasksTableAdapter
+        '
+        Me.TasksTableAdapter.ClearBeforeFill = True
+        '
+        'ToolTip1
+        '
+        Me.ToolTip1.IsBalloon = True
+        '
+        'TblCategoriesTasksTableAdapter
+        '
+        Me.TblCategoriesTasksTableAdapter.ClearBeforeFill = True
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Font = New System.Drawing.Font("Georgia", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label1.Location = New System.Drawing.Point(3, 7)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(259, 25)
+        Me.Label1.TabIndex = 9
+        Me.Label1.Text = "Assign Task Categories"
+        '
+        'frmAssignTasksCategories
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 16.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = My.MySettings.Default.FormBackColor
+        Me.ClientSize = New System.Drawing.Size(614, 327)
+        Me.Controls.Add(Me.SplitContainer1)
+        Me.DataBindings.Add(New System.Windows.Forms.Binding("BackColor", My.MySettings.Default, "FormBackColor", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.Font = New System.Drawing.Font("Georgia", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Margin = New System.Windows.Forms.Padding(4)
+        Me.Name = "frmAssignTasksCategories"
+        Me.ShowIcon = False
+        Me.ShowInTaskbar = False
+        Me.Text = "Assign Task Categories"
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
+        Me.SplitContainer1.Panel1.ResumeLayout(False)
+        Me.SplitContainer1.Panel2.ResumeLayout(False)
+        Me.SplitContainer1.Panel2.PerformLayout()
+        CType(Me.SplitContainer1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.SplitContainer1.ResumeLayout(False)
+        Me.GroupBox3.ResumeLayout(False)
+        Me.GroupBox3.PerformLayout()
+        Me.GroupBox4.ResumeLayout(False)
+        Me.GroupBox4.PerformLayout()
+        Me.GroupBox1.ResumeLayout(False)
+        CType(Me.TblCategoriesTasksBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TaskDBDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dgvTasks, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.csTasks.ResumeLayout(False)
+        CType(Me.TasksBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupBox2.ResumeLayout(False)
+        Me.GroupBox2.PerformLayout()
+        Me.csCategoriesTasks.ResumeLayout(False)
+        Me.ResumeLayout(False)
+
+    End Sub
+
+    Friend WithEvents SplitContainer1 As System.Windows.Forms.SplitContainer
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtTitle As System.Windows.Forms.TextBox
+    Friend WithEvents txtDescription As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents btnTaskAssignCategory As System.Windows.Forms.Button
+    Friend WithEvents lblGridTasks As System.Windows.Forms.Label
+    Friend WithEvents dgvTasks As System.Windows.Forms.DataGridView
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents csTasks As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents csiTaskInfo As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csiTaskEdit As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csiTaskAdd As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csiTaskImportanceHigh As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csiTaskImportanceMedium As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csiTaskImportanceLow As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csiTaskCompleted As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csiTaskInactive As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csiTaskActive As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents csiTaskPrint As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csiTaskPreview As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csiTaskExcel As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csiTaskExcelList As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csiTaskExcelRows As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents csiTaskDelete As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TasksTableAdapter As DraroRel.TaskDBDataSetTableAdapters.TasksTableAdapter
+    Friend WithEvents TaskDBDataSet As DraroRel.TaskDBDataSet
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents TasksBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TblCategoriesTasksBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TblCategoriesTasksTableAdapter As DraroRel.TaskDBDataSetTableAdapters.tblCategoriesTasksTableAdapter
+    Friend WithEvents csCategoriesTasks As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents csiCategoryEdit As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csiCategoryAdd As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csiCategoryPrintList As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csiCategoryPrintSelected As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csiCategoryPreviewList As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csiCategoryPreviewSelected As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csiCategoryExcelList As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csiCategoryExcelRows As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lblGridCategories As System.Windows.Forms.Label
+    Friend WithEvents chkSummaryTasksOrganized As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSummaryTasksLeft As System.Windows.Forms.CheckBox
+    Friend WithEvents lbxCategories As System.Windows.Forms.ListBox
+    Friend WithEvents CtgryDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgcTaskTtl As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgcTaskPlanDate As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+End Class

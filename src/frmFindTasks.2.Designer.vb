@@ -1,0 +1,52 @@
+Partial Class frmFindTasks
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents csiTaskPreview As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csiTaskExcelList As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csiTaskExcelRows As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tpSimple As System.Windows.Forms.TabPage
+    Friend WithEvents lnkSimple As System.Windows.Forms.LinkLabel
+    Friend WithEvents lnkPlanned3Months As System.Windows.Forms.LinkLabel
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents lnkDurationTimeConsuming As System.Windows.Forms.LinkLabel
+    Friend WithEvents lnkPlannedAll As System.Windows.Forms.LinkLabel
+    Friend WithEvents lnkDurationBrief As System.Windows.Forms.LinkLabel
+    Friend WithEvents lnkPlannedOverdue As System.Windows.Forms.LinkLabel
+    Friend WithEvents lnkPlannedMonth As System.Windows.Forms.LinkLabel
+    Friend WithEvents lnkPlannedWeek As System.Windows.Forms.LinkLabel
+    Friend WithEvents lnkCompleted3Months As System.Windows.Forms.LinkLabel
+    Friend WithEvents lnkCompletedAll As System.Windows.Forms.LinkLabel
+    Friend WithEvents lnkCompletedMonth As System.Windows.Forms.LinkLabel
+    Friend WithEvents lnkCompletedWeek As System.Windows.Forms.LinkLabel
+    Friend WithEvents lnkDue3Months As System.Windows.Forms.LinkLabel
+    Friend WithEvents lnkDueAll As System.Windows.Forms.LinkLabel
+    Friend WithEvents lnkDueOverdue As System.Windows.Forms.LinkLabel
+    Friend WithEvents lnkDueMonth As System.Windows.Forms.LinkLabel
+    Friend WithEvents lnkDueWeek As System.Windows.Forms.LinkLabel
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csiTaskImportanceHigh As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csiTaskImportanceMedium As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents csiTaskImportanceLow As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents DsplyLngDrtnHrsDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents chkAdded As System.Windows.Forms.CheckBox
+    Friend WithEvents dtpAddedFrom As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents dtpAddedTo As System.Windows.Forms.DateTimePicker
+    Friend WithEvents chkTimeConsuming As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRelevanceInactive As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRelevanceLong As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRelevanceShort As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRelevanceDue As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRelevanceRepeat As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRelevanceFocus As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRelevance As System.Windows.Forms.CheckBox
+    Friend WithEvents chkRelevanceMid As System.Windows.Forms.CheckBox
+    Friend WithEvents btnTaskEdit As System.Windows.Forms.Button
+    Friend WithEvents btnTaskPreviewList As System.Windows.Forms.Button
+    Friend WithEvents dgcTaskTtl As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DsplyLngStsDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class

@@ -1,0 +1,57 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ssMain As System.Windows.Forms.StatusStrip
+    Friend WithEvents sslDate As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents sspStatus As System.Windows.Forms.ToolStripProgressBar
+    Friend WithEvents sslStatus As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents msMain As System.Windows.Forms.MenuStrip
+    Friend WithEvents FileMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents msiExit As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OrganizeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents msiHome As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents msiOrganize As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator10 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents msiToolsImportTasks As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents msiToolsExportTasks As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents WindowsMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents msiCascade As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents msiTileVertical As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents msiTileHorizontal As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents msiCloseAll As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents msiArrangeIcons As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents msiAbout As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsMain As System.Windows.Forms.ToolStrip
+    Friend WithEvents tsbOrganize As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbHome As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TaskDBDataSet As DraroRel.TaskDBDataSet
+    Friend WithEvents TasksTableAdapter As DraroRel.TaskDBDataSetTableAdapters.TasksTableAdapter
+    Friend WithEvents msiClose As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator16 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsbClose As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator19 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents AllPartsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents msiOrganizeImportTasks As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents msiSetup As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents msiAdvanceTaskPlanDates As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsbBack As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbNext As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbUp As System.Windows.Forms.ToolStripButton
+    Friend WithEvents msiRemoveTaskDuplicates As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents msiEnterTaskNotes As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AssignToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents msiAssignTaskCategories As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents msiAssignTaskDueDates As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents msiAssignTaskDurations As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents msiAssignTaskPriority As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents msiAssignTaskRevelance As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents msiAssignTaskRepeats As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents msiPrintTaskLists As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents msiOrganizeExportTasks As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents tsbImportTasks As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbExportTasks As System.Windows.Forms.ToolStripMenuItem
+End Class
