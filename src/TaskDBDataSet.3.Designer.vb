@@ -7,7 +7,7 @@ Partial Public Class TaskDBDataSet
     Partial Public Class TasksDataTable
         Inherits Global.System.Data.TypedTableBase(Of TasksRow)
         
-        Private Sub TasksDataTable_TasksRowChanging(ByVal sender As Object, ByVal e As TasksRowChangeEvent)
+        Private Sub TasksDataTable_TasksRowChanging(ByVal sender As Object, ByVal e As TasksRowChangeEvent) Handles Me.TasksRowChanging
             'Code to calculate column values
             'Doing a Commit on the row if not Deleted. If Deleted the row (and all children) get removed and committing throws an error
             If e.Action = DataRowAction.Commit And Not e.Row.RowState = DataRowState.Deleted Then

@@ -1,0 +1,18 @@
+Public NotInheritable Class frmAbout
+
+    ''' <summary>
+    ''' The text comes from the application's assembly information, as on the splash screen.
+    ''' </summary>
+    Private Sub frmAbout_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.Text = "About " & My.Application.Info.Title
+        LabelProductName.Text = My.Application.Info.Title
+        LabelVersion.Text = "Version " & My.Application.Info.Version.ToString()
+        LabelCopyright.Text = My.Application.Info.Copyright
+        TextBoxDescription.Text = My.Application.Info.Description
+    End Sub
+
+    Private Sub OKButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OKButton.Click
+        Me.Close()
+    End Sub
+
+End Class
