@@ -212,7 +212,6 @@ Partial Class frmAddTasksUpcoming
         '
         Me.TasksBindingSource.DataMember = "Tasks"
         Me.TasksBindingSource.DataSource = Me.TaskDBDataSet
-        Me.TasksBindingSource.Sort = "TaskID DESC"
         '
         'TaskDBDataSet
         '
@@ -844,6 +843,7 @@ Partial Class frmAddTasksUpcoming
         Me.GroupBox5.PerformLayout()
         CType(Me.TasksBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TaskDBDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TasksBindingSource.Sort = "TaskID DESC"
         Me.GroupBox1.ResumeLayout(False)
         Me.TabControl1.ResumeLayout(False)
         Me.tpEnter.ResumeLayout(False)

@@ -369,7 +369,6 @@ Partial Class frmAdvanceTasksPlanDates
         '
         Me.TasksBindingSource.DataMember = "Tasks"
         Me.TasksBindingSource.DataSource = Me.TaskDBDataSet
-        Me.TasksBindingSource.Sort = "Ctgry, Ttl"
         '
         'TaskDBDataSet
         '
@@ -431,8 +430,6 @@ Partial Class frmAdvanceTasksPlanDates
         '
         Me.TblNumbersBindingSource.DataMember = "tblNumbers"
         Me.TblNumbersBindingSource.DataSource = Me.TaskDBDataSet
-        Me.TblNumbersBindingSource.Filter = ""
-        Me.TblNumbersBindingSource.Sort = "Num"
         '
         'lblGridDates
         '
@@ -593,8 +590,11 @@ Partial Class frmAdvanceTasksPlanDates
         Me.GroupBox4.PerformLayout()
         CType(Me.TasksBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TaskDBDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TasksBindingSource.Sort = "Ctgry, Ttl"
         Me.GroupBox1.ResumeLayout(False)
         CType(Me.TblNumbersBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TblNumbersBindingSource.Filter = ""
+        Me.TblNumbersBindingSource.Sort = "Num"
         CType(Me.dgvTasks, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupBox2.ResumeLayout(False)
         Me.GroupBox2.PerformLayout()

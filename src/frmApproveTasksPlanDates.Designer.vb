@@ -102,8 +102,6 @@ Partial Class frmApproveTasksPlanDates
         '
         Me.TblNumbersBindingSource.DataMember = "tblNumbers"
         Me.TblNumbersBindingSource.DataSource = Me.TaskDBDataSet
-        Me.TblNumbersBindingSource.Filter = "Num>=1"
-        Me.TblNumbersBindingSource.Sort = "Num"
         '
         'TaskDBDataSet
         '
@@ -114,8 +112,6 @@ Partial Class frmApproveTasksPlanDates
         '
         Me.TasksBindingSource.DataMember = "Tasks"
         Me.TasksBindingSource.DataSource = Me.TaskDBDataSet
-        Me.TasksBindingSource.Filter = ""
-        Me.TasksBindingSource.Sort = "Ctgry, Ttl"
         '
         'csTasks
         '
@@ -597,7 +593,11 @@ Partial Class frmApproveTasksPlanDates
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.TblNumbersBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TaskDBDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TblNumbersBindingSource.Filter = "Num>=1"
+        Me.TblNumbersBindingSource.Sort = "Num"
         CType(Me.TasksBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TasksBindingSource.Filter = ""
+        Me.TasksBindingSource.Sort = "Ctgry, Ttl"
         Me.csTasks.ResumeLayout(False)
         Me.SplitContainer1.Panel1.ResumeLayout(False)
         Me.SplitContainer1.Panel2.ResumeLayout(False)

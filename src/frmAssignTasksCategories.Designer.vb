@@ -253,7 +253,6 @@ Partial Class frmAssignTasksCategories
         '
         Me.TblCategoriesTasksBindingSource.DataMember = "tblCategoriesTasks"
         Me.TblCategoriesTasksBindingSource.DataSource = Me.TaskDBDataSet
-        Me.TblCategoriesTasksBindingSource.Sort = "Ctgry"
         '
         'TaskDBDataSet
         '
@@ -474,7 +473,6 @@ Partial Class frmAssignTasksCategories
         '
         Me.TasksBindingSource.DataMember = "Tasks"
         Me.TasksBindingSource.DataSource = Me.TaskDBDataSet
-        Me.TasksBindingSource.Sort = "Ctgry, Ttl"
         '
         'GroupBox2
         '
@@ -638,9 +636,11 @@ Partial Class frmAssignTasksCategories
         Me.GroupBox1.ResumeLayout(False)
         CType(Me.TblCategoriesTasksBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TaskDBDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TblCategoriesTasksBindingSource.Sort = "Ctgry"
         CType(Me.dgvTasks, System.ComponentModel.ISupportInitialize).EndInit()
         Me.csTasks.ResumeLayout(False)
         CType(Me.TasksBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TasksBindingSource.Sort = "Ctgry, Ttl"
         Me.GroupBox2.ResumeLayout(False)
         Me.GroupBox2.PerformLayout()
         Me.csCategoriesTasks.ResumeLayout(False)

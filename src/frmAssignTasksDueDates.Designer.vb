@@ -425,7 +425,6 @@ Partial Class frmAssignTasksDueDates
         '
         Me.TasksBindingSource.DataMember = "Tasks"
         Me.TasksBindingSource.DataSource = Me.TaskDBDataSet
-        Me.TasksBindingSource.Sort = "DueDate, Ctgry, Ttl"
         '
         'TaskDBDataSet
         '
@@ -502,6 +501,7 @@ Partial Class frmAssignTasksDueDates
         Me.csTasks.ResumeLayout(False)
         CType(Me.TasksBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TaskDBDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TasksBindingSource.Sort = "DueDate, Ctgry, Ttl"
         Me.GroupBox2.ResumeLayout(False)
         Me.GroupBox2.PerformLayout()
         Me.ResumeLayout(False)

@@ -253,7 +253,6 @@ Partial Class frmAssignTasksDurations
         '
         Me.TblNumbersBindingSource.DataMember = "tblNumbers"
         Me.TblNumbersBindingSource.DataSource = Me.TaskDBDataSet
-        Me.TblNumbersBindingSource.Sort = "Num"
         '
         'TaskDBDataSet
         '
@@ -372,7 +371,6 @@ Partial Class frmAssignTasksDurations
         '
         Me.TasksBindingSource.DataMember = "Tasks"
         Me.TasksBindingSource.DataSource = Me.TaskDBDataSet
-        Me.TasksBindingSource.Sort = "Ctgry, Ttl"
         '
         'GroupBox2
         '
@@ -564,8 +562,10 @@ Partial Class frmAssignTasksDurations
         Me.GroupBox1.ResumeLayout(False)
         CType(Me.TblNumbersBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TaskDBDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TblNumbersBindingSource.Sort = "Num"
         CType(Me.dgvTasks, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TasksBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TasksBindingSource.Sort = "Ctgry, Ttl"
         Me.GroupBox2.ResumeLayout(False)
         Me.GroupBox2.PerformLayout()
         Me.csTasks.ResumeLayout(False)

@@ -105,8 +105,6 @@ Partial Class frmAssignTasksFocus
         '
         Me.TasksBindingSource.DataMember = "Tasks"
         Me.TasksBindingSource.DataSource = Me.TaskDBDataSet
-        Me.TasksBindingSource.Filter = "Not IndpndtFocus"
-        Me.TasksBindingSource.Sort = "IndpndtShort, IndpndtMid, IndpndtLong, Ctgry, Ttl"
         '
         'TaskDBDataSet
         '
@@ -506,8 +504,6 @@ Partial Class frmAssignTasksFocus
         '
         Me.TasksBindingSourceFocus.DataMember = "Tasks"
         Me.TasksBindingSourceFocus.DataSource = Me.TaskDBDataSetFocus
-        Me.TasksBindingSourceFocus.Filter = "IndpndtFocus"
-        Me.TasksBindingSourceFocus.Sort = "PrtyFocus, PlanDateAll, Ctgry, Ttl"
         '
         'TaskDBDataSetFocus
         '
@@ -641,6 +637,8 @@ Partial Class frmAssignTasksFocus
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.TasksBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TaskDBDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TasksBindingSource.Filter = "Not IndpndtFocus"
+        Me.TasksBindingSource.Sort = "IndpndtShort, IndpndtMid, IndpndtLong, Ctgry, Ttl"
         Me.csTasks.ResumeLayout(False)
         Me.SplitContainer1.Panel1.ResumeLayout(False)
         Me.SplitContainer1.Panel2.ResumeLayout(False)
@@ -658,6 +656,8 @@ Partial Class frmAssignTasksFocus
         CType(Me.dgvTasksFocus, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TasksBindingSourceFocus, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TaskDBDataSetFocus, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TasksBindingSourceFocus.Filter = "IndpndtFocus"
+        Me.TasksBindingSourceFocus.Sort = "PrtyTdy, PlanDateAll, Ctgry, Ttl"
         Me.Panel2.ResumeLayout(False)
         Me.Panel2.PerformLayout()
         CType(Me.dgvTasks, System.ComponentModel.ISupportInitialize).EndInit()

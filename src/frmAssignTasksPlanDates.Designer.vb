@@ -220,7 +220,6 @@ Partial Class frmAssignTasksPlanDates
         '
         Me.TasksBindingSource.DataMember = "Tasks"
         Me.TasksBindingSource.DataSource = Me.TaskDBDataSet
-        Me.TasksBindingSource.Sort = "Ctgry, Ttl"
         '
         'TasksTableAdapter
         '
@@ -435,8 +434,6 @@ Partial Class frmAssignTasksPlanDates
         '
         Me.TblNumbersBindingSource.DataMember = "tblNumbers"
         Me.TblNumbersBindingSource.DataSource = Me.TaskDBDataSet
-        Me.TblNumbersBindingSource.Filter = ""
-        Me.TblNumbersBindingSource.Sort = "Num"
         '
         'lblGridDates
         '
@@ -584,6 +581,7 @@ Partial Class frmAssignTasksPlanDates
         CType(Me.TaskDBDataSet, System.ComponentModel.ISupportInitialize).EndInit()
         Me.csTasks.ResumeLayout(False)
         CType(Me.TasksBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TasksBindingSource.Sort = "Ctgry, Ttl"
         Me.SplitContainer1.Panel1.ResumeLayout(False)
         Me.SplitContainer1.Panel2.ResumeLayout(False)
         Me.SplitContainer1.Panel2.PerformLayout()
@@ -595,6 +593,8 @@ Partial Class frmAssignTasksPlanDates
         Me.GroupBox4.PerformLayout()
         Me.GroupBox1.ResumeLayout(False)
         CType(Me.TblNumbersBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TblNumbersBindingSource.Filter = ""
+        Me.TblNumbersBindingSource.Sort = "Num"
         CType(Me.dgvTasks, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupBox2.ResumeLayout(False)
         Me.GroupBox2.PerformLayout()

@@ -351,7 +351,6 @@ Partial Class frmAssignTasksPriority
         '
         Me.TasksBindingSource.DataMember = "Tasks"
         Me.TasksBindingSource.DataSource = Me.TaskDBDataSet
-        Me.TasksBindingSource.Sort = "Ctgry, Ttl"
         '
         'TaskDBDataSet
         '
@@ -545,6 +544,7 @@ Partial Class frmAssignTasksPriority
         CType(Me.dgvTasks, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TasksBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TaskDBDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TasksBindingSource.Sort = "Ctgry, Ttl"
         Me.GroupBox2.ResumeLayout(False)
         Me.GroupBox2.PerformLayout()
         Me.csTasks.ResumeLayout(False)

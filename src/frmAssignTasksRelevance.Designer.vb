@@ -193,7 +193,6 @@ Partial Class frmAssignTasksRelevance
         '
         Me.TasksBindingSource.DataMember = "Tasks"
         Me.TasksBindingSource.DataSource = Me.TaskDBDataSet
-        Me.TasksBindingSource.Sort = "RcrngPlan, Due, DueDate, IndpndtFocus, Ctgry, Ttl"
         '
         'TaskDBDataSet
         '
@@ -567,6 +566,7 @@ Partial Class frmAssignTasksRelevance
         Me.GroupBox4.PerformLayout()
         CType(Me.TasksBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TaskDBDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TasksBindingSource.Sort = "RcrngPlan, Due, DueDate, IndpndtFocus, Ctgry, Ttl"
         Me.GroupBox1.ResumeLayout(False)
         CType(Me.dgvTasks, System.ComponentModel.ISupportInitialize).EndInit()
         Me.csTasks.ResumeLayout(False)

@@ -542,8 +542,6 @@ Partial Class frmAssignTasksUrgency
         '
         Me.TasksBindingSource.DataMember = "Tasks"
         Me.TasksBindingSource.DataSource = Me.TaskDBDataSet
-        Me.TasksBindingSource.Sort = "RcrngPlan, Due, DueDate, IndpndtFocus, IndpndtShort, IndpndtMid, IndpndtLong, Ctg" & _
-            "ry, Ttl"
         '
         'TaskDBDataSet
         '
@@ -621,6 +619,8 @@ Partial Class frmAssignTasksUrgency
         Me.csTasks.ResumeLayout(False)
         CType(Me.TasksBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TaskDBDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TasksBindingSource.Sort = "RcrngPlan, Due, DueDate, IndpndtFocus, IndpndtShort, IndpndtMid, IndpndtLong, Ctg" & _
+            "ry, Ttl"
         Me.GroupBox2.ResumeLayout(False)
         Me.GroupBox2.PerformLayout()
         Me.ResumeLayout(False)

@@ -282,7 +282,6 @@ Partial Class frmEditTask
         'TblImportanceBindingSource
         Me.TblImportanceBindingSource.DataMember = "tblImportance"
         Me.TblImportanceBindingSource.DataSource = Me.TaskDBDataSet
-        Me.TblImportanceBindingSource.Sort = "ImprtncID"
         'Label26
         Me.Label26.AutoSize = True
         Me.Label26.Location = New System.Drawing.Point(8, 24)
@@ -513,7 +512,6 @@ Partial Class frmEditTask
         'TblCategoriesTasksBindingSource
         Me.TblCategoriesTasksBindingSource.DataMember = "tblCategoriesTasks"
         Me.TblCategoriesTasksBindingSource.DataSource = Me.TaskDBDataSet
-        Me.TblCategoriesTasksBindingSource.Sort = "Ctgry"
         'lblNotes
         Me.lblNotes.AutoSize = True
         Me.lblNotes.Location = New System.Drawing.Point(5, 89)
@@ -603,7 +601,6 @@ Partial Class frmEditTask
         'TblRepeatTypesBindingSource
         Me.TblRepeatTypesBindingSource.DataMember = "tblRepeatTypes"
         Me.TblRepeatTypesBindingSource.DataSource = Me.TaskDBDataSet
-        Me.TblRepeatTypesBindingSource.Sort = "TypeID"
         'lnkPriorRepeatDate
         Me.lnkPriorRepeatDate.AutoSize = True
         Me.lnkPriorRepeatDate.Location = New System.Drawing.Point(328, 193)
@@ -1211,6 +1208,7 @@ Partial Class frmEditTask
         CType(Me.TasksBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TaskDBDataSet, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TblImportanceBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TblImportanceBindingSource.Sort = "ImprtncID"
         Me.GroupBox1.ResumeLayout(False)
         Me.GroupBox1.PerformLayout()
         Me.GroupBox3.ResumeLayout(False)
@@ -1218,10 +1216,12 @@ Partial Class frmEditTask
         Me.tpPreparation.ResumeLayout(False)
         Me.tpPreparation.PerformLayout()
         CType(Me.TblCategoriesTasksBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TblCategoriesTasksBindingSource.Sort = "Ctgry"
         CType(Me.nudDuration, System.ComponentModel.ISupportInitialize).EndInit()
         Me.tpRepeat.ResumeLayout(False)
         Me.tpRepeat.PerformLayout()
         CType(Me.TblRepeatTypesBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TblRepeatTypesBindingSource.Sort = "TypeID"
         CType(Me.nudInterval, System.ComponentModel.ISupportInitialize).EndInit()
         Me.gbxWeekdays.ResumeLayout(False)
         Me.gbxWeekdays.PerformLayout()

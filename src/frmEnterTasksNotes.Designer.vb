@@ -212,8 +212,6 @@ Partial Class frmEnterTasksNotes
         '
         Me.TasksBindingSource.DataMember = "Tasks"
         Me.TasksBindingSource.DataSource = Me.TaskDBDataSet
-        Me.TasksBindingSource.Filter = ""
-        Me.TasksBindingSource.Sort = "Ctgry, Ttl"
         '
         'TaskDBDataSet
         '
@@ -528,6 +526,8 @@ Partial Class frmEnterTasksNotes
         Me.csTasks.ResumeLayout(False)
         CType(Me.TasksBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TaskDBDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TasksBindingSource.Filter = ""
+        Me.TasksBindingSource.Sort = "Ctgry, Ttl"
         Me.SplitContainer1.Panel1.ResumeLayout(False)
         Me.SplitContainer1.Panel2.ResumeLayout(False)
         Me.SplitContainer1.Panel2.PerformLayout()

@@ -417,8 +417,6 @@ Partial Class frmExportTasks
         '
         Me.TasksBindingSource.DataMember = "Tasks"
         Me.TasksBindingSource.DataSource = Me.TaskDBDataSet
-        Me.TasksBindingSource.Filter = ""
-        Me.TasksBindingSource.Sort = "Ttl"
         '
         'TaskDBDataSet
         '
@@ -548,6 +546,8 @@ Partial Class frmExportTasks
         Me.csTasks.ResumeLayout(False)
         CType(Me.TasksBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TaskDBDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TasksBindingSource.Filter = ""
+        Me.TasksBindingSource.Sort = "Ttl"
         Me.GroupBox2.ResumeLayout(False)
         Me.GroupBox2.PerformLayout()
         Me.ResumeLayout(False)

@@ -234,7 +234,6 @@ Partial Class frmFindCategoriesTasks
         '
         Me.TblCategoriesTasksBindingSource.DataMember = "tblCategoriesTasks"
         Me.TblCategoriesTasksBindingSource.DataSource = Me.TaskDBDataSet
-        Me.TblCategoriesTasksBindingSource.Sort = "Ctgry"
         '
         'TaskDBDataSet
         '
@@ -356,6 +355,7 @@ Partial Class frmFindCategoriesTasks
         Me.csCategoriesTasks.ResumeLayout(False)
         CType(Me.TblCategoriesTasksBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TaskDBDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TblCategoriesTasksBindingSource.Sort = "Ctgry"
         Me.GroupBox2.ResumeLayout(False)
         Me.GroupBox2.PerformLayout()
         Me.GroupBox3.ResumeLayout(False)

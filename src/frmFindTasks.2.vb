@@ -224,8 +224,6 @@ Partial Public Class frmFindTasks
         '
         Me.TasksBindingSource.DataMember = "Tasks"
         Me.TasksBindingSource.DataSource = Me.TaskDBDataSet
-        Me.TasksBindingSource.Filter = "TaskID=0"
-        Me.TasksBindingSource.Sort = "Inactv DESC, Done DESC, PlanDate, Ttl"
         '
         'TaskDBDataSet
         '
@@ -1235,7 +1233,6 @@ Partial Public Class frmFindTasks
         '
         Me.TasksCategoriesBindingSource.DataMember = "TasksCategories"
         Me.TasksCategoriesBindingSource.DataSource = Me.TaskDBDataSet
-        Me.TasksCategoriesBindingSource.Sort = "Ctgry"
         '
         'TasksTableAdapter
         '
@@ -1273,6 +1270,8 @@ Partial Public Class frmFindTasks
         Me.GroupBox4.PerformLayout()
         CType(Me.TasksBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TaskDBDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TasksBindingSource.Filter = "TaskID=0"
+        Me.TasksBindingSource.Sort = "Inactv DESC, Done DESC, PlanDate, Ttl"
         Me.GroupBox1.ResumeLayout(False)
         Me.tpSimple.ResumeLayout(False)
         Me.tpSimple.PerformLayout()
@@ -1286,6 +1285,7 @@ Partial Public Class frmFindTasks
         CType(Me.dgvTasks, System.ComponentModel.ISupportInitialize).EndInit()
         Me.csTasks.ResumeLayout(False)
         CType(Me.TasksCategoriesBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TasksCategoriesBindingSource.Sort = "Ctgry"
         Me.ResumeLayout(False)
 
     End Sub

@@ -177,8 +177,6 @@ Partial Class frmImportTasks
         '
         Me.TasksBindingSource.DataMember = "Tasks"
         Me.TasksBindingSource.DataSource = Me.TaskDBDataSet
-        Me.TasksBindingSource.Filter = ""
-        Me.TasksBindingSource.Sort = "Ttl"
         '
         'TaskDBDataSet
         '
@@ -569,6 +567,8 @@ Partial Class frmImportTasks
         Me.GroupBox4.PerformLayout()
         CType(Me.TasksBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TaskDBDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TasksBindingSource.Filter = ""
+        Me.TasksBindingSource.Sort = "Ttl"
         Me.GroupBox1.ResumeLayout(False)
         CType(Me.dgvTasks, System.ComponentModel.ISupportInitialize).EndInit()
         Me.csTasks.ResumeLayout(False)

@@ -96,8 +96,6 @@ Partial Class frmReassignTasksUrgency
         '
         Me.TasksBindingSource.DataMember = "Tasks"
         Me.TasksBindingSource.DataSource = Me.TaskDBDataSet
-        Me.TasksBindingSource.Sort = "RcrngPlan, Due, DueDate, IndpndtFocus, IndpndtShort, IndpndtMid, IndpndtLong, Ctg" & _
-            "ry, Ttl"
         '
         'TaskDBDataSet
         '
@@ -609,6 +607,8 @@ Partial Class frmReassignTasksUrgency
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.TasksBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TaskDBDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TasksBindingSource.Sort = "RcrngPlan, Due, DueDate, IndpndtFocus, IndpndtShort, IndpndtMid, IndpndtLong, Ctg" & _
+            "ry, Ttl"
         Me.csTasks.ResumeLayout(False)
         Me.SplitContainer1.Panel1.ResumeLayout(False)
         Me.SplitContainer1.Panel2.ResumeLayout(False)

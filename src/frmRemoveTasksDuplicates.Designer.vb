@@ -301,7 +301,6 @@ Partial Class frmRemoveTasksDuplicates
         '
         Me.TasksTitlesBindingSource.DataMember = "TasksTitles"
         Me.TasksTitlesBindingSource.DataSource = Me.TaskDBDataSet
-        Me.TasksTitlesBindingSource.Sort = "Ttl"
         '
         'TasksTitlesTableAdapter
         '
@@ -436,8 +435,6 @@ Partial Class frmRemoveTasksDuplicates
         '
         Me.TasksBindingSource.DataMember = "Tasks"
         Me.TasksBindingSource.DataSource = Me.TaskDBDataSet
-        Me.TasksBindingSource.Filter = "TaskID=0"
-        Me.TasksBindingSource.Sort = "TimeAdded"
         '
         'TaskDBDataSet
         '
@@ -516,6 +513,9 @@ Partial Class frmRemoveTasksDuplicates
         Me.csTasks.ResumeLayout(False)
         CType(Me.TasksBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TaskDBDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TasksTitlesBindingSource.Sort = "Ttl"
+        Me.TasksBindingSource.Filter = "TaskID=0"
+        Me.TasksBindingSource.Sort = "TimeAdded"
         Me.GroupBox2.ResumeLayout(False)
         Me.GroupBox2.PerformLayout()
         Me.ResumeLayout(False)

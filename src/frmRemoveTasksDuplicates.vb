@@ -32,9 +32,9 @@ Public Class frmRemoveTasksDuplicates
     ''' <summary>
     ''' The task grid lists the tasks with the title selected in the title grid.
     ''' </summary>
-    Private Sub TasksTitlesBindingSource_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TasksTitlesBindingSource.PositionChanged, TasksTitlesBindingSource.ListChanged
+    Private Sub TasksTitlesBindingSource_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TasksTitlesBindingSource.PositionChanged
 
-        If TasksTitlesBindingSource.Current Is Nothing Then
+        If TasksTitlesBindingSource.Position < 0 Then
             TasksBindingSource.Filter = sFilterTasksNone
         Else
             TasksBindingSource.Filter = "Ttl='" & Replace(CType(TasksTitlesBindingSource.Current, DataRowView)("Ttl"), "'", "''") & "'"
@@ -132,7 +132,7 @@ Public Class frmRemoveTasksDuplicates
 
         Me.Tag = False
 
-        If TasksTitlesBindingSource.Current IsNot Nothing Then sOriginalTitle = CType(TasksTitlesBindingSource.Current, DataRowView)("Ttl")
+        If TasksTitlesBindingSource.Position >= 0 Then sOriginalTitle = CType(TasksTitlesBindingSource.Current, DataRowView)("Ttl")
 
         'Add sql pwd to connection string
         TasksTableAdapter.Connection.ConnectionString &= sPswd

@@ -219,8 +219,6 @@ Partial Class frmWorkOnTasks
         '
         Me.TasksBindingSource.DataMember = "Tasks"
         Me.TasksBindingSource.DataSource = Me.TaskDBDataSet
-        Me.TasksBindingSource.Filter = ""
-        Me.TasksBindingSource.Sort = "Done, PlanDate DESC, Ctgry, Ttl"
         '
         'TaskDBDataSet
         '
@@ -612,6 +610,8 @@ Partial Class frmWorkOnTasks
         Me.GroupBox4.PerformLayout()
         CType(Me.TasksBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TaskDBDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TasksBindingSource.Filter = ""
+        Me.TasksBindingSource.Sort = "Done, PlanDate DESC, Ctgry, Ttl"
         CType(Me.dgvTasks, System.ComponentModel.ISupportInitialize).EndInit()
         Me.csTasks.ResumeLayout(False)
         Me.GroupBox2.ResumeLayout(False)

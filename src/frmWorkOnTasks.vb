@@ -6,8 +6,9 @@ Public Class frmWorkOnTasks
 
     Private Sub UpdateForm(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated, dgvTasks.MouseMove
         ' Tag works as a reload flag. The form reloads on activation or mouse movement only after
-        ' something sets it to True, and LoadData clears it again.
-        If Me.Tag Then Me.LoadData()
+        ' something sets it to True, and LoadData clears it again. Under Mono a maximized MDI
+        ' child is activated before its Load, while the designer's Tag is still "".
+        If True.Equals(Me.Tag) Then Me.LoadData()
     End Sub
 
     Private Sub frmHome_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

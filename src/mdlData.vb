@@ -111,7 +111,9 @@ Module mdlData
                 ' Requires frmMain to have an active MDI child to carry the wait cursor.
                 frmMain.ActiveMdiChild.UseWaitCursor = True
                 For Each row As DataGridViewRow In dgvDataGridView.SelectedRows
-                    dgvDataGridView.Rows.Remove(dgvDataGridView.Rows(row.Index))
+                    ' Through the binding source, which deletes the data row; Mono's grid only
+                    ' drops its own row.
+                    bsBindingSource.Remove(row.DataBoundItem)
                 Next row
                 frmMain.ActiveMdiChild.UseWaitCursor = False
                 Return True

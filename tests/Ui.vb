@@ -1,0 +1,88 @@
+Imports System.Reflection
+Imports System.Runtime.ExceptionServices
+Imports System.Threading
+
+''' <summary>
+''' Runs test code on one UI thread with a message loop, where the program's default form
+''' instances live, and answers the program's message boxes as a user would.
+''' </summary>
+Public Module Ui
+    Private marshal As Control
+    Private ReadOnly started As New ManualResetEventSlim()
+
+    ''' <summary>The button that answers each message box (its text is kept in Messages).</summary>
+    Public Property Answer As DialogResult = DialogResult.OK
+    Public ReadOnly Property Messages As New List(Of String)
+
+    Public Sub Run(ByVal action As Action)
+        SyncLock started
+            If marshal Is Nothing Then
+                Dim t As New Thread(AddressOf MessageLoop)
+                t.SetApartmentState(ApartmentState.STA)
+                t.IsBackground = True
+                t.Start()
+                started.Wait()
+            End If
+        End SyncLock
+        Dim failure As ExceptionDispatchInfo = Nothing
+        marshal.Invoke(Sub()
+                           Try
+                               action()
+                           Catch ex As Exception
+                               failure = ExceptionDispatchInfo.Capture(ex)
+                           End Try
+                       End Sub)
+        If failure IsNot Nothing Then failure.Throw()
+    End Sub
+
+    Private Sub MessageLoop()
+        marshal = New Control()
+        marshal.CreateControl()
+        Dim timer As New System.Windows.Forms.Timer() With {.Interval = 50}
+        AddHandler timer.Tick, AddressOf AnswerMessageBoxes
+        timer.Start()
+        started.Set()
+        Application.Run()
+    End Sub
+
+    Private Sub AnswerMessageBoxes(ByVal sender As Object, ByVal e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
+                Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+                f.DialogResult = Answer
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Lets the program handle its pending events until the condition holds.</summary>
+    Public Sub WaitFor(ByVal condition As Func(Of Boolean), Optional ByVal seconds As Integer = 20)
+        Dim until As Date = Now.AddSeconds(seconds)
+        Do Until condition()
+            If Now > until Then Throw New TimeoutException("The program did not finish in time.")
+            Application.DoEvents()
+            Thread.Sleep(10)
+        Loop
+    End Sub
+
+    Public Sub Pump()
+        For i As Integer = 1 To 5
+            Application.DoEvents()
+            Thread.Sleep(10)
+        Next
+    End Sub
+End Module
+
+''' <summary>Clicks as a user does on controls that have no PerformClick.</summary>
+Public Module Clicks
+    Public Sub ClickLink(ByVal link As LinkLabel)
+        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
+        Ui.Pump()
+    End Sub
+
+    ''' <summary>A menu item's click, as its menu reports it when shown (Mono reports it only then).</summary>
+    Public Sub ClickItem(ByVal item As ToolStripItem)
+        item.PerformClick()
+        GetType(ToolStrip).GetMethod("OnItemClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(item.Owner, {New ToolStripItemClickedEventArgs(item)})
+        Ui.Pump()
+    End Sub
+End Module
