@@ -264,7 +264,7 @@ Partial Public Class frmEditTask
          dtpRepeatEndDate.DropDown, dtpRepeatEndDate.MouseDown, dtpRepeatEndDate.KeyPress
 
         If sender.name = dtpDueDate.Name Then
-            ErrorProvider1.SetError(txtTitle, String.Empty)
+            ErrorProvider1.SetError(dtpDueDate, String.Empty)
         End If
         btnSave.Enabled = True
 

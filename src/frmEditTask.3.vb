@@ -51,20 +51,28 @@ Partial Public Class frmEditTask
         TasksBindingSource.Position += 1
     End Sub
 
-   Private Sub lnkAll_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+   Private Sub lnkAll_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkAll.LinkClicked
     CheckWeekdays(True, True)
+    Repeat_CheckboxChanged(sender, e)
+    CheckboxChanged(sender, e)
   End Sub
 
-  Private Sub lnkWeekends_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+  Private Sub lnkWeekends_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkWeekends.LinkClicked
     CheckWeekdays( False, True)
+    Repeat_CheckboxChanged(sender, e)
+    CheckboxChanged(sender, e)
   End Sub
 
-  Private Sub lnkWeekdays_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+  Private Sub lnkWeekdays_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkWeekdays.LinkClicked
     CheckWeekdays( True, False)
+    Repeat_CheckboxChanged(sender, e)
+    CheckboxChanged(sender, e)
   End Sub
 
-  Private Sub lnkNone_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+  Private Sub lnkNone_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkNone.LinkClicked
     CheckWeekdays( False, False)
+    Repeat_CheckboxChanged(sender, e)
+    CheckboxChanged(sender, e)
   End Sub
 
   Private Sub lnkClearRepeatDate_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkClearRepeatDate.LinkClicked
@@ -214,7 +222,7 @@ Partial Public Class frmEditTask
                                     ' interval months. Example: a start on the 10th gives 10 Mod 7
                                     ' = 3, so the block next month runs from the 8th to the 14th,
                                     ' and only checked weekdays in it count.
-                                    dtStartDate = .RcrngPlanStartDate.AddMonths(nudInterval.Value * index).AddDays(-.RcrngPlanStartDate.AddMonths(nudInterval.Value * index).Day Mod 7 + varWeekday)
+                                    dtStartDate = .RcrngPlanStartDate.AddMonths(nudInterval.Value * index).AddDays(-((.RcrngPlanStartDate.AddMonths(nudInterval.Value * index).Day - 1) Mod 7) - 1 + varWeekday)
                                     If (Weekday(dtStartDate) = vbSunday And chkRepeatSu.Checked) Or _
                                        (Weekday(dtStartDate) = vbMonday And chkRepeatMo.Checked) Or _
                                        (Weekday(dtStartDate) = vbTuesday And chkRepeatTu.Checked) Or _

@@ -256,7 +256,7 @@ Partial Class frmEditTask
         Me.GroupBox4.Text = "Priority Today"
         'chkInProgress
         Me.chkInProgress.AutoSize = True
-        Me.chkInProgress.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TasksBindingSource, "InPrgrs", True))
+        Me.chkInProgress.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TasksBindingSource, "InPrgrs", True))
         Me.chkInProgress.Location = New System.Drawing.Point(113, 51)
         Me.chkInProgress.Name = "chkInProgress"
         Me.chkInProgress.Size = New System.Drawing.Size(15, 14)
@@ -632,7 +632,7 @@ Partial Class frmEditTask
         Me.txtRepeatPattern.Size = New System.Drawing.Size(411, 22)
         Me.txtRepeatPattern.TabIndex = 12
         'nudInterval
-        Me.nudInterval.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.TasksBindingSource, "RcrngPlanIntrvl", True))
+        Me.nudInterval.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.TasksBindingSource, "RcrngPlanIntrvl", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, 0))
         Me.nudInterval.Enabled = False
         Me.nudInterval.Location = New System.Drawing.Point(126, 134)
         Me.nudInterval.Maximum = New Decimal(New Integer() {365, 0, 0, 0})

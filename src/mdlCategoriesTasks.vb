@@ -10,7 +10,7 @@ Module mdlCategoriesTasks
                                                   ByRef taTableAdapter As TaskDBDataSetTableAdapters.tblCategoriesTasksTableAdapter)
 
         Select Case sender.Name
-            Case "csiCategoryEdit", "btnTaskEdit"
+            Case "csiCategoryEdit", "btnCategoryEdit"
                 EditTaskCategory(dgv.DataSource, taTableAdapter)
             Case "csiCategoryAdd"
                 ' Pending grid edits are saved before the add dialog opens.

@@ -68,6 +68,7 @@ Module mdlEditForms
                 End If
                 ' Sort must be set before Position, because sorting reorders the rows and the
                 ' position indexes the sorted view.
+                .TblCategoriesTasksBindingSource.Filter = bsBindingSource.Filter
                 .TblCategoriesTasksBindingSource.Sort = bsBindingSource.Sort
                 .TblCategoriesTasksBindingSource.Position = bsBindingSource.Position
                 .ShowDialog()
@@ -94,8 +95,9 @@ Module mdlEditForms
                     DraroRel.frmInfoTask.TasksTableAdapter.Adapter.SelectCommand.CommandText = taTableAdapter.Adapter.SelectCommand.CommandText
                 End If
 
-                ' Sort comes before Position so the index points at the same row as in the
-                ' caller's grid.
+                ' Filter and sort come before Position so the index points at the same row as
+                ' in the caller's grid.
+                .TasksBindingSource.Filter = bsBindingSource.Filter
                 .TasksBindingSource.Sort = bsBindingSource.Sort
                 .TasksBindingSource.Position = bsBindingSource.Position
                 .ShowDialog()

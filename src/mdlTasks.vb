@@ -79,6 +79,8 @@ Module mdlTasks
                 If RemoveFocusDataGridTasks(dgv, dgv.DataSource) Then UpdateTasksTable(dgv.DataSource, taTableAdapter, dgv.DataSource.DataSource)
             Case "btnTaskRemoveDates"
                 If RemoveDatesDataGridTasks(dgv, dgv.DataSource) Then UpdateTasksTable(dgv.DataSource, taTableAdapter, dgv.DataSource.DataSource)
+            Case "btnTaskRemovePlanDate"
+                If RemoveDatesDataGridTasks(dgv, dgv.DataSource, False) Then UpdateTasksTable(dgv.DataSource, taTableAdapter, dgv.DataSource.DataSource)
             Case "btnTaskFocus"
                 If FocusDataGridTasks(dgv, dgv.DataSource) Then UpdateTasksTable(dgv.DataSource, taTableAdapter, dgv.DataSource.DataSource)
             Case "btnTaskRepeat"
@@ -188,7 +190,7 @@ Module mdlTasks
     ''' </summary>
     Public Function RepeatMonthWeek(ByVal dStart As DateTime) As Byte
 
-        Return CByte(Int(dStart.AddDays(-1).Day / 7) + 1)
+        Return CByte(Int((dStart.Day - 1) / 7) + 1)
 
     End Function
 
@@ -443,7 +445,7 @@ Module mdlTasks
                                 For j As Byte = 1 To 7
                                     ' Months are added to the start date with i as the multiplier,
                                     ' so month lengths met along the way do not accumulate.
-                                    dNext = .RcrngPlanStartDate.AddMonths(.RcrngPlanIntrvl * i).AddDays(-(.RcrngPlanStartDate.AddMonths(.RcrngPlanIntrvl * i).Day Mod 7) + j)
+                                    dNext = .RcrngPlanStartDate.AddMonths(.RcrngPlanIntrvl * i).AddDays(-((.RcrngPlanStartDate.AddMonths(.RcrngPlanIntrvl * i).Day - 1) Mod 7) - 1 + j)
                                     If Weekday(dNext) = 1 And .RcrngPlanSu = True Or Weekday(dNext) = 2 And .RcrngPlanMo = True Or Weekday(dNext) = 3 And .RcrngPlanTu = True Or Weekday(dNext) = 4 And .RcrngPlanWe = True Or Weekday(dNext) = 5 And .RcrngPlanTh = True Or Weekday(dNext) = 6 And .RcrngPlanFr = True Or Weekday(dNext) = 7 And .RcrngPlanSa = True Then
                                         dLastPlanDate = dPlan
                                         dPlan = dNext
@@ -737,7 +739,7 @@ LastPlanDateFound:
 
     End Sub
 
-    Public Function RemoveDatesDataGridTasks(ByVal dgvDataGridView As DataGridView, ByVal bsBindingSource As BindingSource) As Boolean
+    Public Function RemoveDatesDataGridTasks(ByVal dgvDataGridView As DataGridView, ByVal bsBindingSource As BindingSource, Optional ByVal bDueDate As Boolean = True) As Boolean
 
         Dim drRow As TaskDBDataSet.TasksRow
 
@@ -746,7 +748,7 @@ LastPlanDateFound:
             For i As Short = 0 To dgvDataGridView.SelectedRows.Count - 1
                 drRow = bsBindingSource(dgvDataGridView.SelectedRows(i).Index).Row
                 drRow.SetPlanDateNull()
-                drRow.SetDueDateNull()
+                If bDueDate Then drRow.SetDueDateNull()
             Next
             frmMain.ActiveMdiChild.UseWaitCursor = False
             Return True

@@ -36,14 +36,13 @@ Public Class OrganizeTests
                    Assert.Equal(ta.GetDataApprovePlanDates(True, False).Count & " tasks left", organize.lblPreparationApprove.Text)
 
                    ' A step screen's change is counted when the hub is shown again.
-                   ClickLink(organize.lnkCompletionDuplicates)
-                   Dim duplicates = Forms.frmRemoveTasksDuplicates
-                   Assert.Same(duplicates, Forms.frmMain.ActiveMdiChild)
-                   duplicates.dgvTasks.Rows(0).Selected = True
-                   ClickItem(duplicates.csiTaskDelete)
+                   ClickLink(organize.lnkCompletionCategories)
+                   Dim categories = Forms.frmAssignTasksCategories
+                   Assert.Same(categories, Forms.frmMain.ActiveMdiChild)
+                   SelectRow(categories.dgvTasks, 0)
+                   ClickItem(categories.csiTaskInactive)
                    Forms.frmMain.tsbUp.PerformClick()
                    WaitForCounts()
-                   Assert.Equal("0 tasks left", organize.lblCompletionDuplicates.Text)
                    Assert.Equal("2 tasks left", organize.lblCompletionCategories.Text)
                End Sub)
     End Sub

@@ -14,6 +14,9 @@ Public Module Ui
     Public Property Answer As DialogResult = DialogResult.OK
     Public ReadOnly Property Messages As New List(Of String)
 
+    ''' <summary>What the user does in the next modal screen the program opens (it is then closed).</summary>
+    Public Property OnDialog As Action(Of Form)
+
     Public Sub Run(ByVal action As Action)
         SyncLock started
             If marshal Is Nothing Then
@@ -50,6 +53,11 @@ Public Module Ui
             If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
                 Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
                 f.DialogResult = Answer
+            ElseIf f.Modal AndAlso f.Visible AndAlso OnDialog IsNot Nothing Then
+                Dim handler As Action(Of Form) = OnDialog
+                OnDialog = Nothing
+                handler(f)
+                If f.Visible Then f.Close()
             End If
         Next
     End Sub
@@ -77,6 +85,12 @@ Public Module Clicks
     Public Sub ClickLink(ByVal link As LinkLabel)
         GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
         Ui.Pump()
+    End Sub
+
+    ''' <summary>Selects one grid row, as a click on it does.</summary>
+    Public Sub SelectRow(ByVal grid As DataGridView, ByVal index As Integer)
+        grid.ClearSelection()
+        grid.Rows(index).Selected = True
     End Sub
 
     ''' <summary>A menu item's click, as its menu reports it when shown (Mono reports it only then).</summary>

@@ -1,0 +1,132 @@
+Imports DraroRel.TaskDBDataSetTableAdapters
+
+Public Class EditingTests
+    Inherits ProgramTest
+
+    <Fact>
+    Public Sub EditFromAFilteredSearchOpensTheSelectedTask()
+        For Each title In {"alpha", "beta", "gamma"}
+            TestDb.AddTask(title)
+        Next
+        Dim edited As String = Nothing
+        Ui.Run(Sub()
+                   StartMain()
+                   Forms.frmMain.msiFindTasks.PerformClick()
+                   Dim find = Forms.frmFindTasks
+                   find.txtContains.Text = "gamma"
+                   find.btnSearch.PerformClick()
+                   Assert.Equal(1, find.dgvTasks.Rows.Count)
+                   Ui.OnDialog = Sub(f) edited = CType(f, DraroRel.frmEditTask).txtTitle.Text
+                   find.btnTaskEdit.PerformClick()
+               End Sub)
+        Assert.Equal("gamma", edited)
+    End Sub
+
+    Private Shared Function SecondSundayFrom(ByVal day As Date) As Date
+        Dim month As New Date(day.Year, day.Month, 1)
+        Do
+            Dim second As Date = month.AddDays((7 - month.DayOfWeek) Mod 7 + 7)
+            If second >= day Then Return second
+            month = month.AddMonths(1)
+        Loop
+    End Function
+
+    <Fact>
+    Public Sub MonthlyRepeatOnTheNthWeekdayFindsThatWeek()
+        Dim ta As New TasksTableAdapter()
+        Dim firstFriday = TestDb.AddTask("Pay bills", Sub(r)
+                                                          r.RcrngPlan = True
+                                                          r.RcrngPlanType = DraroRel.recurtype.MonthlyPlaceInMonth
+                                                          r.RcrngPlanIntrvl = 1
+                                                          r.RcrngPlanStartDate = #3/1/2024#
+                                                          r.RcrngPlanFr = True
+                                                      End Sub)
+        Assert.Equal("Monthly in week 1 on Friday", ta.GetData().FindByTaskID(firstFriday).DsplyRcrngPlan)
+
+        TestDb.AddTask("Clean the gutters", Sub(r)
+                                                r.RcrngPlan = True
+                                                r.RcrngPlanType = DraroRel.recurtype.MonthlyPlaceInMonth
+                                                r.RcrngPlanIntrvl = 1
+                                                r.RcrngPlanStartDate = #1/14/2024#
+                                                r.RcrngPlanDate = #1/14/2024#
+                                                r.RcrngPlanSu = True
+                                                r.TimeAdded = Today.AddDays(-1)
+                                            End Sub)
+        Ui.Run(Sub()
+                   StartMain()
+                   Forms.frmMain.msiAssignTaskRepeats.PerformClick()
+                   Dim repeats = Forms.frmAssignTasksRepeats
+                   repeats.chkSummaryTasksOrganized.Checked = True
+                   Dim row = repeats.dgvTasks.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(repeats.dgcTaskTtl.Index).Value) = "Clean the gutters")
+                   SelectRow(repeats.dgvTasks, row.Index)
+                   ClickItem(repeats.csiTaskCompleted)
+               End Sub)
+        Dim done = ta.GetData().First(Function(r) r.Ttl = "Clean the gutters")
+        Assert.Equal(SecondSundayFrom(Today), done.RcrngPlanDate)
+        Assert.Equal(Today, done.DoneDate)
+    End Sub
+
+    <Fact>
+    Public Sub RemovePlanDateKeepsTheDueDate()
+        Dim id = TestDb.AddTask("File taxes", Sub(r)
+                                                  r.PlanDate = Today.AddDays(1)
+                                                  r.DueDate = Today.AddDays(3)
+                                              End Sub)
+        Ui.Run(Sub()
+                   StartMain()
+                   Forms.frmMain.msiApproveTaskPlanDates.PerformClick()
+                   Dim approve = Forms.frmApproveTasksPlanDates
+                   SelectRow(approve.dgvTasks, 0)
+                   approve.btnTaskRemovePlanDate.PerformClick()
+               End Sub)
+        Dim task = New TasksTableAdapter().GetData().FindByTaskID(id)
+        Assert.True(task.IsPlanDateNull)
+        Assert.Equal(Today.AddDays(3), task.DueDate)
+    End Sub
+
+    <Fact>
+    Public Sub WeekdayLinksSetTheRepeatDays()
+        TestDb.AddTask("Stretch", Sub(r)
+                                      r.RcrngPlan = True
+                                      r.RcrngPlanType = DraroRel.recurtype.WeeklyOnWeekdays
+                                      r.RcrngPlanIntrvl = 1
+                                      r.RcrngPlanStartDate = Today
+                                  End Sub)
+        Dim days As String = Nothing
+        Ui.Run(Sub()
+                   StartMain()
+                   Forms.frmMain.msiFindTasks.PerformClick()
+                   Dim find = Forms.frmFindTasks
+                   find.txtContains.Text = "Stretch"
+                   find.btnSearch.PerformClick()
+                   Ui.OnDialog = Sub(f)
+                                     Dim edit = CType(f, DraroRel.frmEditTask)
+                                     ClickLink(edit.lnkWeekdays)
+                                     days = String.Join(",", {edit.chkRepeatMo, edit.chkRepeatFr, edit.chkRepeatSa}.Select(Function(c) c.Checked)) & " " & edit.btnSave.Enabled
+                                 End Sub
+                   find.btnTaskEdit.PerformClick()
+               End Sub)
+        Assert.Equal("True,True,False True", days)
+    End Sub
+
+    <Fact>
+    Public Sub CategoryEditButtonOpensTheSelectedCategory()
+        Dim table As New TaskDBDataSet.tblCategoriesTasksDataTable()
+        For Each name In {"Errands", "Garden", "Work"}
+            table.AddtblCategoriesTasksRow(name)
+        Next
+        Dim adapter As New tblCategoriesTasksTableAdapter()
+        adapter.Update(table)
+        Dim edited As String = Nothing
+        Ui.Run(Sub()
+                   StartMain()
+                   Forms.frmMain.msiFindTaskCategories.PerformClick()
+                   Dim find = Forms.frmFindCategoriesTasks
+                   find.txtContains.Text = "Gar"
+                   find.btnSearch.PerformClick()
+                   Ui.OnDialog = Sub(f) edited = CType(f, DraroRel.frmEditTaskCategory).txtCategory.Text
+                   find.btnCategoryEdit.PerformClick()
+               End Sub)
+        Assert.Equal("Garden", edited)
+    End Sub
+End Class
