@@ -25,18 +25,25 @@ Public Class TabularReport
         _row = 0
     End Sub
 
-    ' Page units are hundredths of an inch, so a column's width in inches is times 100.
+    ' Page units are hundredths of an inch, so a column's width in inches is times 100. Mono
+    ' prints text in points instead (and draws none into a layout rectangle), though lines in
+    ' hundredths: there the text is scaled to hundredths of an inch and its fonts enlarged by as
+    ' much, so that the printed pages are those of the preview.
     Protected Overrides Sub OnPrintPage(ByVal e As PrintPageEventArgs)
         MyBase.OnPrintPage(e)
+        Dim scale As Single = If(Type.GetType("Mono.Runtime") IsNot Nothing AndAlso Not PrintController.IsPreview, 0.72F, 1.0F)
         Dim bounds As Rectangle = e.MarginBounds
-        Using titleFont As New Font("Georgia", 14, FontStyle.Bold), headerFont As New Font("Georgia", 10, FontStyle.Bold), rowFont As New Font("Georgia", 10)
+        e.Graphics.ScaleTransform(scale, scale)
+        Using titleFont As New Font("Georgia", 14 / scale, FontStyle.Bold), headerFont As New Font("Georgia", 10 / scale, FontStyle.Bold), rowFont As New Font("Georgia", 10 / scale)
             Dim y As Single = bounds.Top
             e.Graphics.DrawString(DocumentName, titleFont, Brushes.Black, bounds.Left, y)
-            y += titleFont.GetHeight(e.Graphics) * 1.5F
+            y += titleFont.GetHeight(100) * scale * 1.5F
             DrawLine(e.Graphics, headerFont, y, bounds.Left, Nothing)
-            y += headerFont.GetHeight(e.Graphics)
+            y += headerFont.GetHeight(100) * scale
+            e.Graphics.ResetTransform()
             e.Graphics.DrawLine(Pens.Black, bounds.Left, y, bounds.Right, y)
-            Dim lineHeight As Single = rowFont.GetHeight(e.Graphics)
+            e.Graphics.ScaleTransform(scale, scale)
+            Dim lineHeight As Single = rowFont.GetHeight(100) * scale
             Do While _row < DataTable.Rows.Count AndAlso y + lineHeight <= bounds.Bottom
                 DrawLine(e.Graphics, rowFont, y, bounds.Left, DataTable.Rows(_row))
                 y += lineHeight
@@ -46,17 +53,22 @@ Public Class TabularReport
         e.HasMorePages = _row < DataTable.Rows.Count
     End Sub
 
-    ' The headers when row is Nothing, else the row's values as each column formats them.
+    ' The headers when row is Nothing, else the row's values as each column formats them; a text
+    ' too wide for its column is cut short with an ellipsis.
     Private Sub DrawLine(ByVal g As Graphics, ByVal font As Font, ByVal y As Single, ByVal x As Single, ByVal row As DataRow)
         For Each column As ColumnInformation In _columns
-            Dim cell As New RectangleF(x, y, column.Width * 100, font.GetHeight(g))
+            Dim width As Single = column.Width * 100
             Dim text As String = If(row Is Nothing, column.Header, column.FormatValue(row(column.Field)))
-            Using format As New StringFormat(StringFormatFlags.NoWrap)
-                format.Alignment = column.Alignment
-                format.Trimming = StringTrimming.EllipsisCharacter
-                g.DrawString(text, font, Brushes.Black, cell, format)
-            End Using
-            x += cell.Width
+            Do While text.Length > 1 AndAlso g.MeasureString(text, font).Width > width
+                text = text.Remove(text.Length - 2) & ChrW(&H2026)
+            Loop
+            Dim space As Single = width - g.MeasureString(text, font).Width
+            Select Case column.Alignment
+                Case StringAlignment.Center : g.DrawString(text, font, Brushes.Black, x + space / 2, y)
+                Case StringAlignment.Far : g.DrawString(text, font, Brushes.Black, x + space, y)
+                Case Else : g.DrawString(text, font, Brushes.Black, x, y)
+            End Select
+            x += width
         Next
     End Sub
 End Class

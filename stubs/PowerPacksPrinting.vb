@@ -22,8 +22,11 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
         Public Property PrintFileName As String
 
         Public Sub Print()
+            ' The form as it stands on the screen (Mono's DrawToBitmap leaves out child controls).
             Dim image As New Bitmap(Form.ClientSize.Width, Form.ClientSize.Height)
-            Form.DrawToBitmap(image, New Rectangle(Point.Empty, image.Size))
+            Using g As Graphics = Graphics.FromImage(image)
+                g.CopyFromScreen(Form.PointToScreen(Point.Empty), Point.Empty, image.Size)
+            End Using
             Using doc As New PrintDocument()
                 doc.DocumentName = DocumentName
                 If PrinterSettings IsNot Nothing Then doc.PrinterSettings = PrinterSettings
