@@ -408,6 +408,8 @@ Public Class frmExportTasks
                 bwExportTasks4.ReportProgress(Math.Round(100 * (iRow + 1) / iCount, 0))
                 iRow += 1
             Next
+            'save the Outlook ids and times written into the tasks
+            TasksTableAdapter.Update(Me.TaskDBDataSet.Tasks)
         Catch ex As Exception
             MsgBox("The following error occurred.  Make sure Microsoft Outlook is installed, and try again." & vbNewLine & _
                    vbNewLine & ex.Message, MsgBoxStyle.Critical, "Error While Exporting")
@@ -657,7 +659,7 @@ Public Class frmExportTasks
                 End If
 
                 'reminder time
-                If oldTasksRow.Rmdr And Not oldTasksRow.Done And Not oldTasksRow.IsRmdrDateNull And Not oldTasksRow.IsRmdrTimeNull And (Not oldTasksRow.IsPlanDateNull Or Not oldTasksRow.IsRcrngPlanDateNull) AndAlso olkTsk.ReminderTime <> CDate(oldTasksRow.RmdrDate & oldTasksRow.RmdrTime) Then
+                If oldTasksRow.Rmdr And Not oldTasksRow.Done And Not oldTasksRow.IsRmdrDateNull And Not oldTasksRow.IsRmdrTimeNull And (Not oldTasksRow.IsPlanDateNull Or Not oldTasksRow.IsRcrngPlanDateNull) AndAlso olkTsk.ReminderTime <> oldTasksRow.RmdrDate + oldTasksRow.RmdrTime.TimeOfDay Then
                     ' The reminder is the reminder date plus the time-of-day part of RmdrTime. For
                     ' example, 3/5 with 9:30 AM gives 3/5 9:30 AM.
                     olkTsk.ReminderTime = oldTasksRow.RmdrDate + oldTasksRow.RmdrTime.TimeOfDay
@@ -720,13 +722,13 @@ Public Class frmExportTasks
                             'if this is the first recurrence to be set, create it
                             olkPttrn.RecurrenceType = oldTasksRow.RcrngPlanType
                             olkPttrn.DayOfWeekMask = oldTasksRow.RcrngPlanWkDy
-                            olkPttrn.DayOfMonth = oldTasksRow.RcrngPlanMthDy
-                            olkPttrn.MonthOfYear = oldTasksRow.RcrngPlanYrMth
+                            If Not oldTasksRow.IsRcrngPlanMthDyNull Then olkPttrn.DayOfMonth = oldTasksRow.RcrngPlanMthDy
+                            If Not oldTasksRow.IsRcrngPlanYrMthNull Then olkPttrn.MonthOfYear = oldTasksRow.RcrngPlanYrMth
                             olkPttrn.Interval = oldTasksRow.RcrngPlanIntrvl
                         ElseIf olkTsk.IsRecurring Then
                             'compare values
-                            If olkPttrn.RecurrenceType <> oldTasksRow.RcrngPlanType Or olkPttrn.DayOfWeekMask <> oldTasksRow.RcrngPlanWkDy Or olkPttrn.DayOfMonth <> oldTasksRow.RcrngPlanMthDy Or _
-                                olkPttrn.MonthOfYear <> oldTasksRow.RcrngPlanYrMth Or olkPttrn.Interval <> oldTasksRow.RcrngPlanIntrvl Then
+                            If olkPttrn.RecurrenceType <> oldTasksRow.RcrngPlanType Or olkPttrn.DayOfWeekMask <> oldTasksRow.RcrngPlanWkDy Or (Not oldTasksRow.IsRcrngPlanMthDyNull AndAlso olkPttrn.DayOfMonth <> oldTasksRow.RcrngPlanMthDy) Or _
+                                (Not oldTasksRow.IsRcrngPlanYrMthNull AndAlso olkPttrn.MonthOfYear <> oldTasksRow.RcrngPlanYrMth) Or olkPttrn.Interval <> oldTasksRow.RcrngPlanIntrvl Then
                                 'clear recurrence pattern
                                 olkTsk.ClearRecurrencePattern()
                                 ' Each property is set in its own Try, so a value that does not
@@ -830,14 +832,14 @@ Public Class frmExportTasks
             olkPttrn = olkTsk.GetRecurrencePattern
             olkPttrn.RecurrenceType = oldTasksRow.RcrngPlanType
             olkPttrn.DayOfWeekMask = oldTasksRow.RcrngPlanWkDy
-            olkPttrn.DayOfMonth = oldTasksRow.RcrngPlanMthDy
-            olkPttrn.MonthOfYear = oldTasksRow.RcrngPlanYrMth
+            If Not oldTasksRow.IsRcrngPlanMthDyNull Then olkPttrn.DayOfMonth = oldTasksRow.RcrngPlanMthDy
+            If Not oldTasksRow.IsRcrngPlanYrMthNull Then olkPttrn.MonthOfYear = oldTasksRow.RcrngPlanYrMth
             olkPttrn.Interval = oldTasksRow.RcrngPlanIntrvl
         End If
         If Not oldTasksRow.IsImprtncNull Then olkTsk.Importance = oldTasksRow.Imprtnc
         If Not oldTasksRow.IsNtsNull Then olkTsk.Body = oldTasksRow.Nts
         If oldTasksRow.Rmdr And Not oldTasksRow.Done And Not oldTasksRow.IsPlanDateNull Then olkTsk.ReminderSet = oldTasksRow.Rmdr
-        If oldTasksRow.Rmdr And Not oldTasksRow.IsRmdrTimeNull And Not oldTasksRow.Done And Not oldTasksRow.IsPlanDateNull Then olkTsk.ReminderTime = CDate(oldTasksRow.PlanDate & oldTasksRow.RmdrTime)
+        If oldTasksRow.Rmdr And Not oldTasksRow.IsRmdrTimeNull And Not oldTasksRow.Done And Not oldTasksRow.IsPlanDateNull Then olkTsk.ReminderTime = oldTasksRow.PlanDate + oldTasksRow.RmdrTime.TimeOfDay
         ' TotalWork is always written, so a task with no duration gets zero work time.
         olkTsk.TotalWork = CInt(oldTasksRow.DrtnHrs * 60)
         If oldTasksRow.Inactv Then

@@ -744,7 +744,7 @@ Public Class frmImportTasks
             If oldTasksRow.Ctgry <> "*Inactive" Then row.Ctgry = oldTasksRow.Ctgry 'don't create task record in inactive category
             If Not oldTasksRow.IsRcrngEndDateNull AndAlso _
                         oldTasksRow.RcrngEndDate < Today.AddYears(300) Then row.DueDate = oldTasksRow.RcrngEndDate 'date portion only
-            row.DrtnHrs = oldTasksRow.DrtnHrs
+            If Not oldTasksRow.IsDrtnHrsNull Then row.DrtnHrs = oldTasksRow.DrtnHrs
             If Not oldTasksRow.IsDateCmpltdNull AndAlso oldTasksRow.DateCmpltd < Today.AddYears(300) Then row.DoneDate = oldTasksRow.DateCmpltd
             If Not oldTasksRow.IsDueDateNull Then
                 If oldTasksRow.Rcrng Then
