@@ -33,7 +33,7 @@ Partial Public Class frmAddTasksUpcoming
         'Add task data to TaskTable
         If txtNow.Lines.Count >= 1 Or txtLater.Lines.Count >= 1 Then
             If txtNow.Lines.Count >= 1 Then     'is there at least one line of text to process? 
-                aData = Trim(txtNow.Text)       'get text of lines
+                aData = Trim(Join(txtNow.Lines, vbNewLine))       'get text of lines (Mono breaks lines with LF alone)
 
                 ' The loop ends because each NextLine call shortens aData, and the last line sets
                 ' it to "".
@@ -60,7 +60,7 @@ Partial Public Class frmAddTasksUpcoming
             End If
 
             If txtLater.Lines.Count >= 1 Then    'is there at least one line of text to process?
-                aData = Trim(txtLater.Text)     'get text of lines
+                aData = Trim(Join(txtLater.Lines, vbNewLine))     'get text of lines
 
                 Do While aData <> ""
                     NextLine(aData, sTitle)     'get title text within current line

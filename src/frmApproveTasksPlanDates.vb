@@ -67,7 +67,7 @@ Public Class frmApproveTasksPlanDates
         End Try
     End Sub
 
-    Private Sub dgvTasks_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub dgvTasks_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvTasks.DoubleClick
         UpdateTasksTable(TasksBindingSource, TasksTableAdapter, TaskDBDataSet)
         LoadEditInfoForms()
         EditTask(TasksBindingSource, TasksTableAdapter)

@@ -44,7 +44,7 @@ Public Class frmAssignTasksCategories
         End Try
     End Sub
 
-    Private Sub dgvTasks_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub dgvTasks_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvTasks.DoubleClick
         ' Save changes before editing info
         UpdateTasksTable(TasksBindingSource, TasksTableAdapter, TaskDBDataSet)
         ' Load edit/info forms
@@ -97,7 +97,7 @@ Public Class frmAssignTasksCategories
         If rowIndex >= 0 Then dgvTasks.CurrentCell = dgvTasks.Item(dgvTasks.CurrentCell.ColumnIndex, rowIndex)
     End Sub
 
-    Private Sub dgvCategories_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub dgvCategories_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lbxCategories.SelectedIndexChanged
         Try
             ' With nothing selected, SelectedIndex is -1 and the label reads "(0/n)".
             lblGridCategories.Text = "Categories (" & Me.lbxCategories.SelectedIndex + 1 & "/" & _

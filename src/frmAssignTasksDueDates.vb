@@ -40,7 +40,7 @@ Public Class frmAssignTasksDueDates
 
     End Sub
 
-    Private Sub dgvTasks_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub dgvTasks_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvTasks.DoubleClick
 
         'Load edit forms
         Call UpdateTasksTable(TasksBindingSource, TasksTableAdapter, TaskDBDataSet)

@@ -98,7 +98,7 @@ Public Class frmAssignTasksDurations
         End Try
     End Sub
 
-    Private Sub dgvTasks_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub dgvTasks_DoubleClick(sender As Object, e As EventArgs) Handles dgvTasks.DoubleClick
         Call UpdateTasksTable(TasksBindingSource, TasksTableAdapter, TaskDBDataSet)
         Call LoadEditInfoForms()
         Call EditTask(TasksBindingSource, TasksTableAdapter)

@@ -67,7 +67,7 @@ Public Class frmAssignTasksFocus
     End Sub
 #End Region
 #Region "Tasks Focus"
-    Private Sub dgvTasksFocus_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub dgvTasksFocus_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvTasksFocus.DoubleClick
         'Loads data into the Tasks table
         UpdateTasksTable(TasksBindingSourceFocus, TasksTableAdapterFocus, TaskDBDataSetFocus)
         'Reloads the info and edit fields
@@ -75,39 +75,39 @@ Public Class frmAssignTasksFocus
         'Edit task
         EditTask(TasksBindingSourceFocus, TasksTableAdapterFocus)
     End Sub
-    Private Sub dgvTasksFocus_Sorted(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub dgvTasksFocus_Sorted(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvTasksFocus.Sorted
         dgvTasksFocus.FirstDisplayedCell = dgvTasksFocus.CurrentCell
-        TasksBindingSource.Sort = dgvTasksFocus.SortedColumn.DataPropertyName
+        TasksBindingSourceFocus.Sort = dgvTasksFocus.SortedColumn.DataPropertyName
         If dgvTasksFocus.SortOrder = SortOrder.Descending Then TasksBindingSourceFocus.Sort = TasksBindingSourceFocus.Sort & " DESC"
     End Sub
-    Private Sub dgvTasksFocus_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub dgvTasksFocus_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvTasksFocus.CurrentCellChanged
         Try : lblGridTasksFocus.Text = "Focus Tasks (" & dgvTasksFocus.CurrentRow.Index + 1 & "/" & dgvTasksFocus.Rows.Count + CType(dgvTasksFocus.AllowUserToAddRows, Integer) & ")" : Catch ex As Exception : lblGridTasksFocus.Text = "Focus Tasks" : End Try
     End Sub
-    Private Sub dgvTasksFocusActive_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs)
+    Private Sub dgvTasksFocusActive_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgvTasksFocus.DataError
         DisplayDataGridErrorMessage(e.Exception, "Task")
     End Sub
-    Private Sub dgvTasksFocus_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs)
+    Private Sub dgvTasksFocus_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles dgvTasksFocus.CellFormatting
         DisplayDataGridToolTips(e.ColumnIndex, e.RowIndex, e.Value, sender, dgcTaskTtlFocus.Name)
         TurnPastDataGridDatesRed(e.ColumnIndex, e.Value, sender, dgcTaskPlanDateFocus.Name, e.CellStyle)
         TurnPastDataGridDatesRed(e.ColumnIndex, e.Value, sender, dgcTaskDueDateFocus.Name, e.CellStyle)
     End Sub
-    Private Sub dgvTasksFocus_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs)
+    Private Sub dgvTasksFocus_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles dgvTasksFocus.CellValidating
         ValidateTaskDataGridViewCell(TasksBindingSourceFocus, sender, e)
     End Sub
-    Private Sub dgvTasksFocus_CellValidated(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgvTasksFocus_CellValidated(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvTasksFocus.CellValidated
         sender.Rows(e.RowIndex).ErrorText = ""
     End Sub
-    Private Sub dgvTasksFocusActive_UserDeletingRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs)
+    Private Sub dgvTasksFocusActive_UserDeletingRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles dgvTasksFocus.UserDeletingRow
         e.Cancel = CancelDeleteDataGridRows(iRowsToDelete, dgvTasksFocus, "tasks")
         iRowsToDelete -= 1
     End Sub
-    Private Sub dgvTasksFocus_CurrentCellDirtyStateChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub dgvTasksFocus_CurrentCellDirtyStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvTasksFocus.CurrentCellDirtyStateChanged
         'Updates the modified row
         If dgvTasksFocus.IsCurrentCellDirty = False Then
             UpdateTasksTable(TasksBindingSourceFocus, TasksTableAdapterFocus, TaskDBDataSetFocus)
         End If
     End Sub
-    Private Sub dgvTasksFocus_ColumnHeaderMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs)
+    Private Sub dgvTasksFocus_ColumnHeaderMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles dgvTasksFocus.ColumnHeaderMouseClick
         dgvTasksFocus.Columns(e.ColumnIndex).AutoSizeMode = DataGridViewAutoSizeColumnMode.None
     End Sub
 #End Region

@@ -200,7 +200,7 @@ Partial Public Class frmEditTask
         End If
 
     End Sub
-    Private Sub cbxFrequency_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub cbxFrequency_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles cbxFrequency.KeyDown
         If e.KeyCode = Keys.Delete And cbxFrequency.SelectedIndex >= 0 Then
             cbxFrequency.SelectedIndex = -1
             btnSave.Enabled = True

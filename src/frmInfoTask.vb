@@ -4,7 +4,7 @@ Public Class frmInfoTask
         Me.Text = "Edit Task: " & Me.txtTitle.Text
     End Sub
 
-    Private Sub txtNotes_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtNotes_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtNotes.TextChanged
         Me.lblNotesCount.Text = Me.txtNotes.Lines.Count & " line(s)"
     End Sub
 

@@ -85,7 +85,9 @@ Public Class frmWorkOnTasks
 
         TurnPastDataGridDatesRed(e.ColumnIndex, e.Value, sender, dgcTaskDueDate.Name, e.CellStyle)
 
-        StrikeoutDoneDataGridItems(e.ColumnIndex, e.Value, sender, e.RowIndex)
+        ' The Done column is hidden, and hidden cells are never formatted, so the title's cell
+        ' passes on its row's Done value.
+        If e.ColumnIndex = dgcTaskTtl.Index Then StrikeoutDoneDataGridItems(dgcTaskDone.Index, dgvTasks(dgcTaskDone.Index, e.RowIndex).Value, sender, e.RowIndex)
 
     End Sub
 

@@ -187,6 +187,7 @@ Namespace System.Data.SqlServerCe
                     If cmd.ExecuteNonQuery() = 0 Then
                         Throw New DBConcurrencyException("Concurrency violation: the command affected 0 of the expected 1 records.", Nothing, New DataRow() {row})
                     End If
+                    If row.RowState = DataRowState.Added Then RefreshIdentity(row, cn)
                 Finally
                     If wasClosed Then cn.Close()
                 End Try
@@ -195,6 +196,21 @@ Namespace System.Data.SqlServerCe
             Next
             Return count
         End Function
+
+        ' An inserted row takes the key the database gave it in place of its temporary one.
+        Private Shared Sub RefreshIdentity(ByVal row As DataRow, ByVal cn As SqlCeConnection)
+            For Each col As DataColumn In row.Table.Columns
+                If col.AutoIncrement Then
+                    Using cmd As SqliteCommand = cn.Inner.CreateCommand()
+                        cmd.CommandText = "SELECT last_insert_rowid()"
+                        Dim wasReadOnly As Boolean = col.ReadOnly
+                        col.ReadOnly = False
+                        row(col) = Convert.ChangeType(cmd.ExecuteScalar(), col.DataType, CultureInfo.InvariantCulture)
+                        col.ReadOnly = wasReadOnly
+                    End Using
+                End If
+            Next
+        End Sub
 
         Private Function ColumnName(ByVal sourceColumn As String) As String
             Dim i As Integer = TableMappings.IndexOf("Table")
