@@ -365,7 +365,7 @@ Partial Public Class frmEditTask
   End Sub
 
   Public Sub AddRecord()
-    TasksBindingSource.AddNew()
+    TasksBindingSource.Position = TasksBindingSource.IndexOf(TasksBindingSource.AddNew())
   End Sub
 
     ''' <summary>

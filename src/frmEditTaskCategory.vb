@@ -223,7 +223,7 @@ Public Class frmEditTaskCategory
 
     Private Sub AddRecord()
         'add record
-        Me.TblCategoriesTasksBindingSource.AddNew()
+        Me.TblCategoriesTasksBindingSource.Position = Me.TblCategoriesTasksBindingSource.IndexOf(Me.TblCategoriesTasksBindingSource.AddNew())
     End Sub
 
     Public Sub ShowAdd()

@@ -112,7 +112,9 @@ Public Class frmFindCategoriesTasks
         If Me.Tag Then Call LoadData()
     End Sub
     Private Sub btnSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearch.Click
+        dgvCategories.AllowUserToAddRows = False
         TblCategoriesTasksBindingSource.Filter = CreateFilter()
+        dgvCategories.AllowUserToAddRows = True
         Call UpdateRowCountForLabel(lblGridCategories, dgvCategories, "Categories")
     End Sub
     Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
@@ -137,7 +139,11 @@ Public Class frmFindCategoriesTasks
             iCurrentColumn = dgvCategories.CurrentCell.ColumnIndex
         End If
         ' Load task categories
+        ' Mono's grid starts a new row of its own when an emptied list fills again, so the new row
+        ' is left out while the list changes.
+        dgvCategories.AllowUserToAddRows = False
         Call LoadCategoriesTasks(TblCategoriesTasksTableAdapter, Me.TaskDBDataSet.tblCategoriesTasks)
+        dgvCategories.AllowUserToAddRows = True
         ' Select current task category
         If lCurrentRow > 0 And iCurrentColumn >= 0 Then
             ' The saved category is reselected only if its CtgryID is still present after the

@@ -225,8 +225,8 @@ Partial Public Class frmFindTasks
     'Returns:  Nothing
     btnClear_Click(sender, e)
     chkDuration.Checked = True
-    cbxDurationComparison.SelectedValue = "Less than or equal to"
-    cbxDurationMeasurement.SelectedValue = "Minutes"
+    cbxDurationComparison.SelectedItem = "Less than or equal to"
+    cbxDurationMeasurement.SelectedItem = "Minutes"
     ' The value must be set after the unit, because changing the unit resets nudDuration to 15 or
     ' 1.
     nudDuration.Value = 15
@@ -240,8 +240,8 @@ Partial Public Class frmFindTasks
     'Returns:  Nothing
     btnClear_Click(sender, e)
     chkDuration.Checked = True
-    cbxDurationComparison.SelectedValue = "Greater than or equal to"
-    cbxDurationMeasurement.SelectedValue = "Hours"
+    cbxDurationComparison.SelectedItem = "Greater than or equal to"
+    cbxDurationMeasurement.SelectedItem = "Hours"
     nudDuration.Value = 1
     lnkAdvanced_LinkClicked(sender, e)
     btnSearch_Click(sender, e)
@@ -683,7 +683,7 @@ Partial Public Class frmFindTasks
         strRelevance &= " or IndpndtShort"
       End If
       If strRelevance <> "" Then
-        strCriteria &= " and (" & Mid(strRelevance, 6) & ")"
+        strCriteria &= " and (" & Mid(strRelevance, 5) & ")"
       End If
     End If
     If chkCategory.Checked Then

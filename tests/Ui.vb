@@ -56,8 +56,11 @@ Public Module Ui
             ElseIf f.Modal AndAlso f.Visible AndAlso OnDialog IsNot Nothing Then
                 Dim handler As Action(Of Form) = OnDialog
                 OnDialog = Nothing
-                handler(f)
-                If f.Visible Then f.Close()
+                ' Run after this tick, so that the timer answers what the handler's clicks open.
+                marshal.BeginInvoke(Sub()
+                                        handler(f)
+                                        If f.Visible Then f.Close()
+                                    End Sub)
             End If
         Next
     End Sub
