@@ -567,7 +567,7 @@ Partial Class frmInfoTask
         '
         'PrtyFocusTextBox
         '
-        Me.PrtyFocusTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TasksBindingSource, "PrtyFocus", True))
+        Me.PrtyFocusTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TasksBindingSource, "PrtyTdy", True, DataSourceUpdateMode.Never))
         Me.PrtyFocusTextBox.Font = New System.Drawing.Font("Georgia", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PrtyFocusTextBox.Location = New System.Drawing.Point(394, 46)
         Me.PrtyFocusTextBox.Name = "PrtyFocusTextBox"

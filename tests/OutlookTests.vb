@@ -18,7 +18,7 @@ Public Class OutlookTests
         Dim finished As Boolean = False
         AddHandler lastWorker.RunWorkerCompleted, Sub() finished = True
         start.PerformClick()
-        Ui.WaitFor(Function() finished AndAlso start.Enabled, 60)
+        Ui.WaitFor(Function() finished AndAlso start.Enabled AndAlso Ui.Messages.Any(Function(m) m.StartsWith("Process")), 60)
     End Sub
 
     <Fact>

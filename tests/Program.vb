@@ -29,6 +29,11 @@ Public Class ProgramTest
     Public Overridable Sub Dispose() Implements IDisposable.Dispose
         Ui.Run(Sub()
                    Forms.frmMain.Close()
+                   ' The editors and the info screen are dialogs, which closing keeps: the next
+                   ' start gets new ones, as a new run of the program does.
+                   Forms.frmEditTask = Nothing
+                   Forms.frmEditTaskCategory = Nothing
+                   Forms.frmInfoTask = Nothing
                    Ui.Pump()
                End Sub)
         Db.Dispose()

@@ -30,6 +30,8 @@ Public Module Ui
         Dim failure As ExceptionDispatchInfo = Nothing
         marshal.Invoke(Sub()
                            Try
+                               ' Background workers report back through the context that started them.
+                               SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
                                action()
                            Catch ex As Exception
                                failure = ExceptionDispatchInfo.Capture(ex)

@@ -1,0 +1,315 @@
+Imports DraroRel.TaskDBDataSetTableAdapters
+
+''' <summary>
+''' Each task screen as the main window opens it: its fill lists the task it is meant for, and one
+''' of its buttons sets that task and saves it.
+''' </summary>
+Public Class TaskScreenTests
+    Inherits ProgramTest
+
+    Private Shared Function Titles(ByVal grid As DataGridView) As String()
+        Dim title As DataGridViewColumn = grid.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.DataPropertyName = "Ttl")
+        Return grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(title.Index).Value)).OrderBy(Function(t) t).ToArray()
+    End Function
+
+    Private Shared Function Saved(ByVal title As String) As TaskDBDataSet.TasksRow
+        Return New TasksTableAdapter().GetData().First(Function(r) r.Ttl = title)
+    End Function
+
+    ''' <summary>Added before this month, so every step that waits a day or a month lists it.</summary>
+    Private Shared Sub Old(ByVal r As TaskDBDataSet.TasksRow)
+        r.TimeAdded = Today.AddDays(-40)
+    End Sub
+
+    Private Shared Sub AddOldTask(ByVal title As String, ByVal setup As Action(Of TaskDBDataSet.TasksRow))
+        TestDb.AddTask(title, Sub(r)
+                                  Old(r)
+                                  setup(r)
+                              End Sub)
+    End Sub
+
+    ''' <summary>Starts the program and opens the screen from the main window's menu.</summary>
+    Private Shared Sub Open(ByVal menu As ToolStripItem)
+        StartMain()
+        menu.PerformClick()
+        Ui.Pump()
+    End Sub
+
+    ''' <summary>Lists the one task, selects it and clicks the button.</summary>
+    Private Shared Sub ClickOnTheTask(ByVal grid As DataGridView, ByVal button As Button, ByVal title As String)
+        Assert.Equal({title}, Titles(grid))
+        SelectRow(grid, 0)
+        button.PerformClick()
+        Ui.Pump()
+    End Sub
+
+    <Fact>
+    Public Sub WorkOnCompletesTheTask()
+        TestDb.AddTask("Pay rent", Sub(r) r.PlanDate = Today)
+        Ui.Run(Sub()
+                   Open(Forms.frmMain.msiWorkOnTasks)
+                   ClickOnTheTask(Forms.frmWorkOnTasks.dgvTasks, Forms.frmWorkOnTasks.btnTaskComplete, "Pay rent")
+               End Sub)
+        Assert.True(Saved("Pay rent").Done)
+    End Sub
+
+    <Fact>
+    Public Sub UpcomingLinesBecomeTasksPlannedTodayOrLater()
+        Ui.Run(Sub()
+                   Open(Forms.frmMain.msiAddUpcomingTasks)
+                   Dim screen = Forms.frmAddTasksUpcoming
+                   screen.txtNow.Text = "Call Ann" & vbNewLine & vbNewLine & "Buy milk"
+                   screen.txtLater.Text = "Paint fence"
+                   screen.btnAddTasks.PerformClick()
+                   Ui.Pump()
+               End Sub)
+        Dim tasks = New TasksTableAdapter().GetData()
+        Assert.Equal({"Buy milk", "Call Ann", "Paint fence"}, TestDb.Titles(tasks))
+        Assert.Equal(Today, Saved("Call Ann").PlanDate)
+        Assert.Equal(Today, Saved("Buy milk").PlanDate)
+        Assert.True(Saved("Paint fence").IsPlanDateNull)
+    End Sub
+
+    <Fact>
+    Public Sub RelevanceMarksTheTaskDue()
+        AddOldTask("File taxes", Sub(r) r.PlanDate = Today)
+        Ui.Run(Sub()
+                   Open(Forms.frmMain.msiAssignTaskRevelance)
+                   ClickOnTheTask(Forms.frmAssignTasksRelevance.dgvTasks, Forms.frmAssignTasksRelevance.btnTaskDue, "File taxes")
+               End Sub)
+        Assert.True(Saved("File taxes").Due)
+    End Sub
+
+    <Fact>
+    Public Sub DueDatesOpensTheEditorOnTheDueDate()
+        AddOldTask("File taxes", Sub(r) r.Due = True)
+        Dim onDueDate As Boolean
+        Dim editing As String = Nothing
+        Ui.Run(Sub()
+                   Open(Forms.frmMain.msiAssignTaskDueDates)
+                   Ui.OnDialog = Sub(d)
+                                     Dim editor = CType(d, DraroRel.frmEditTask)
+                                     editing = editor.txtTitle.Text
+                                     onDueDate = editor.dtpDueDate.Focused AndAlso editor.ErrorProvider1.GetError(editor.dtpDueDate) <> ""
+                                 End Sub
+                   ClickOnTheTask(Forms.frmAssignTasksDueDates.dgvTasks, Forms.frmAssignTasksDueDates.btnTaskEnterDueDate, "File taxes")
+               End Sub)
+        Assert.Equal("File taxes", editing)
+        Assert.True(onDueDate)
+    End Sub
+
+    <Fact>
+    Public Sub CategoriesAssignsTheChosenCategory()
+        Dim categories As New TaskDBDataSet.tblCategoriesTasksDataTable()
+        categories.AddtblCategoriesTasksRow("Home")
+        categories.AddtblCategoriesTasksRow("Work")
+        Call New TblCategoriesTasksTableAdapter().Update(categories)
+        AddOldTask("Fix tap", Sub(r) r.PlanDate = Today)
+        Ui.Run(Sub()
+                   Open(Forms.frmMain.msiAssignTaskCategories)
+                   Dim screen = Forms.frmAssignTasksCategories
+                   screen.lbxCategories.SelectedIndex = 0
+                   ClickOnTheTask(screen.dgvTasks, screen.btnTaskAssignCategory, "Fix tap")
+                   Assert.Equal("0 tasks left", screen.chkSummaryTasksLeft.Text)
+               End Sub)
+        Assert.Equal("Home", Saved("Fix tap").Ctgry)
+    End Sub
+
+    <Fact>
+    Public Sub DurationsAssignsTheChosenQuarterHours()
+        AddOldTask("Fix tap", Sub(r) r.PlanDate = Today)
+        Ui.Run(Sub()
+                   Open(Forms.frmMain.msiAssignTaskDurations)
+                   Dim screen = Forms.frmAssignTasksDurations
+                   screen.lbxDurations.SelectedIndex = 2
+                   Assert.Equal("45 minutes", screen.lbxDurations.Text)
+                   ClickOnTheTask(screen.dgvTasks, screen.btnTaskAssignDuration, "Fix tap")
+               End Sub)
+        Assert.Equal(0.75, Saved("Fix tap").DrtnHrs)
+    End Sub
+
+    <Fact>
+    Public Sub PriorityMarksTheTaskHigh()
+        TestDb.AddTask("Fix tap", Sub(r) r.PlanDate = Today)
+        Ui.Run(Sub()
+                   Open(Forms.frmMain.msiAssignTaskPriority)
+                   ClickOnTheTask(Forms.frmAssignTasksPriority.dgvTasks, Forms.frmAssignTasksPriority.btnTaskHigh, "Fix tap")
+               End Sub)
+        Assert.Equal(CByte(DraroRel.taskpriorities.High), Saved("Fix tap").Imprtnc)
+    End Sub
+
+    <Fact>
+    Public Sub UrgencyGivesAShortTermTaskAMonth()
+        TestDb.AddTask("Learn Dutch", AddressOf Old)
+        Ui.Run(Sub()
+                   Open(Forms.frmMain.msiAssignTaskUrgency)
+                   ClickOnTheTask(Forms.frmAssignTasksUrgency.dgvTasks, Forms.frmAssignTasksUrgency.btnTaskShort, "Learn Dutch")
+               End Sub)
+        Dim task = Saved("Learn Dutch")
+        Assert.True(task.IndpndtShort)
+        Assert.Equal(Today.AddMonths(1), task.IndpndtEndDate)
+    End Sub
+
+    <Fact>
+    Public Sub ReassignGivesAnEndedTaskAMidTerm()
+        AddOldTask("Learn Dutch", Sub(r) r.IndpndtStartDate = Today.AddDays(-70))
+        Ui.Run(Sub()
+                   StartMain()
+                   ClickLink(Forms.frmOrganize.lnkPlanningReassignUrgency)
+                   ClickOnTheTask(Forms.frmReassignTasksUrgency.dgvTasks, Forms.frmReassignTasksUrgency.btnTaskMid, "Learn Dutch")
+               End Sub)
+        Assert.True(Saved("Learn Dutch").IndpndtMid)
+    End Sub
+
+    <Fact>
+    Public Sub FocusMovesTheTaskToTheFocusListAndBack()
+        AddOldTask("Learn Dutch", Sub(r) r.IndpndtShort = True)
+        Ui.Run(Sub()
+                   StartMain()
+                   ClickLink(Forms.frmOrganize.lnkPlanningFocus)
+                   Dim screen = Forms.frmAssignTasksFocus
+                   ClickOnTheTask(screen.dgvTasks, screen.btnTaskFocus, "Learn Dutch")
+                   Assert.Equal({"Learn Dutch"}, Titles(screen.dgvTasksFocus))
+                   Assert.True(Saved("Learn Dutch").IndpndtFocus)
+                   ClickOnTheTask(screen.dgvTasksFocus, screen.btnTaskRemoveFocus, "Learn Dutch")
+                   Assert.Empty(Titles(screen.dgvTasksFocus))
+               End Sub)
+        Assert.False(Saved("Learn Dutch").IndpndtFocus)
+    End Sub
+
+    ''' <summary>The date lists of the three plan date screens start today or tomorrow.</summary>
+    Private Shared Sub ChooseDate(ByVal dates As ListBox, ByVal firstDay As Date, ByVal grid As DataGridView, ByVal button As Button, ByVal title As String)
+        dates.SelectedIndex = 2
+        Assert.Equal(firstDay.AddDays(2), CDate(dates.SelectedValue))
+        ClickOnTheTask(grid, button, title)
+    End Sub
+
+    <Fact>
+    Public Sub PlanDatesPlanAFocusTaskOnTheChosenDay()
+        AddOldTask("Learn Dutch", Sub(r) r.IndpndtFocus = True)
+        Ui.Run(Sub()
+                   StartMain()
+                   ClickLink(Forms.frmOrganize.lnkPlanningPlanDates)
+                   Dim screen = Forms.frmAssignTasksPlanDates
+                   Assert.Equal(8, screen.lbxDates.Items.Count)
+                   ChooseDate(screen.lbxDates, Today, screen.dgvTasks, screen.btnTaskAdvancePlanDate, "Learn Dutch")
+               End Sub)
+        Assert.Equal(Today.AddDays(2), Saved("Learn Dutch").PlanDate)
+    End Sub
+
+    <Fact>
+    Public Sub AdvanceMovesAnOverdueTaskAndNotesTheDay()
+        AddOldTask("Fix tap", Sub(r) r.PlanDate = Today.AddDays(-2))
+        Ui.Run(Sub()
+                   Open(Forms.frmMain.msiAdvanceTaskPlanDates)
+                   Dim screen = Forms.frmAdvanceTasksPlanDates
+                   ChooseDate(screen.lbxDates, Today, screen.dgvTasks, screen.btnTaskAdvancePlanDate, "Fix tap")
+               End Sub)
+        Assert.Equal(Today.AddDays(2), Saved("Fix tap").PlanDate)
+        Assert.Equal(Today, Saved("Fix tap").AdvncDate)
+    End Sub
+
+    <Fact>
+    Public Sub ApproveApprovesTheChosenDay()
+        AddOldTask("Fix tap", Sub(r) r.PlanDate = Today.AddDays(1))
+        Ui.Run(Sub()
+                   Open(Forms.frmMain.msiApproveTaskPlanDates)
+                   Dim screen = Forms.frmApproveTasksPlanDates
+                   ChooseDate(screen.lbxDates, Today.AddDays(1), screen.dgvTasks, screen.btnTaskApprovePlanDate, "Fix tap")
+               End Sub)
+        Assert.Equal(Today.AddDays(3), Saved("Fix tap").PlanDateAprvd)
+    End Sub
+
+    <Fact>
+    Public Sub NotesApprovesShortNotes()
+        TestDb.AddTask("Fix tap", Sub(r)
+                                      Old(r)
+                                      r.PlanDate = Today
+                                      r.Nts = "tap"
+                                  End Sub)
+        Ui.Run(Sub()
+                   Open(Forms.frmMain.msiEnterTaskNotes)
+                   ClickOnTheTask(Forms.frmEnterTasksNotes.dgvTasks, Forms.frmEnterTasksNotes.btnTaskApproveNotes, "Fix tap")
+               End Sub)
+        Assert.Equal(CShort(3), Saved("Fix tap").AprvlNts)
+    End Sub
+
+    <Fact>
+    Public Sub FindTasksLinksAndCriteriaSearchAndTheTextIsKept()
+        TestDb.AddTask("Call Ann", Sub(r) r.DrtnHrs = 0.25)
+        TestDb.AddTask("Paint fence", Sub(r)
+                                          r.DrtnHrs = 2
+                                          r.IndpndtMid = True
+                                      End Sub)
+        Ui.Run(Sub()
+                   Open(Forms.frmMain.msiFindTasks)
+                   Dim screen = Forms.frmFindTasks
+                   ClickLink(screen.lnkDurationTimeConsuming)
+                   Assert.Equal({"Paint fence"}, Titles(screen.dgvTasks))
+                   screen.btnClear.PerformClick()
+                   screen.chkRelevance.Checked = True
+                   screen.chkRelevanceMid.Checked = True
+                   screen.btnSearch.PerformClick()
+                   Assert.Equal({"Paint fence"}, Titles(screen.dgvTasks))
+                   screen.txtContains.Text = "fence"
+                   screen.Close()
+               End Sub)
+        Assert.Equal("fence", DraroRel.My.Settings.CriteriaTasks)
+    End Sub
+
+    <Fact>
+    Public Sub FindCategoriesSearchesAddsAndDeletes()
+        Dim categories As New TaskDBDataSet.tblCategoriesTasksDataTable()
+        categories.AddtblCategoriesTasksRow("Home")
+        Call New TblCategoriesTasksTableAdapter().Update(categories)
+        Dim saved = Function() String.Join(",", New TblCategoriesTasksTableAdapter().GetData().Select(Function(c) c.Ctgry).OrderBy(Function(c) c))
+        Ui.Run(Sub()
+                   Open(Forms.frmMain.msiFindTaskCategories)
+                   Dim screen = Forms.frmFindCategoriesTasks
+                   screen.btnSearch.PerformClick()
+                   Assert.Equal("Categories (2)", screen.lblGridCategories.Text)
+                   Ui.OnDialog = Sub(editor)
+                                     Dim category = CType(editor, DraroRel.frmEditTaskCategory)
+                                     category.txtCategory.Text = "Garden"
+                                     category.txtCategory.DataBindings("Text").WriteValue()
+                                     category.txtCategory.Modified = True
+                                     category.btnSave.PerformClick()
+                                 End Sub
+                   ClickItem(screen.csiCategoryAdd)
+                   Ui.WaitFor(Function() saved() = "Garden,Home")
+                   screen.btnSearch.PerformClick()
+                   Dim garden As Integer = screen.dgvCategories.Rows.Cast(Of DataGridViewRow)().First(Function(r) "Garden".Equals(r.Cells(screen.dgcCategoryCtgry.Index).Value)).Index
+                   screen.dgvCategories.CurrentCell = screen.dgvCategories(screen.dgcCategoryCtgry.Index, garden)
+                   SelectRow(screen.dgvCategories, garden)
+                   ClickItem(screen.csiCategoryDelete)
+               End Sub)
+        Assert.Equal("Home", saved())
+        Assert.DoesNotContain(Ui.Messages, Function(m) m.StartsWith("Any changes were not saved"))
+    End Sub
+
+    <Fact>
+    Public Sub InfoShowsTheTaskAndEditOpensTheEditorOnIt()
+        TestDb.AddTask("Pay rent", Sub(r) r.PlanDate = Today)
+        TestDb.AddTask("Fix tap", Sub(r)
+                                      r.PlanDate = Today
+                                      r.Nts = "washer" & vbCrLf & "spanner"
+                                  End Sub)
+        Dim shown As String = Nothing
+        Dim editing As String = Nothing
+        Ui.Run(Sub()
+                   Open(Forms.frmMain.msiWorkOnTasks)
+                   Dim screen = Forms.frmWorkOnTasks
+                   Dim row As Integer = Array.IndexOf(screen.dgvTasks.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(screen.dgcTaskTtl.Index).Value)).ToArray(), "Fix tap")
+                   screen.dgvTasks.CurrentCell = screen.dgvTasks(screen.dgcTaskTtl.Index, row)
+                   Ui.OnDialog = Sub(info)
+                                     shown = CType(info, DraroRel.frmInfoTask).txtTitle.Text & ", " & CType(info, DraroRel.frmInfoTask).lblNotesCount.Text
+                                     Ui.OnDialog = Sub(editor) editing = CType(editor, DraroRel.frmEditTask).txtTitle.Text
+                                     CType(info, DraroRel.frmInfoTask).btnEdit.PerformClick()
+                                 End Sub
+                   ClickItem(screen.csiTaskInfo)
+                   Assert.True(Forms.frmMain.Enabled AndAlso screen.btnTaskComplete.Enabled)
+               End Sub)
+        Assert.Equal("Fix tap, 2 line(s)", shown)
+        Assert.Equal("Fix tap", editing)
+    End Sub
+End Class
