@@ -325,6 +325,7 @@ Partial Public Class frmEditTask
 
             'BE SURE ALL DATE/TIME COMBOX BOXES ARE CHECKED IF AN ENTRY IS ASSOCIATED WITH THAT COLUMN
             rowView = CType(TasksBindingSource.Current, DataRowView)
+            rowView.BeginEdit() ' Mono writes a bound value at once, and would re-sort the list under the edit
             CurrentDataRow = rowView.Row
 
             ' The "unassigned" radios stand for all flags of their group being false, since no

@@ -58,6 +58,7 @@ Public Class frmEditTaskCategory
 
             bniMoveNext.Enabled = (TblCategoriesTasksBindingSource.Position < TblCategoriesTasksBindingSource.Count - 1)
             bniMovePrevious.Enabled = (TblCategoriesTasksBindingSource.Position > 0)
+            CType(TblCategoriesTasksBindingSource.Current, DataRowView).BeginEdit() ' as in frmEditTask
         Else
             bniMoveFirst.Enabled = False
             bniMoveLast.Enabled = False

@@ -129,4 +129,41 @@ Public Class EditingTests
                End Sub)
         Assert.Equal("Garden", edited)
     End Sub
+
+    ''' <summary>The screens sort on the title, which the editor must not lose hold of while it saves.</summary>
+    <Fact>
+    Public Sub RenamingInTheEditorSavesTheTaskAndCategoryBeingEdited()
+        For Each title In {"Apple", "Banana"}
+            TestDb.AddTask(title, Sub(r) r.PlanDate = Today)
+        Next
+        Dim table As New TaskDBDataSet.tblCategoriesTasksDataTable()
+        For Each name In {"Garden", "Work"}
+            table.AddtblCategoriesTasksRow(name)
+        Next
+        Call New tblCategoriesTasksTableAdapter().Update(table)
+        Dim rename = Sub(box As TextBox, save As Button, name As String)
+                         box.Text = name
+                         box.DataBindings("Text").WriteValue()
+                         box.Modified = True
+                         save.PerformClick()
+                     End Sub
+        Ui.Run(Sub()
+                   StartMain()
+                   Forms.frmMain.msiAssignTaskPriority.PerformClick()
+                   Ui.Pump()
+                   SelectRow(Forms.frmAssignTasksPriority.dgvTasks, 0)
+                   Ui.OnDialog = Sub(f) rename(CType(f, DraroRel.frmEditTask).txtTitle, CType(f, DraroRel.frmEditTask).btnSave, "Zebra")
+                   ClickItem(Forms.frmAssignTasksPriority.csiTaskEdit)
+                   Ui.WaitFor(Function() Not Forms.frmEditTask.Visible)
+                   Forms.frmMain.msiFindTaskCategories.PerformClick()
+                   Dim find = Forms.frmFindCategoriesTasks
+                   find.btnSearch.PerformClick()
+                   find.dgvCategories.CurrentCell = find.dgvCategories(find.dgcCategoryCtgry.Index, 0)
+                   Ui.OnDialog = Sub(f) rename(CType(f, DraroRel.frmEditTaskCategory).txtCategory, CType(f, DraroRel.frmEditTaskCategory).btnSave, "Yard")
+                   find.btnCategoryEdit.PerformClick()
+                   Ui.WaitFor(Function() Not Forms.frmEditTaskCategory.Visible)
+               End Sub)
+        Assert.Equal({"Banana", "Zebra"}, TestDb.Titles(New TasksTableAdapter().GetData()))
+        Assert.Equal({"Work", "Yard"}, New tblCategoriesTasksTableAdapter().GetData().Select(Function(c) c.Ctgry).OrderBy(Function(c) c).ToArray())
+    End Sub
 End Class
