@@ -11,6 +11,7 @@ Public Class ProgramTest
 
     Public Sub New()
         Ui.Answer = DialogResult.OK
+        Ui.OnDialog = Nothing
         Ui.Messages.Clear()
     End Sub
 
@@ -29,6 +30,7 @@ Public Class ProgramTest
     Public Overridable Sub Dispose() Implements IDisposable.Dispose
         Ui.Run(Sub()
                    Forms.frmMain.Close()
+                   Forms.frmMain = Nothing
                    ' The editors and the info screen are dialogs, which closing keeps: the next
                    ' start gets new ones, as a new run of the program does.
                    Forms.frmEditTask = Nothing

@@ -73,7 +73,8 @@ Public Module Ui
         Do Until condition()
             If Now > until Then Throw New TimeoutException("The program did not finish in time.")
             Application.DoEvents()
-            Thread.Sleep(10)
+            ' Idle between looks, as the program's own loop is: the import's workers touch the screen.
+            Thread.Sleep(50)
         Loop
     End Sub
 
