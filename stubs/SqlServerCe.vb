@@ -164,36 +164,41 @@ Namespace System.Data.SqlServerCe
 
         ' Runs the insert, update or delete command for each changed row, with parameter
         ' values from the row, and accepts the row; a change that reaches no record throws.
+        ' The connections opened here stay open for all the rows and are closed at the end.
         Public Function Update(ByVal dataRows() As DataRow) As Integer
             Dim count As Integer = 0
-            For Each row As DataRow In dataRows
-                Dim cmd As SqlCeCommand
-                Select Case row.RowState
-                    Case DataRowState.Added : cmd = InsertCommand
-                    Case DataRowState.Modified : cmd = UpdateCommand
-                    Case DataRowState.Deleted : cmd = DeleteCommand
-                    Case Else : Continue For
-                End Select
-                For Each p As SqlCeParameter In cmd.Parameters
-                    If Not String.IsNullOrEmpty(p.SourceColumn) Then
-                        Dim version As DataRowVersion = If(row.RowState = DataRowState.Deleted, DataRowVersion.Original, p.SourceVersion)
-                        p.Value = row(ColumnName(p.SourceColumn), version)
+            Dim opened As New List(Of SqlCeConnection)
+            Try
+                For Each row As DataRow In dataRows
+                    Dim cmd As SqlCeCommand
+                    Select Case row.RowState
+                        Case DataRowState.Added : cmd = InsertCommand
+                        Case DataRowState.Modified : cmd = UpdateCommand
+                        Case DataRowState.Deleted : cmd = DeleteCommand
+                        Case Else : Continue For
+                    End Select
+                    For Each p As SqlCeParameter In cmd.Parameters
+                        If Not String.IsNullOrEmpty(p.SourceColumn) Then
+                            Dim version As DataRowVersion = If(row.RowState = DataRowState.Deleted, DataRowVersion.Original, p.SourceVersion)
+                            p.Value = row(ColumnName(p.SourceColumn), version)
+                        End If
+                    Next
+                    If cmd.Connection.State <> ConnectionState.Open Then
+                        cmd.Connection.Open()
+                        opened.Add(cmd.Connection)
                     End If
-                Next
-                Dim cn As SqlCeConnection = cmd.Connection
-                Dim wasClosed As Boolean = cn.State <> ConnectionState.Open
-                If wasClosed Then cn.Open()
-                Try
                     If cmd.ExecuteNonQuery() = 0 Then
                         Throw New DBConcurrencyException("Concurrency violation: the command affected 0 of the expected 1 records.", Nothing, New DataRow() {row})
                     End If
-                    If row.RowState = DataRowState.Added Then RefreshIdentity(row, cn)
-                Finally
-                    If wasClosed Then cn.Close()
-                End Try
-                row.AcceptChanges()
-                count += 1
-            Next
+                    If row.RowState = DataRowState.Added Then RefreshIdentity(row, cmd.Connection)
+                    row.AcceptChanges()
+                    count += 1
+                Next
+            Finally
+                For Each cn As SqlCeConnection In opened
+                    cn.Close()
+                Next
+            End Try
             Return count
         End Function
 
