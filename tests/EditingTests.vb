@@ -111,12 +111,7 @@ Public Class EditingTests
 
     <Fact>
     Public Sub CategoryEditButtonOpensTheSelectedCategory()
-        Dim table As New TaskDBDataSet.tblCategoriesTasksDataTable()
-        For Each name In {"Errands", "Garden", "Work"}
-            table.AddtblCategoriesTasksRow(name)
-        Next
-        Dim adapter As New tblCategoriesTasksTableAdapter()
-        adapter.Update(table)
+        TestDb.AddCategories("Errands", "Garden", "Work")
         Dim edited As String = Nothing
         Ui.Run(Sub()
                    StartMain()
@@ -136,11 +131,7 @@ Public Class EditingTests
         For Each title In {"Apple", "Banana"}
             TestDb.AddTask(title, Sub(r) r.PlanDate = Today)
         Next
-        Dim table As New TaskDBDataSet.tblCategoriesTasksDataTable()
-        For Each name In {"Garden", "Work"}
-            table.AddtblCategoriesTasksRow(name)
-        Next
-        Call New tblCategoriesTasksTableAdapter().Update(table)
+        TestDb.AddCategories("Garden", "Work")
         Dim rename = Sub(box As TextBox, save As Button, name As String)
                          box.Text = name
                          box.DataBindings("Text").WriteValue()
@@ -164,6 +155,6 @@ Public Class EditingTests
                    Ui.WaitFor(Function() Not Forms.frmEditTaskCategory.Visible)
                End Sub)
         Assert.Equal({"Banana", "Zebra"}, TestDb.Titles(New TasksTableAdapter().GetData()))
-        Assert.Equal({"Work", "Yard"}, New tblCategoriesTasksTableAdapter().GetData().Select(Function(c) c.Ctgry).OrderBy(Function(c) c).ToArray())
+        Assert.Equal({"Work", "Yard"}, TestDb.Categories())
     End Sub
 End Class

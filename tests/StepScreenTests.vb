@@ -3,10 +3,6 @@ Imports DraroRel.TaskDBDataSetTableAdapters
 Public Class StepScreenTests
     Inherits ProgramTest
 
-    Private Shared Function GridTitles(ByVal grid As DataGridView, ByVal column As DataGridViewColumn) As String()
-        Return grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(column.Index).Value)).OrderBy(Function(t) t).ToArray()
-    End Function
-
     Private Shared Sub Repeating(ByVal r As DraroRel.TaskDBDataSet.TasksRow)
         r.RcrngPlan = True
         r.TimeAdded = Today.AddDays(-1)
@@ -27,11 +23,11 @@ Public Class StepScreenTests
                    StartMain()
                    Forms.frmMain.msiAssignTaskRepeats.PerformClick()
                    Dim repeats = Forms.frmAssignTasksRepeats
-                   Assert.Equal({"Water plants"}, GridTitles(repeats.dgvTasks, repeats.dgcTaskTtl))
+                   Assert.Equal({"Water plants"}, TestDb.Titles(repeats.dgvTasks))
                    Assert.Equal("1 tasks left", repeats.chkSummaryTasksLeft.Text)
                    Assert.Equal("1 tasks organized", repeats.chkSummaryTasksOrganized.Text)
                    repeats.chkSummaryTasksOrganized.Checked = True
-                   Assert.Equal({"Run", "Water plants"}, GridTitles(repeats.dgvTasks, repeats.dgcTaskTtl))
+                   Assert.Equal({"Run", "Water plants"}, TestDb.Titles(repeats.dgvTasks))
 
                    repeats.chkSummaryTasksOrganized.Checked = False
                    SelectRow(repeats.dgvTasks, 0)
@@ -51,7 +47,7 @@ Public Class StepScreenTests
                    StartMain()
                    Forms.frmMain.msiRemoveTaskDuplicates.PerformClick()
                    Dim duplicates = Forms.frmRemoveTasksDuplicates
-                   Assert.Equal({"Call mom"}, GridTitles(duplicates.dgvTitles, duplicates.dgcTitleTtl))
+                   Assert.Equal({"Call mom"}, TestDb.Titles(duplicates.dgvTitles))
                    Assert.Equal(2, duplicates.dgvTasks.Rows.Count)
                    Assert.Equal("1 tasks left", duplicates.chkSummaryTasksLeft.Text)
 
@@ -60,7 +56,7 @@ Public Class StepScreenTests
                    Assert.Equal(0, duplicates.dgvTitles.Rows.Count)
                    Assert.Equal("0 tasks left", duplicates.chkSummaryTasksLeft.Text)
                    duplicates.chkSummaryTasksOrganized.Checked = True
-                   Assert.Equal({"Buy bread", "Call mom"}, GridTitles(duplicates.dgvTitles, duplicates.dgcTitleTtl))
+                   Assert.Equal({"Buy bread", "Call mom"}, TestDb.Titles(duplicates.dgvTitles))
                    Assert.Equal(2, New TasksTableAdapter().GetData().Count)
                End Sub)
     End Sub

@@ -7,11 +7,6 @@ Imports DraroRel.TaskDBDataSetTableAdapters
 Public Class TaskScreenTests
     Inherits ProgramTest
 
-    Private Shared Function Titles(ByVal grid As DataGridView) As String()
-        Dim title As DataGridViewColumn = grid.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.DataPropertyName = "Ttl")
-        Return grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(title.Index).Value)).OrderBy(Function(t) t).ToArray()
-    End Function
-
     Private Shared Function Saved(ByVal title As String) As TaskDBDataSet.TasksRow
         Return New TasksTableAdapter().GetData().First(Function(r) r.Ttl = title)
     End Function
@@ -37,7 +32,7 @@ Public Class TaskScreenTests
 
     ''' <summary>Lists the one task, selects it and clicks the button.</summary>
     Private Shared Sub ClickOnTheTask(ByVal grid As DataGridView, ByVal button As Button, ByVal title As String)
-        Assert.Equal({title}, Titles(grid))
+        Assert.Equal({title}, TestDb.Titles(grid))
         SelectRow(grid, 0)
         button.PerformClick()
         Ui.Pump()
@@ -100,10 +95,7 @@ Public Class TaskScreenTests
 
     <Fact>
     Public Sub CategoriesAssignsTheChosenCategory()
-        Dim categories As New TaskDBDataSet.tblCategoriesTasksDataTable()
-        categories.AddtblCategoriesTasksRow("Home")
-        categories.AddtblCategoriesTasksRow("Work")
-        Call New TblCategoriesTasksTableAdapter().Update(categories)
+        TestDb.AddCategories("Home", "Work")
         AddOldTask("Fix tap", Sub(r) r.PlanDate = Today)
         Ui.Run(Sub()
                    Open(Forms.frmMain.msiAssignTaskCategories)
@@ -169,10 +161,10 @@ Public Class TaskScreenTests
                    ClickLink(Forms.frmOrganize.lnkPlanningFocus)
                    Dim screen = Forms.frmAssignTasksFocus
                    ClickOnTheTask(screen.dgvTasks, screen.btnTaskFocus, "Learn Dutch")
-                   Assert.Equal({"Learn Dutch"}, Titles(screen.dgvTasksFocus))
+                   Assert.Equal({"Learn Dutch"}, TestDb.Titles(screen.dgvTasksFocus))
                    Assert.True(Saved("Learn Dutch").IndpndtFocus)
                    ClickOnTheTask(screen.dgvTasksFocus, screen.btnTaskRemoveFocus, "Learn Dutch")
-                   Assert.Empty(Titles(screen.dgvTasksFocus))
+                   Assert.Empty(TestDb.Titles(screen.dgvTasksFocus))
                End Sub)
         Assert.False(Saved("Learn Dutch").IndpndtFocus)
     End Sub
@@ -245,12 +237,12 @@ Public Class TaskScreenTests
                    Open(Forms.frmMain.msiFindTasks)
                    Dim screen = Forms.frmFindTasks
                    ClickLink(screen.lnkDurationTimeConsuming)
-                   Assert.Equal({"Paint fence"}, Titles(screen.dgvTasks))
+                   Assert.Equal({"Paint fence"}, TestDb.Titles(screen.dgvTasks))
                    screen.btnClear.PerformClick()
                    screen.chkRelevance.Checked = True
                    screen.chkRelevanceMid.Checked = True
                    screen.btnSearch.PerformClick()
-                   Assert.Equal({"Paint fence"}, Titles(screen.dgvTasks))
+                   Assert.Equal({"Paint fence"}, TestDb.Titles(screen.dgvTasks))
                    screen.txtContains.Text = "fence"
                    screen.Close()
                End Sub)
@@ -259,10 +251,7 @@ Public Class TaskScreenTests
 
     <Fact>
     Public Sub FindCategoriesSearchesAddsAndDeletes()
-        Dim categories As New TaskDBDataSet.tblCategoriesTasksDataTable()
-        categories.AddtblCategoriesTasksRow("Home")
-        Call New TblCategoriesTasksTableAdapter().Update(categories)
-        Dim saved = Function() String.Join(",", New TblCategoriesTasksTableAdapter().GetData().Select(Function(c) c.Ctgry).OrderBy(Function(c) c))
+        TestDb.AddCategories("Home")
         Ui.Run(Sub()
                    Open(Forms.frmMain.msiFindTaskCategories)
                    Dim screen = Forms.frmFindCategoriesTasks
@@ -276,14 +265,14 @@ Public Class TaskScreenTests
                                      category.btnSave.PerformClick()
                                  End Sub
                    ClickItem(screen.csiCategoryAdd)
-                   Ui.WaitFor(Function() saved() = "Garden,Home")
+                   Ui.WaitFor(Function() TestDb.Categories().SequenceEqual({"Garden", "Home"}))
                    screen.btnSearch.PerformClick()
                    Dim garden As Integer = screen.dgvCategories.Rows.Cast(Of DataGridViewRow)().First(Function(r) "Garden".Equals(r.Cells(screen.dgcCategoryCtgry.Index).Value)).Index
                    screen.dgvCategories.CurrentCell = screen.dgvCategories(screen.dgcCategoryCtgry.Index, garden)
                    SelectRow(screen.dgvCategories, garden)
                    ClickItem(screen.csiCategoryDelete)
                End Sub)
-        Assert.Equal("Home", saved())
+        Assert.Equal({"Home"}, TestDb.Categories())
         Assert.DoesNotContain(Ui.Messages, Function(m) m.StartsWith("Any changes were not saved"))
     End Sub
 

@@ -32,6 +32,26 @@ Public Class TestDb
         Return table.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("Ttl"))).OrderBy(Function(t) t).ToArray()
     End Function
 
+    ''' <summary>The titles a grid lists, from its column bound to Ttl, in order.</summary>
+    Public Shared Function Titles(ByVal grid As DataGridView) As String()
+        Dim title As DataGridViewColumn = grid.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.DataPropertyName = "Ttl")
+        Return grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(title.Index).Value)).OrderBy(Function(t) t).ToArray()
+    End Function
+
+    ''' <summary>Saves new task categories with the names.</summary>
+    Public Shared Sub AddCategories(ByVal ParamArray names() As String)
+        Dim table As New TaskDBDataSet.tblCategoriesTasksDataTable()
+        For Each name As String In names
+            table.AddtblCategoriesTasksRow(name)
+        Next
+        Call New tblCategoriesTasksTableAdapter().Update(table)
+    End Sub
+
+    ''' <summary>The saved category names, in order.</summary>
+    Public Shared Function Categories() As String()
+        Return New tblCategoriesTasksTableAdapter().GetData().Select(Function(c) c.Ctgry).OrderBy(Function(c) c).ToArray()
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         AppDomain.CurrentDomain.SetData("DataDirectory", Nothing)
         Try
