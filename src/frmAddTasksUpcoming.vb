@@ -195,7 +195,7 @@ Partial Public Class frmAddTasksUpcoming
         iRowsToDelete -= 1
     End Sub
 
-    Private Sub dgvTasks_CurrentCellDirtyStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvTasks.CurrentCellDirtyStateChanged
+    Private Sub dgvTasks_CurrentCellDirtyStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvTasks.CurrentCellDirtyStateChanged, dgvTasks.CellEndEdit
         'Purpose: As soon as the value of a checkbox field has changed, the system can commit the new value so that other environments can view the change immediately
         'Source:  http://msdn.microsoft.com/en-us/library/7y0565k8(v=vs.110).aspx
 

@@ -9,6 +9,7 @@ Public Class frmFindCategoriesTasks
     Private iRowsToDelete As Short
 
     Private Sub frmFindCategoriesTasks_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Call HoldListChangesWhileEditing(dgvCategories)
         Call LoadData()
         ' Starts the form with the Clear filter, so the grid opens without listing categories.
         Call btnClear_Click(sender, e)
@@ -69,6 +70,7 @@ Public Class frmFindCategoriesTasks
                 ' Remove the duplicate
                 TblCategoriesTasksBindingSource.CancelEdit()
                 TblCategoriesTasksBindingSource.RemoveCurrent()
+                Call UpdateCategoriesTasksTable(TblCategoriesTasksBindingSource, TblCategoriesTasksTableAdapter, TaskDBDataSet)
                 Call UpdateForms()
             Else
                 dgvCategories.Rows(e.RowIndex).ErrorText = "Title already exists.  Enter a different title."

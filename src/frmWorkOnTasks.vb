@@ -12,6 +12,7 @@ Public Class frmWorkOnTasks
     End Sub
 
     Private Sub frmHome_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        HoldListChangesWhileEditing(dgvTasks)
         LoadData()
         LoadForm(Me)
     End Sub
@@ -112,7 +113,7 @@ Public Class frmWorkOnTasks
 
 #Region " DATA GRID CHANGES "
 
-    Private Sub dgvTasks_CurrentCellDirtyStateChanged(sender As Object, e As System.EventArgs) Handles dgvTasks.CurrentCellDirtyStateChanged
+    Private Sub dgvTasks_CurrentCellDirtyStateChanged(sender As Object, e As System.EventArgs) Handles dgvTasks.CurrentCellDirtyStateChanged, dgvTasks.CellEndEdit
         ' Saving waits until the edit is committed, so a checkbox change is stored once instead of
         ' while the cell is still dirty.
         If Not dgvTasks.IsCurrentCellDirty Then

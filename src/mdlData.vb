@@ -238,4 +238,23 @@ Module mdlData
         End If
         Exit Function
     End Function
+    ''' <summary>
+    ''' Mono's grid rebuilds its rows whenever its list re-sorts, and fails when that happens while it
+    ''' ends a cell edit or moves to another row. The grid's binding source holds its list changes
+    ''' from the start of a cell edit until the program is idle with no cell in edit, and then hands
+    ''' them on at once.
+    ''' </summary>
+    Public Sub HoldListChangesWhileEditing(ByVal dgv As DataGridView)
+        Dim release As EventHandler = Nothing
+        release = Sub()
+                      If dgv.IsCurrentCellInEditMode Then Exit Sub
+                      RemoveHandler Application.Idle, release
+                      dgv.DataSource.RaiseListChangedEvents = True
+                      dgv.DataSource.ResetBindings(False)
+                  End Sub
+        AddHandler dgv.CellBeginEdit, Sub()
+                                          dgv.DataSource.RaiseListChangedEvents = False
+                                          AddHandler Application.Idle, release
+                                      End Sub
+    End Sub
 End Module

@@ -49,6 +49,21 @@ Public Class TaskScreenTests
     End Sub
 
     <Fact>
+    Public Sub WorkOnSavesATitleTypedInTheGridAndListsItInItsNewPlace()
+        TestDb.AddTask("Buy milk", Sub(r) r.PlanDate = Today)
+        TestDb.AddTask("Call Ann", Sub(r) r.PlanDate = Today)
+        Dim listed As String() = Nothing
+        Ui.Run(Sub()
+                   Open(Forms.frmMain.msiWorkOnTasks)
+                   Dim screen = Forms.frmWorkOnTasks
+                   TypeInCell(screen.dgvTasks, screen.dgcTaskTtl, 0, "Water plants")
+                   listed = screen.dgvTasks.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(screen.dgcTaskTtl.Index).Value)).ToArray()
+               End Sub)
+        Assert.Equal({"Call Ann", "Water plants"}, listed)
+        Assert.Equal({"Call Ann", "Water plants"}, TestDb.Titles(New TasksTableAdapter().GetData()))
+    End Sub
+
+    <Fact>
     Public Sub UpcomingLinesBecomeTasksPlannedTodayOrLater()
         Ui.Run(Sub()
                    Open(Forms.frmMain.msiAddUpcomingTasks)
@@ -57,12 +72,14 @@ Public Class TaskScreenTests
                    screen.txtLater.Text = "Paint fence"
                    screen.btnAddTasks.PerformClick()
                    Ui.Pump()
+                   ' The Added tab lists the newest first, and a title typed there is saved.
+                   TypeInCell(screen.dgvTasks, screen.dgcTaskTtl, 0, "Paint gate")
                End Sub)
         Dim tasks = New TasksTableAdapter().GetData()
-        Assert.Equal({"Buy milk", "Call Ann", "Paint fence"}, TestDb.Titles(tasks))
+        Assert.Equal({"Buy milk", "Call Ann", "Paint gate"}, TestDb.Titles(tasks))
         Assert.Equal(Today, Saved("Call Ann").PlanDate)
         Assert.Equal(Today, Saved("Buy milk").PlanDate)
-        Assert.True(Saved("Paint fence").IsPlanDateNull)
+        Assert.True(Saved("Paint gate").IsPlanDateNull)
     End Sub
 
     <Fact>
@@ -274,6 +291,22 @@ Public Class TaskScreenTests
                End Sub)
         Assert.Equal({"Home"}, TestDb.Categories())
         Assert.DoesNotContain(Ui.Messages, Function(m) m.StartsWith("Any changes were not saved"))
+    End Sub
+
+    <Fact>
+    Public Sub FindCategoriesRenamesInTheGridAndMergesIntoAnExistingName()
+        TestDb.AddCategories("Hobby", "Home", "Work")
+        TestDb.AddTask("Paint", Sub(r) r.Ctgry = "Hobby")
+        Ui.Run(Sub()
+                   Open(Forms.frmMain.msiFindTaskCategories)
+                   Dim screen = Forms.frmFindCategoriesTasks
+                   screen.btnSearch.PerformClick()
+                   TypeInCell(screen.dgvCategories, screen.dgcCategoryCtgry, 1, "Chores")
+                   TypeInCell(screen.dgvCategories, screen.dgcCategoryCtgry, 1, "Work")
+               End Sub)
+        Assert.Equal("This title already exists so 'Hobby' will be merged into 'Work'.  Continue?", Ui.Messages.Single())
+        Assert.Equal({"Chores", "Work"}, TestDb.Categories())
+        Assert.Equal("Work", New TasksTableAdapter().GetData().Single().Ctgry)
     End Sub
 
     <Fact>

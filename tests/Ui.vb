@@ -99,6 +99,15 @@ Public Module Clicks
         grid.Rows(index).Selected = True
     End Sub
 
+    ''' <summary>Types into a grid cell and goes on to the next row, as Enter does.</summary>
+    Public Sub TypeInCell(ByVal grid As DataGridView, ByVal column As DataGridViewColumn, ByVal row As Integer, ByVal text As String)
+        grid.CurrentCell = grid(column.Index, row)
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = text
+        grid.CurrentCell = grid(column.Index, row + 1)
+        Ui.Pump()
+    End Sub
+
     ''' <summary>A menu item's click, as its menu reports it when shown (Mono reports it only then).</summary>
     Public Sub ClickItem(ByVal item As ToolStripItem)
         item.PerformClick()
