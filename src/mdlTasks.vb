@@ -210,16 +210,29 @@ Module mdlTasks
 
     End Sub
 
+    ''' <summary>
+    ''' The selected tasks, read before any is changed: a change can re-sort or filter the list,
+    ''' and the grid then rebuilds its rows and selection.
+    ''' </summary>
+    Private Function SelectedTasks(ByVal dgvDataGridView As DataGridView, ByVal bsBindingSource As BindingSource) As List(Of TaskDBDataSet.TasksRow)
+
+        Dim lRows As New List(Of TaskDBDataSet.TasksRow)
+        For Each row As DataGridViewRow In dgvDataGridView.SelectedRows
+            ' A grid row index is used as the BindingSource position, which holds because the
+            ' grid is bound to this BindingSource and lists rows in its order.
+            lRows.Add(bsBindingSource(row.Index).Row)
+        Next
+        Return lRows
+
+    End Function
+
     Public Function ActiveDataGridTasks(ByVal dgvDataGridView As DataGridView, ByVal bsBindingSource As BindingSource) As Boolean
 
         Dim drRow As TaskDBDataSet.TasksRow
 
         If dgvDataGridView.SelectedRows.Count >= 1 Then
             frmMain.ActiveMdiChild.UseWaitCursor = True
-            For i As Short = 0 To dgvDataGridView.SelectedRows.Count - 1
-                ' A grid row index is used as the BindingSource position, which holds because the
-                ' grid is bound to this BindingSource and lists rows in its order.
-                drRow = bsBindingSource(dgvDataGridView.SelectedRows(i).Index).Row
+            For Each drRow In SelectedTasks(dgvDataGridView, bsBindingSource)
                 ' Making a task active also clears its completion, as InactiveDataGridTasks does.
                 drRow.Done = False
                 drRow.SetDoneDateNull()
@@ -240,8 +253,7 @@ Module mdlTasks
 
         If dgvDataGridView.SelectedRows.Count >= 1 Then
             frmMain.ActiveMdiChild.UseWaitCursor = True
-            For i As Short = 0 To dgvDataGridView.SelectedRows.Count - 1
-                drRow = bsBindingSource(dgvDataGridView.SelectedRows(i).Index).Row
+            For Each drRow In SelectedTasks(dgvDataGridView, bsBindingSource)
                 ' Plan date and approved plan date are set together so they match, and AdvncDate
                 ' records today.
                 drRow.AdvncDate = Today
@@ -263,8 +275,7 @@ Module mdlTasks
 
         If dgvDataGridView.SelectedRows.Count >= 1 Then
             frmMain.ActiveMdiChild.UseWaitCursor = True
-            For i As Short = 0 To dgvDataGridView.SelectedRows.Count - 1
-                drRow = bsBindingSource(dgvDataGridView.SelectedRows(i).Index).Row
+            For Each drRow In SelectedTasks(dgvDataGridView, bsBindingSource)
                 ' The current notes length is stored as the approved length.
                 drRow.AprvlNts = CShort(drRow.NtsLngth)
             Next
@@ -283,8 +294,7 @@ Module mdlTasks
 
         If dgvDataGridView.SelectedRows.Count >= 1 Then
             frmMain.ActiveMdiChild.UseWaitCursor = True
-            For i As Short = 0 To dgvDataGridView.SelectedRows.Count - 1
-                drRow = bsBindingSource(dgvDataGridView.SelectedRows(i).Index).Row
+            For Each drRow In SelectedTasks(dgvDataGridView, bsBindingSource)
                 drRow.PlanDateAprvd = dPlanDate
                 drRow.PlanDate = dPlanDate
             Next
@@ -303,8 +313,7 @@ Module mdlTasks
 
         If dgvDataGridView.SelectedRows.Count >= 1 Then
             frmMain.ActiveMdiChild.UseWaitCursor = True
-            For i As Short = 0 To dgvDataGridView.SelectedRows.Count - 1
-                drRow = bsBindingSource(dgvDataGridView.SelectedRows(i).Index).Row
+            For Each drRow In SelectedTasks(dgvDataGridView, bsBindingSource)
                 drRow.Ctgry = sCategory
             Next
             frmMain.ActiveMdiChild.UseWaitCursor = False
@@ -322,8 +331,7 @@ Module mdlTasks
 
         If dgvDataGridView.SelectedRows.Count >= 1 Then
             frmMain.ActiveMdiChild.UseWaitCursor = True
-            For i As Short = 0 To dgvDataGridView.SelectedRows.Count - 1
-                drRow = bsBindingSource(dgvDataGridView.SelectedRows(i).Index).Row
+            For Each drRow In SelectedTasks(dgvDataGridView, bsBindingSource)
                 drRow.DrtnHrs = dDurationHours
             Next
             frmMain.ActiveMdiChild.UseWaitCursor = False
@@ -341,8 +349,7 @@ Module mdlTasks
 
         If dgvDataGridView.SelectedRows.Count >= 1 Then
             frmMain.ActiveMdiChild.UseWaitCursor = True
-            For i As Short = 0 To dgvDataGridView.SelectedRows.Count - 1
-                drRow = bsBindingSource(dgvDataGridView.SelectedRows(i).Index).Row
+            For Each drRow In SelectedTasks(dgvDataGridView, bsBindingSource)
                 ' AdvanceRepeatPlanDate must run before the plan date is cleared and DoneDate is
                 ' set to today, because it reads both as lower bounds for the next date. Here a
                 ' repeating task keeps Done unchanged and only gets a new repeat date. A
@@ -485,8 +492,7 @@ LastPlanDateFound:
 
         If dgvDataGridView.SelectedRows.Count >= 1 Then
             frmMain.ActiveMdiChild.UseWaitCursor = True
-            For i As Short = 0 To dgvDataGridView.SelectedRows.Count - 1
-                drRow = bsBindingSource(dgvDataGridView.SelectedRows(i).Index).Row
+            For Each drRow In SelectedTasks(dgvDataGridView, bsBindingSource)
                 drRow.Due = True
             Next
             frmMain.ActiveMdiChild.UseWaitCursor = False
@@ -504,8 +510,7 @@ LastPlanDateFound:
 
         If dgvDataGridView.SelectedRows.Count >= 1 Then
             frmMain.ActiveMdiChild.UseWaitCursor = True
-            For i As Short = 0 To dgvDataGridView.SelectedRows.Count - 1
-                drRow = bsBindingSource(dgvDataGridView.SelectedRows(i).Index).Row
+            For Each drRow In SelectedTasks(dgvDataGridView, bsBindingSource)
                 drRow.IndpndtDue = True
             Next
             frmMain.ActiveMdiChild.UseWaitCursor = False
@@ -523,8 +528,7 @@ LastPlanDateFound:
 
         If dgvDataGridView.SelectedRows.Count >= 1 Then
             frmMain.ActiveMdiChild.UseWaitCursor = True
-            For i As Short = 0 To dgvDataGridView.SelectedRows.Count - 1
-                drRow = bsBindingSource(dgvDataGridView.SelectedRows(i).Index).Row
+            For Each drRow In SelectedTasks(dgvDataGridView, bsBindingSource)
                 drRow.IndpndtMid = True
             Next
             frmMain.ActiveMdiChild.UseWaitCursor = False
@@ -542,8 +546,7 @@ LastPlanDateFound:
 
         If dgvDataGridView.SelectedRows.Count >= 1 Then
             frmMain.ActiveMdiChild.UseWaitCursor = True
-            For i As Short = 0 To dgvDataGridView.SelectedRows.Count - 1
-                drRow = bsBindingSource(dgvDataGridView.SelectedRows(i).Index).Row
+            For Each drRow In SelectedTasks(dgvDataGridView, bsBindingSource)
                 drRow.IndpndtFocus = True
             Next
             frmMain.ActiveMdiChild.UseWaitCursor = False
@@ -561,8 +564,7 @@ LastPlanDateFound:
 
         If dgvDataGridView.SelectedRows.Count >= 1 Then
             frmMain.ActiveMdiChild.UseWaitCursor = True
-            For i As Short = 0 To dgvDataGridView.SelectedRows.Count - 1
-                drRow = bsBindingSource(dgvDataGridView.SelectedRows(i).Index).Row
+            For Each drRow In SelectedTasks(dgvDataGridView, bsBindingSource)
                 drRow.IndpndtLong = True
             Next
             frmMain.ActiveMdiChild.UseWaitCursor = False
@@ -580,8 +582,7 @@ LastPlanDateFound:
 
         If dgvDataGridView.SelectedRows.Count >= 1 Then
             frmMain.ActiveMdiChild.UseWaitCursor = True
-            For i As Short = 0 To dgvDataGridView.SelectedRows.Count - 1
-                drRow = bsBindingSource(dgvDataGridView.SelectedRows(i).Index).Row
+            For Each drRow In SelectedTasks(dgvDataGridView, bsBindingSource)
                 drRow.Imprtnc = bImportance
             Next
             frmMain.ActiveMdiChild.UseWaitCursor = False
@@ -599,8 +600,7 @@ LastPlanDateFound:
 
         If dgvDataGridView.SelectedRows.Count >= 1 Then
             frmMain.ActiveMdiChild.UseWaitCursor = True
-            For i As Short = 0 To dgvDataGridView.SelectedRows.Count - 1
-                drRow = bsBindingSource(dgvDataGridView.SelectedRows(i).Index).Row
+            For Each drRow In SelectedTasks(dgvDataGridView, bsBindingSource)
                 drRow.Done = False
                 drRow.SetDoneDateNull()
                 drRow.Inactv = True
@@ -620,8 +620,7 @@ LastPlanDateFound:
 
         If dgvDataGridView.SelectedRows.Count >= 1 Then
             frmMain.ActiveMdiChild.UseWaitCursor = True
-            For i As Short = 0 To dgvDataGridView.SelectedRows.Count - 1
-                drRow = bsBindingSource(dgvDataGridView.SelectedRows(i).Index).Row
+            For Each drRow In SelectedTasks(dgvDataGridView, bsBindingSource)
                 drRow.InPrgrs = True
             Next
             frmMain.ActiveMdiChild.UseWaitCursor = False
@@ -639,8 +638,7 @@ LastPlanDateFound:
 
         If dgvDataGridView.SelectedRows.Count >= 1 Then
             frmMain.ActiveMdiChild.UseWaitCursor = True
-            For i As Short = 0 To dgvDataGridView.SelectedRows.Count - 1
-                drRow = bsBindingSource(dgvDataGridView.SelectedRows(i).Index).Row
+            For Each drRow In SelectedTasks(dgvDataGridView, bsBindingSource)
                 drRow.Due = False
             Next
             frmMain.ActiveMdiChild.UseWaitCursor = False
@@ -658,8 +656,7 @@ LastPlanDateFound:
 
         If dgvDataGridView.SelectedRows.Count >= 1 Then
             frmMain.ActiveMdiChild.UseWaitCursor = True
-            For i As Short = 0 To dgvDataGridView.SelectedRows.Count - 1
-                drRow = bsBindingSource(dgvDataGridView.SelectedRows(i).Index).Row
+            For Each drRow In SelectedTasks(dgvDataGridView, bsBindingSource)
                 drRow.RcrngPlan = False
             Next
             frmMain.ActiveMdiChild.UseWaitCursor = False
@@ -745,8 +742,7 @@ LastPlanDateFound:
 
         If dgvDataGridView.SelectedRows.Count >= 1 Then
             frmMain.ActiveMdiChild.UseWaitCursor = True
-            For i As Short = 0 To dgvDataGridView.SelectedRows.Count - 1
-                drRow = bsBindingSource(dgvDataGridView.SelectedRows(i).Index).Row
+            For Each drRow In SelectedTasks(dgvDataGridView, bsBindingSource)
                 drRow.SetPlanDateNull()
                 If bDueDate Then drRow.SetDueDateNull()
             Next
@@ -765,8 +761,7 @@ LastPlanDateFound:
 
         If dgvDataGridView.SelectedRows.Count >= 1 Then
             frmMain.ActiveMdiChild.UseWaitCursor = True
-            For i As Short = 0 To dgvDataGridView.SelectedRows.Count - 1
-                drRow = bsBindingSource(dgvDataGridView.SelectedRows(i).Index).Row
+            For Each drRow In SelectedTasks(dgvDataGridView, bsBindingSource)
                 drRow.IndpndtFocus = False
             Next
             frmMain.ActiveMdiChild.UseWaitCursor = False
@@ -784,8 +779,7 @@ LastPlanDateFound:
 
         If dgvDataGridView.SelectedRows.Count >= 1 Then
             frmMain.ActiveMdiChild.UseWaitCursor = True
-            For i As Short = 0 To dgvDataGridView.SelectedRows.Count - 1
-                drRow = bsBindingSource(dgvDataGridView.SelectedRows(i).Index).Row
+            For Each drRow In SelectedTasks(dgvDataGridView, bsBindingSource)
                 drRow.RcrngPlan = True
             Next
             frmMain.ActiveMdiChild.UseWaitCursor = False
@@ -803,8 +797,7 @@ LastPlanDateFound:
 
         If dgvDataGridView.SelectedRows.Count >= 1 Then
             frmMain.ActiveMdiChild.UseWaitCursor = True
-            For i As Short = 0 To dgvDataGridView.SelectedRows.Count - 1
-                drRow = bsBindingSource(dgvDataGridView.SelectedRows(i).Index).Row
+            For Each drRow In SelectedTasks(dgvDataGridView, bsBindingSource)
                 drRow.DrtnTmCnsmg = True
             Next
             frmMain.ActiveMdiChild.UseWaitCursor = False
@@ -822,8 +815,7 @@ LastPlanDateFound:
 
         If dgvDataGridView.SelectedRows.Count >= 1 Then
             frmMain.ActiveMdiChild.UseWaitCursor = True
-            For i As Short = 0 To dgvDataGridView.SelectedRows.Count - 1
-                drRow = bsBindingSource(dgvDataGridView.SelectedRows(i).Index).Row
+            For Each drRow In SelectedTasks(dgvDataGridView, bsBindingSource)
                 drRow.IndpndtShort = True
             Next
             frmMain.ActiveMdiChild.UseWaitCursor = False

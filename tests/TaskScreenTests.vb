@@ -93,6 +93,23 @@ Public Class TaskScreenTests
     End Sub
 
     <Fact>
+    Public Sub RelevanceMarksEveryOneOfTwoSelectedTasksDue()
+        AddOldTask("Book dentist", Sub(r) r.PlanDate = Today)
+        AddOldTask("Fix bike", Sub(r) r.PlanDate = Today.AddDays(1))
+        AddOldTask("Renew passport", Sub(r) r.PlanDate = Today.AddDays(2))
+        Ui.Run(Sub()
+                   Open(Forms.frmMain.msiAssignTaskRevelance)
+                   Dim grid = Forms.frmAssignTasksRelevance.dgvTasks
+                   SelectRow(grid, 0)
+                   grid.Rows(1).Selected = True
+                   Forms.frmAssignTasksRelevance.btnTaskDue.PerformClick()
+                   Ui.Pump()
+                   Assert.Equal({"Renew passport"}, TestDb.Titles(grid))
+               End Sub)
+        Assert.Equal({"Book dentist", "Fix bike"}, TestDb.Titles(New TasksTableAdapter().GetData().Where(Function(r) r.Due).CopyToDataTable()))
+    End Sub
+
+    <Fact>
     Public Sub DueDatesOpensTheEditorOnTheDueDate()
         AddOldTask("File taxes", Sub(r) r.Due = True)
         Dim onDueDate As Boolean
