@@ -20,6 +20,7 @@ Partial Public Class frmEditTask
         TblRepeatTypesTableAdapter.Fill(Me.TaskDBDataSet.tblRepeatTypes)
         TblCategoriesTasksTableAdapter.Connection.ConnectionString += ";Pwd='YOUR_DB_PASSWORD'"
         TblCategoriesTasksTableAdapter.Fill(Me.TaskDBDataSet.tblCategoriesTasks)
+        PushBoundControls(Me, TasksBindingSource, True) ' the lists' refill cleared the boxes' choices
 
 
         ' Filling the lookup tables and binding can look like edits, so the unsaved flag is
@@ -369,23 +370,24 @@ Partial Public Class frmEditTask
     Private Sub bniUndo_Click(sender As System.Object, e As System.EventArgs) Handles bniUndo.Click
         ' Refreshes the bound controls from the current item and clears the unsaved flag.
         TasksBindingSource.ResetCurrentItem()
+        PushBoundControls(Me, TasksBindingSource, True)
         btnSave.Enabled = False
     End Sub
 
     Private Sub lnkImportanceHigh_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkImportanceHigh.LinkClicked
         ' These values must match the importance keys loaded from tblImportance for the selection
         ' to show.
-        cbxImportance.SelectedValue = 2
+        cbxImportance.SelectedValue = CByte(2)
         btnSave.Enabled = True
     End Sub
 
     Private Sub lnkImportanceMed_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkImportanceMed.LinkClicked
-        cbxImportance.SelectedValue = 1
+        cbxImportance.SelectedValue = CByte(1)
         btnSave.Enabled = True
     End Sub
 
     Private Sub lnkImportanceLow_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkImportanceLow.LinkClicked
-        cbxImportance.SelectedValue = 0
+        cbxImportance.SelectedValue = CByte(0)
         btnSave.Enabled = True
     End Sub
 

@@ -259,6 +259,8 @@ Partial Public Class frmEditTask
   Private Function SaveChanges() As Boolean
 
     If ValidateChanges() Then
+      Dim drvShown As DataRowView = TasksBindingSource.Current
+      drvShown.Row.BeginEdit() ' held in edit until EndEdit, so no value the save writes re-sorts it away
       ' Writes the pickers to the row before the update. An unchecked picker stores null.
       SaveDates()
       If txtRepeatDate.Text = "" Then
@@ -268,8 +270,11 @@ Partial Public Class frmEditTask
       End If
       Try
         ' Pushes pending bound edits into the row. Without this, Update would miss them.
+        PushBoundControls(Me, TasksBindingSource)
         TasksBindingSource.EndEdit()
         TasksTableAdapter.Update(Me.TaskDBDataSet)
+        ' EndEdit can re-sort the list; the task shown stays current, so no later save writes into another.
+        TasksBindingSource.Position = TasksBindingSource.IndexOf(drvShown)
         ' The only assignment in this form; it is set after any successful save and never cleared
         ' here.
         bDirty = True

@@ -70,6 +70,7 @@ Public Class frmEditTaskCategory
 
     Private Sub bniUndo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bniUndo.Click
         TblCategoriesTasksBindingSource.ResetCurrentItem()
+        PushBoundControls(Me, TblCategoriesTasksBindingSource, True)
         btnSave.Enabled = False
     End Sub
 
@@ -155,9 +156,13 @@ Public Class frmEditTaskCategory
 
     Private Function SaveChanges() As Boolean
         If ValidateChanges() Then
+            Dim drvShown As DataRowView = TblCategoriesTasksBindingSource.Current
+            drvShown.Row.BeginEdit() ' as in frmEditTask
             Try
+                PushBoundControls(Me, TblCategoriesTasksBindingSource)
                 TblCategoriesTasksBindingSource.EndEdit()
                 TblCategoriesTasksTableAdapter.Update(Me.TaskDBDataSet)
+                TblCategoriesTasksBindingSource.Position = TblCategoriesTasksBindingSource.IndexOf(drvShown) ' as in frmEditTask
                 Me.bDirty = True
                 UnmodifyControls()
                 btnSave.Enabled = False

@@ -140,4 +140,17 @@ Module mdlEditForms
     End Sub
 #End Region
 
+#Region " Bound Controls "
+    ''' <summary>
+    ''' Writes every control bound to the binding source into its current row, as .NET's EndEdit
+    ''' does before a save, or with bRead shows the row in them again, as its ResetCurrentItem
+    ''' does. Mono's do neither; there only a control's own validation writes its value.
+    ''' </summary>
+    Public Sub PushBoundControls(ByVal frm As Form, ByVal bsBindingSource As BindingSource, Optional ByVal bRead As Boolean = False)
+        For Each bBinding As Binding In frm.BindingContext(bsBindingSource).Bindings
+            If bRead Then bBinding.ReadValue() Else bBinding.WriteValue()
+        Next
+    End Sub
+#End Region
+
 End Module

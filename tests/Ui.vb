@@ -108,6 +108,15 @@ Public Module Clicks
         Ui.Pump()
     End Sub
 
+    ''' <summary>A left click at a spot of a control, which takes the focus first, as a user's does.</summary>
+    Public Sub Press(ByVal control As Control, ByVal x As Integer, ByVal y As Integer)
+        control.Focus()
+        Dim m As New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)
+        For Each name In {"OnMouseDown", "OnMouseUp"}
+            GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {m})
+        Next
+    End Sub
+
     ''' <summary>A menu item's click, as its menu reports it when shown (Mono reports it only then).</summary>
     Public Sub ClickItem(ByVal item As ToolStripItem)
         item.PerformClick()
