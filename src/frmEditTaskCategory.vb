@@ -193,9 +193,12 @@ Public Class frmEditTaskCategory
             Dim drvCtgry As DataRowView = Me.TblCategoriesTasksBindingSource.Current
             Dim rowCtgry As TaskDBDataSet.tblCategoriesTasksRow = drvCtgry.Row
             If Me.TaskDBDataSet.tblCategoriesTasks.Compute("Count(CtgryID)", "Ctgry='" + Replace(Me.txtCategory.Text, "'", "''") + "' and CtgryID<>" + CStr(rowCtgry.CtgryID)) > 0 Then
-                If MsgBox("This title already exists so '" + rowCtgry.Ctgry + "' will be merged into '" + Me.txtCategory.Text + "'.  Continue?", MsgBoxStyle.Question + MsgBoxStyle.OkCancel + MsgBoxStyle.Critical, "Merge Task Categories") = MsgBoxResult.Ok Then
+                ' The saved name: the typed one may already stand in the row.
+                Dim sOldCtgry As String = rowCtgry("Ctgry", If(rowCtgry.HasVersion(DataRowVersion.Original), DataRowVersion.Original, DataRowVersion.Default))
+                If MsgBox("This title already exists so '" + sOldCtgry + "' will be merged into '" + Me.txtCategory.Text + "'.  Continue?", MsgBoxStyle.Question + MsgBoxStyle.OkCancel + MsgBoxStyle.Critical, "Merge Task Categories") = MsgBoxResult.Ok Then
                     'update existing tasks with new category
-                    Dim rowsTask As DataRow() = frmMain.TaskDBDataSet.Tasks.Select("Ctgry='" + Replace(rowCtgry.Ctgry, "'", "''") + "'")
+                    frmMain.TasksTableAdapter.Fill(frmMain.TaskDBDataSet.Tasks) ' as in frmFindCategoriesTasks
+                    Dim rowsTask As DataRow() = frmMain.TaskDBDataSet.Tasks.Select("Ctgry='" + Replace(sOldCtgry, "'", "''") + "'")
                     For i As Integer = 0 To rowsTask.Length - 1
                         Dim rowTask As TaskDBDataSet.TasksRow = rowsTask(i)
                         rowTask.Ctgry = Me.txtCategory.Text

@@ -61,17 +61,27 @@ Public Class frmFindCategoriesTasks
         ElseIf TaskDBDataSet.tblCategoriesTasks.Compute("Count(CtgryID)", "Ctgry='" & Replace(e.FormattedValue, "'", "''") & "' and CtgryID<>" & SelectRow.CtgryID) > 0 Then
             If MsgBox("This title already exists so '" & SelectRow.Ctgry & "' will be merged into '" & e.FormattedValue & "'.  Continue?", MsgBoxStyle.Critical + MsgBoxStyle.OkCancel + MsgBoxStyle.Question, "Merge Task Categories") = MsgBoxResult.Ok Then
                 ' Set Existing Title in tasks table to the new title
+                frmMain.TasksTableAdapter.Fill(frmMain.TaskDBDataSet.Tasks) ' the tasks as saved now, so no old copy is written back
                 dataRows = frmMain.TaskDBDataSet.Tasks.Select("Ctgry='" & Replace(SelectRow.Ctgry, "'", "''") & "'")
                 For iLoop = 0 To dataRows.Length - 1
                     TaskRow = CType(dataRows(iLoop), TaskDBDataSet.TasksRow)
                     TaskRow.Ctgry = e.FormattedValue
                 Next
                 frmMain.TasksTableAdapter.Update(frmMain.TaskDBDataSet)
+                ' The grid's edit is cancelled, so the typed name is written nowhere, and the
+                ' duplicate goes once the grid has ended it.
+                dgvCategories.CancelEdit()
+                e.Cancel = True
+                BeginInvoke(Sub()
                 ' Remove the duplicate
                 TblCategoriesTasksBindingSource.CancelEdit()
-                TblCategoriesTasksBindingSource.RemoveCurrent()
-                Call UpdateCategoriesTasksTable(TblCategoriesTasksBindingSource, TblCategoriesTasksTableAdapter, TaskDBDataSet)
+                SelectRow.Delete() ' the grid may have moved on to another row
+                TblCategoriesTasksTableAdapter.Update(TaskDBDataSet)
+                ' The edit has ended, so the grid is handed the list's changes now (HoldListChangesWhileEditing).
+                TblCategoriesTasksBindingSource.RaiseListChangedEvents = True
+                TblCategoriesTasksBindingSource.ResetBindings(False)
                 Call UpdateForms()
+                            End Sub)
             Else
                 dgvCategories.Rows(e.RowIndex).ErrorText = "Title already exists.  Enter a different title."
                 e.Cancel = True
