@@ -137,7 +137,7 @@ Public Class frmExportTasks
     ''' All four stages share this handler, and each reports a percent from 0 to 100.
     ''' </summary>
     Private Sub ProgressChanged(sender As Object, e As System.ComponentModel.ProgressChangedEventArgs) Handles bwExportTasks1.ProgressChanged, bwExportTasks2.ProgressChanged, bwExportTasks3.ProgressChanged, bwExportTasks4.ProgressChanged
-        DraroRel.frmMain.sspStatus.Value = e.ProgressPercentage
+        DraroRel.frmMain.sspStatus.Value = CInt(e.ProgressPercentage * DraroRel.frmMain.sspStatus.Maximum / 100)
     End Sub
 
     ''' <summary>
@@ -149,9 +149,11 @@ Public Class frmExportTasks
         Dim iCount As Integer = TTasksExportTableAdapter.GetData.Rows.Count
 
         'set initial value for progress indicator
+        Invoke(Sub() ' the main window on the screen's thread, not a new one on the worker's
         DraroRel.frmMain.sspStatus.Value = 0
         DraroRel.frmMain.sspStatus.Minimum = 0
         DraroRel.frmMain.sspStatus.Maximum = iCount
+               End Sub)
 
         'check if any rows exist
         If iCount > 0 Then
@@ -185,7 +187,7 @@ Public Class frmExportTasks
                 TTasksExportTableAdapter.Fill(Me.TaskDBDataSet.tTasksExport)
             Catch ex As Exception
                 'inform the user that the save was not completed successfully
-                MsgBox("Any changes were not saved.  " & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Changes Not Saved")
+                Invoke(Sub() MsgBox("Any changes were not saved.  " & ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, "Changes Not Saved"))
             End Try
         End If
     End Sub
@@ -231,9 +233,11 @@ Public Class frmExportTasks
         Dim iCount As Integer = TasksTableAdapter.GetDataExport.Rows.Count
 
         'set initial value for progress indicator
+        Invoke(Sub() ' the main window on the screen's thread, not a new one on the worker's
         DraroRel.frmMain.sspStatus.Value = 0
         DraroRel.frmMain.sspStatus.Minimum = 0
         DraroRel.frmMain.sspStatus.Maximum = iCount
+               End Sub)
 
         'find tasks to export
         Dim iRow As Integer
@@ -324,12 +328,14 @@ Public Class frmExportTasks
             iCount = olkFldr.Items.Count
 
             'set initial value for progress indicator
+            Invoke(Sub() ' the main window on the screen's thread, not a new one on the worker's
             DraroRel.frmMain.sspStatus.Value = 0
             DraroRel.frmMain.sspStatus.Minimum = 0
             DraroRel.frmMain.sspStatus.Maximum = iCount
+                   End Sub)
         Catch ex As Exception
-            MsgBox("The following error occurred.  Make sure Microsoft Outlook is installed, and try again." & vbNewLine & _
-                   vbNewLine & ex.Message, MsgBoxStyle.Critical, "Error While Exporting")
+            Invoke(Sub() MsgBox("The following error occurred.  Make sure Microsoft Outlook is installed, and try again." & vbNewLine & _
+                   vbNewLine & ex.Message, MsgBoxStyle.Critical, "Error While Exporting"))
             bwExportTasks3.CancelAsync()
         End Try
     End Sub
@@ -392,9 +398,11 @@ Public Class frmExportTasks
             iCount = TasksTableAdapter.GetDataExport.Rows.Count
 
             'set initial value for progress indicator
+            Invoke(Sub() ' the main window on the screen's thread, not a new one on the worker's
             DraroRel.frmMain.sspStatus.Value = 0
             DraroRel.frmMain.sspStatus.Minimum = 0
             DraroRel.frmMain.sspStatus.Maximum = iCount
+                   End Sub)
 
             'update Tasks in Outlook
             For Each rwTaskRow As TaskDBDataSet.TasksRow In TasksTableAdapter.GetDataExport.Rows
@@ -409,10 +417,10 @@ Public Class frmExportTasks
                 iRow += 1
             Next
             'save the Outlook ids and times written into the tasks
-            TasksTableAdapter.Update(Me.TaskDBDataSet.Tasks)
+            Invoke(Sub() TasksTableAdapter.Update(Me.TaskDBDataSet.Tasks))
         Catch ex As Exception
-            MsgBox("The following error occurred.  Make sure Microsoft Outlook is installed, and try again." & vbNewLine & _
-                   vbNewLine & ex.Message, MsgBoxStyle.Critical, "Error While Exporting")
+            Invoke(Sub() MsgBox("The following error occurred.  Make sure Microsoft Outlook is installed, and try again." & vbNewLine & _
+                   vbNewLine & ex.Message, MsgBoxStyle.Critical, "Error While Exporting"))
             bwExportTasks4.CancelAsync()
         End Try
     End Sub
@@ -578,6 +586,7 @@ Public Class frmExportTasks
     ''' task cannot be found, are added as new tasks.
     ''' </summary>
     Private Sub UpdateAddTaskInOutlook(ByVal oldTasksRow As TaskDBDataSet.TasksRow)
+        If InvokeRequired Then Invoke(Sub() UpdateAddTaskInOutlook(oldTasksRow)) : Exit Sub ' from the worker: the bound tasks change on the screen's thread
         'Exports new tasks to the MS Outlook
 
         If Not oldTasksRow.IsTaskIDOutlkNull Then

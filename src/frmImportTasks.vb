@@ -161,7 +161,7 @@ Public Class frmImportTasks
         'the progress bar has changed...change the value in the status strip
 
         'convert to percent complete
-        frmMain.sspStatus.Value = CInt(e.ProgressPercentage)
+        frmMain.sspStatus.Value = CInt(e.ProgressPercentage * frmMain.sspStatus.Maximum / 100)
 
     End Sub
 
@@ -173,9 +173,11 @@ Public Class frmImportTasks
         Dim iRowsCount As Integer = TTasksImportTableAdapter.GetData().Rows.Count()
 
         'initialize progress bar properties
+        Invoke(Sub() ' the main window on the screen's thread, not a new one on the worker's
         frmMain.sspStatus.Value = 0
         frmMain.sspStatus.Minimum = 0
         frmMain.sspStatus.Maximum = iRowsCount
+               End Sub)
 
         'confirm there are rows to process
         If iRowsCount > 0 Then
@@ -281,9 +283,11 @@ Public Class frmImportTasks
             iRowsCount = oFolder.Items.Count
 
             'set progress bar
+            Invoke(Sub() ' the main window on the screen's thread, not a new one on the worker's
             frmMain.sspStatus.Value = 0
             frmMain.sspStatus.Minimum = 0
             frmMain.sspStatus.Maximum = iRowsCount
+                   End Sub)
 
             If iRowsCount > 0 Then
 
@@ -325,8 +329,8 @@ Public Class frmImportTasks
             End If
 
         Catch ex As Exception
-            MsgBox("The following error occurred.  Make sure Microsoft Outlook is installed, and try again.", _
-                   vbCritical, "Error While Importing")
+            Invoke(Sub() MsgBox("The following error occurred.  Make sure Microsoft Outlook is installed, and try again.", _
+                   vbCritical, "Error While Importing"))
             bwImportTasks2.CancelAsync()
         End Try
 
@@ -387,9 +391,11 @@ Public Class frmImportTasks
         Dim iCurrRow As Integer
 
         'set progress bar
+        Invoke(Sub() ' the main window on the screen's thread, not a new one on the worker's
         frmMain.sspStatus.Value = 0
         frmMain.sspStatus.Minimum = 0
         frmMain.sspStatus.Maximum = iRowsCount
+               End Sub)
 
         If iRowsCount >= 1 Then
             For Each OldTasksRow As TaskDBDataSet.tTasksImportRow In TTasksImportTableAdapter.GetDataUpdateTasks.Rows
@@ -481,9 +487,11 @@ Public Class frmImportTasks
         Dim iCurrRow As Integer
 
         'set progress bar
+        Invoke(Sub() ' the main window on the screen's thread, not a new one on the worker's
         frmMain.sspStatus.Value = 0
         frmMain.sspStatus.Minimum = 0
         frmMain.sspStatus.Maximum = iRowsCount
+               End Sub)
 
         If iRowsCount >= 1 Then
             For Each OldTasksRow As TaskDBDataSet.tTasksImportRow In TTasksImportTableAdapter.GetDataAddTasks.Rows
@@ -567,6 +575,7 @@ Public Class frmImportTasks
 #Region "Main Form Updates"
 
     Public Sub LoadData()
+        If InvokeRequired Then Invoke(Sub() LoadData()) : Exit Sub ' from a worker: the bound tables and the screen change on its own thread
         Dim bTTasksImportFound As Boolean
         Dim lUpdatePKIDRow As Long = -1
         Dim iCurrColumn As Integer = -1
@@ -617,6 +626,7 @@ Public Class frmImportTasks
     End Sub
 
     Private Sub UpdateDatabase()
+        If InvokeRequired Then Invoke(Sub() UpdateDatabase()) : Exit Sub ' from a worker: the bound tables and the screen change on its own thread
         'saves all data to database
         Try
             Me.TTasksImportTableAdapter.Update(Me.TaskDBDataSet)
@@ -710,6 +720,7 @@ Public Class frmImportTasks
     End Sub
 
     Private Sub UpdateTaskFromOutlook(oldTasksRow As TaskDBDataSet.tTasksImportRow)
+        If InvokeRequired Then Invoke(Sub() UpdateTaskFromOutlook(oldTasksRow)) : Exit Sub ' from a worker: the bound tables and the screen change on its own thread
         'change existing row in Tasks
         Dim aRows() As DataRow
 
@@ -804,6 +815,7 @@ Public Class frmImportTasks
     End Sub
 
     Private Sub AddTaskFromOutlook(oldTasksRow As TaskDBDataSet.tTasksImportRow)
+        If InvokeRequired Then Invoke(Sub() AddTaskFromOutlook(oldTasksRow)) : Exit Sub ' from a worker: the bound tables and the screen change on its own thread
         'add new rows to Tasks
         Dim row As TaskDBDataSet.TasksRow = Me.TaskDBDataSet.Tasks.NewTasksRow
 

@@ -82,6 +82,21 @@ Public Class OutlookTests
     End Sub
 
     <Fact>
+    Public Sub ImportFromAnEmptyFolderSaysThereIsNothingToImport()
+        Ui.Run(Sub()
+                   StartMain()
+                   Forms.frmMain.tsbImportTasks.PerformClick()
+                   Dim import = Forms.frmImportTasks
+                   import.btnImport.PerformClick()
+                   ' The confirmation, then the chain's last word.
+                   Ui.WaitFor(Function() import.btnImport.Enabled AndAlso Ui.Messages.Count = 2, 60)
+                   import.Close()
+               End Sub)
+        Assert.Equal("There are no tasks in Outlook to import.", Ui.Messages.Last())
+        Assert.Equal(0, New TasksTableAdapter().GetData().Count)
+    End Sub
+
+    <Fact>
     Public Sub ExportWritesTheSelectedTasksAndASecondExportUpdatesThem()
         TestDb.AddTask("Paint fence", Sub(r)
                                           r.PlanDate = Today.AddDays(3)
