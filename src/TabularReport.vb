@@ -42,6 +42,7 @@ Public Class TabularReport
             y += headerFont.GetHeight(100) * scale
             e.Graphics.ResetTransform()
             e.Graphics.DrawLine(Pens.Black, bounds.Left, y, bounds.Right, y)
+            y += headerFont.GetHeight(100) * scale / 3 ' the rows begin clear of the rule
             e.Graphics.ScaleTransform(scale, scale)
             Dim lineHeight As Single = rowFont.GetHeight(100) * scale
             Do While _row < DataTable.Rows.Count AndAlso y + lineHeight <= bounds.Bottom

@@ -98,7 +98,7 @@ Public Class frmAdvanceTasksPlanDates
         If iRow >= 0 Then dgvTasks.CurrentCell = dgvTasks(dgvTasks.CurrentCell.ColumnIndex, iRow)
     End Sub
 
-    Private Sub csTasks_ItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles csTasks.ItemClicked, csiTaskExcel.DropDownItemClicked
+    Private Sub csTasks_ItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles csTasks.ItemClicked, csiTaskExcel.DropDownItemClicked, ToolStripMenuItem3.DropDownItemClicked
         Select Case e.ClickedItem.Name
             ' Info and Edit save pending changes and fill those forms before the shared handler
             ' opens them.

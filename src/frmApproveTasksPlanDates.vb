@@ -124,7 +124,7 @@ Public Class frmApproveTasksPlanDates
     End Sub
 
     Private Sub csTasks_ItemClicked(ByVal sender As Object, ByVal e As ToolStripItemClickedEventArgs) _
-            Handles csiTaskExcel.DropDownItemClicked, csTasks.ItemClicked
+            Handles csiTaskExcel.DropDownItemClicked, csTasks.ItemClicked, ToolStripMenuItem3.DropDownItemClicked
         ' Info and Edit need pending changes saved and the helper forms refilled before the shared
         ' handler opens them.
         If (e.ClickedItem.Name = "csiTaskInfo") Or (e.ClickedItem.Name = "csiTaskEdit") Then

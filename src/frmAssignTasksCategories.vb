@@ -107,7 +107,7 @@ Public Class frmAssignTasksCategories
         End Try
     End Sub
 
-    Private Sub csTasks_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles csTasks.ItemClicked, csiTaskExcel.DropDownItemClicked
+    Private Sub csTasks_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles csTasks.ItemClicked, csiTaskExcel.DropDownItemClicked, ToolStripMenuItem3.DropDownItemClicked
         Select Case e.ClickedItem.Name
             ' Pending edits are saved first so the info and edit forms show them.
             Case "csiTaskInfo", "csiTaskEdit"

@@ -153,7 +153,7 @@ Public Class frmAssignTasksDueDates
 
     End Sub
 
-    Private Sub csTasks_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles csTasks.ItemClicked, csiTaskExcel.DropDownItemClicked
+    Private Sub csTasks_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles csTasks.ItemClicked, csiTaskExcel.DropDownItemClicked, ToolStripMenuItem3.DropDownItemClicked
 
         'Save any row edits when leaving the row
         If {"csiTaskInfo", "csiTaskEdit"}.Contains(e.ClickedItem.Name) Then

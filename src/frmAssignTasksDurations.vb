@@ -184,7 +184,7 @@ Public Class frmAssignTasksDurations
 
 #Region " Context menu clicked "
 
-    Private Sub csTasks_ItemClicked(sender As Object, e As ToolStripItemClickedEventArgs) Handles csTasks.ItemClicked, csiTaskExcel.DropDownItemClicked
+    Private Sub csTasks_ItemClicked(sender As Object, e As ToolStripItemClickedEventArgs) Handles csTasks.ItemClicked, csiTaskExcel.DropDownItemClicked, ToolStripMenuItem3.DropDownItemClicked
         'I want to load data into forms before I click a context menu item so the end result of the
         'command shows in a form for the user.
         If e.ClickedItem.Name = "csiTaskInfo" Or e.ClickedItem.Name = "csiTaskEdit" Then

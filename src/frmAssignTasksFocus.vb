@@ -112,7 +112,7 @@ Public Class frmAssignTasksFocus
     End Sub
 #End Region
 #Region "Functions Tasks"
-    Private Sub csTasks_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles csTasks.ItemClicked, csiTaskExcel.DropDownItemClicked
+    Private Sub csTasks_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles csTasks.ItemClicked, csiTaskExcel.DropDownItemClicked, ToolStripMenuItem3.DropDownItemClicked
         'determines which data grid this context menu was opened from
         Dim sDgv As String = dgv.Name
         Select Case sDgv

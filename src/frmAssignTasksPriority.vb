@@ -131,7 +131,7 @@ Public Class frmAssignTasksPriority
     ''' <summary>
     ''' Checks which context menu item was clicked and executes the appropriate procedure.
     ''' </summary> 
-    Private Sub csTasks_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles csTasks.ItemClicked, csiTaskExcel.DropDownItemClicked
+    Private Sub csTasks_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles csTasks.ItemClicked, csiTaskExcel.DropDownItemClicked, ToolStripMenuItem3.DropDownItemClicked
         Select Case e.ClickedItem.Name
             ' Info and Edit must save and refresh the other forms before the shared handler opens
             ' them, or they show stale rows.

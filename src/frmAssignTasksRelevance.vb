@@ -109,7 +109,7 @@ Public Class frmAssignTasksRelevance
     ''' The Excel submenu items are routed here too, because dropdown clicks do not raise
     ''' ItemClicked on csTasks.
     ''' </summary>
-    Private Sub csTasks_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles csTasks.ItemClicked, csiTaskExcel.DropDownItemClicked
+    Private Sub csTasks_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles csTasks.ItemClicked, csiTaskExcel.DropDownItemClicked, ToolStripMenuItem3.DropDownItemClicked
         Select Case e.ClickedItem.Name
             Case "csiTaskInfo", "csiTaskEdit"
                 ' Info and Edit save pending changes and refill the other forms before the shared

@@ -125,7 +125,7 @@ Public Class frmAssignTasksUrgency
 #End Region
 
     ' Context menu items clicked
-    Private Sub csTasks_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles csTasks.ItemClicked, csiTaskExcel.DropDownItemClicked
+    Private Sub csTasks_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles csTasks.ItemClicked, csiTaskExcel.DropDownItemClicked, ToolStripMenuItem3.DropDownItemClicked
         ' Info and Edit first save changes and refresh the other forms. Every item, including the
         ' Excel drop-down entries, then goes to the shared handler.
         Select Case e.ClickedItem.Name

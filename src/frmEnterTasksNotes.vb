@@ -101,7 +101,7 @@ Public Class frmEnterTasksNotes
     ''' The Excel submenu items raise DropDownItemClicked on csiTaskExcel rather than ItemClicked on
     ''' csTasks, so both are handled here.
     ''' </summary>
-    Private Sub csTasks_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles csTasks.ItemClicked, csiTaskExcel.DropDownItemClicked
+    Private Sub csTasks_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles csTasks.ItemClicked, csiTaskExcel.DropDownItemClicked, ToolStripMenuItem3.DropDownItemClicked
         Select Case e.ClickedItem.Name
             ' Info and Edit open other forms, so pending changes are saved and those forms
             ' reloaded first.

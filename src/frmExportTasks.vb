@@ -79,7 +79,7 @@ Public Class frmExportTasks
     ''' <summary>
     ''' Handles clicks from both the main context menu and the Excel submenu.
     ''' </summary>
-    Private Sub csTasks_ItemClicked(sender As Object, e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles csTasks.ItemClicked, csiTaskExcel.DropDownItemClicked
+    Private Sub csTasks_ItemClicked(sender As Object, e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles csTasks.ItemClicked, csiTaskExcel.DropDownItemClicked, ToolStripMenuItem3.DropDownItemClicked
         Select Case e.ClickedItem.Name
             Case "csiTaskInfo", "csiTaskEdit"
                 'update table

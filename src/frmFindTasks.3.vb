@@ -430,7 +430,7 @@ Partial Public Class frmFindTasks
 
 #Region " Tasks Contex Strip Menu Procedures & Functions "
 
-  Private Sub csTasks_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles csTasks.ItemClicked, csiTaskPreview.DropDownItemClicked, csiTaskPrint.DropDownItemClicked, csiTaskExcel.DropDownItemClicked
+  Private Sub csTasks_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles csTasks.ItemClicked, csiTaskPreview.DropDownItemClicked, csiTaskPrint.DropDownItemClicked, csiTaskExcel.DropDownItemClicked, ToolStripMenuItem3.DropDownItemClicked
     'Parameters:  None
     'Purpose:  Provides the menu interface to the user
     'Returns:  Nothing

@@ -322,7 +322,7 @@ Partial Class frmImportTasks
         '
         'DsplyLngRcrngPlan
         '
-        Me.DsplyLngRcrngPlan.DataPropertyName = "DsplyLngRcrngPlan"
+        Me.DsplyLngRcrngPlan.DataPropertyName = "DsplyRcrngPlan"
         Me.DsplyLngRcrngPlan.HeaderText = "Repeat Pattern"
         Me.DsplyLngRcrngPlan.Name = "DsplyLngRcrngPlan"
         Me.DsplyLngRcrngPlan.ReadOnly = True

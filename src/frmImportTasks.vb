@@ -84,7 +84,7 @@ Public Class frmImportTasks
 
     End Sub
 
-    Private Sub csTasks_ItemClicked(sender As Object, e As ToolStripItemClickedEventArgs) Handles csTasks.ItemClicked, csiTaskExcel.DropDownItemClicked
+    Private Sub csTasks_ItemClicked(sender As Object, e As ToolStripItemClickedEventArgs) Handles csTasks.ItemClicked, csiTaskExcel.DropDownItemClicked, ToolStripMenuItem3.DropDownItemClicked
         'a task context menu item was clicked
         'load edit and info forms upon button click
         Select Case e.ClickedItem.Name.ToString

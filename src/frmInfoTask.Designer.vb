@@ -633,7 +633,7 @@ Partial Class frmInfoTask
         '
         'TextBox3
         '
-        Me.TextBox3.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.TasksBindingSource, "TimeUpdtd", True))
+        Me.TextBox3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TasksBindingSource, "TimeUpdtd", True))
         Me.TextBox3.Font = New System.Drawing.Font("Georgia", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TextBox3.Location = New System.Drawing.Point(113, 50)
         Me.TextBox3.Name = "TextBox3"
@@ -643,7 +643,7 @@ Partial Class frmInfoTask
         '
         'TextBox2
         '
-        Me.TextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.TasksBindingSource, "TimeMdfd", True))
+        Me.TextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TasksBindingSource, "TimeMdfd", True))
         Me.TextBox2.Font = New System.Drawing.Font("Georgia", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TextBox2.Location = New System.Drawing.Point(113, 78)
         Me.TextBox2.Name = "TextBox2"
@@ -653,7 +653,7 @@ Partial Class frmInfoTask
         '
         'TextBox1
         '
-        Me.TextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Tag", Me.TasksBindingSource, "TimeAdded", True))
+        Me.TextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TasksBindingSource, "TimeAdded", True))
         Me.TextBox1.Font = New System.Drawing.Font("Georgia", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TextBox1.Location = New System.Drawing.Point(113, 22)
         Me.TextBox1.Name = "TextBox1"

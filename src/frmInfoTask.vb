@@ -1,6 +1,6 @@
 Public Class frmInfoTask
 
-    Private Sub txtTitle_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtTitle_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTitle.TextChanged
         Me.Text = "Edit Task: " & Me.txtTitle.Text
     End Sub
 

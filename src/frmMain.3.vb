@@ -287,8 +287,9 @@ Partial Public Class frmMain
                 frmAssignTasksPlanDates.Close()
             ' Any form not listed here falls through to working on tasks, and that form is closed.
             Case Else
+                Dim frmNextFrom As Form = ActiveMdiChild ' before Work on tasks becomes the active one
                 OpenForm(frmWorkOnTasks, Me)
-                ActiveMdiChild.Close()
+                frmNextFrom.Close()
         End Select
 
     End Sub

@@ -7,19 +7,15 @@ Partial Public Class frmOrganize
 
     ''' <summary>
     ''' The designer leaves Tag as "", which If Me.Tag cannot read, so it is set to False first.
+    ''' The hub counts again each time it comes to the front, as a step may change tasks without
+    ''' calling UpdateForms: Mono raises an MDI child's Activated only now and then, but its
+    ''' parent's MdiChildActivate each time.
     ''' </summary>
     Private Sub frmOrganize_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         Call LoadForm(Me)
         Me.Tag = False
         LoadCounts()
-    End Sub
-
-    ''' <summary>
-    ''' Counts again when a step screen has changed tasks (UpdateForms set Tag to True). Under
-    ''' Mono an MDI child can be activated before its Load, while Tag is still "".
-    ''' </summary>
-    Private Sub frmOrganize_Activated(sender As Object, e As System.EventArgs) Handles Me.Activated
-        If True.Equals(Me.Tag) Then LoadCounts()
+        AddHandler frmMain.MdiChildActivate, Sub() If frmMain.ActiveMdiChild Is Me Then LoadCounts()
     End Sub
 
     Private Sub LoadCounts()

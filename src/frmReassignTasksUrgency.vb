@@ -131,7 +131,7 @@ Public Class frmReassignTasksUrgency
     ''' Also handles the Excel submenu, because its items raise DropDownItemClicked on csiTaskExcel
     ''' rather than ItemClicked on csTasks.
     ''' </summary>
-    Private Sub csTasks_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles csTasks.ItemClicked, csiTaskExcel.DropDownItemClicked
+    Private Sub csTasks_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles csTasks.ItemClicked, csiTaskExcel.DropDownItemClicked, ToolStripMenuItem3.DropDownItemClicked
         ' Make sure changes to the dataset/table are committed/updated before running the Info/Edit commands
         Select Case e.ClickedItem.Name
             ' Saves pending changes and refills the edit and info forms before

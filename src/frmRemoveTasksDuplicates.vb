@@ -142,7 +142,7 @@ Public Class frmRemoveTasksDuplicates
         Me.TasksTableAdapter.FillActive(Me.TaskDBDataSet.Tasks)
         Me.TaskDBDataSet.TasksTitles.Clear()
         If chkSummaryTasksLeft.Checked Then Me.TaskDBDataSet.TasksTitles.Merge(TasksTitlesTableAdapter.GetDataDuplicates())
-        If chkSummaryTasksOrganized.Checked Then Me.TaskDBDataSet.TasksTitles.Merge(TasksTitlesTableAdapter.GetData().Select("TaskCnt = 1").CopyToDataTable())
+        If chkSummaryTasksOrganized.Checked Then Array.ForEach(TasksTitlesTableAdapter.GetData().Select("TaskCnt = 1"), AddressOf Me.TaskDBDataSet.TasksTitles.ImportRow)
 
         'Restore title selection
         If sOriginalTitle IsNot Nothing AndAlso TasksTitlesBindingSource.Find("Ttl", sOriginalTitle) >= 0 Then TasksTitlesBindingSource.Position = TasksTitlesBindingSource.Find("Ttl", sOriginalTitle)

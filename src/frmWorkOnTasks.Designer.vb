@@ -371,7 +371,7 @@ Partial Class frmWorkOnTasks
         'DsplyLngRcrngPlan
         '
         Me.DsplyLngRcrngPlan.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.None
-        Me.DsplyLngRcrngPlan.DataPropertyName = "DsplyLngRcrngPlan"
+        Me.DsplyLngRcrngPlan.DataPropertyName = "DsplyRcrngPlan"
         Me.DsplyLngRcrngPlan.HeaderText = "Repeat Pattern"
         Me.DsplyLngRcrngPlan.Name = "DsplyLngRcrngPlan"
         Me.DsplyLngRcrngPlan.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable

@@ -126,7 +126,7 @@ Public Class frmWorkOnTasks
         LoadData()
     End Sub
 
-    Private Sub csTasks_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles csTasks.ItemClicked, csiTaskExcel.DropDownItemClicked
+    Private Sub csTasks_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles csTasks.ItemClicked, csiTaskExcel.DropDownItemClicked, ToolStripMenuItem3.DropDownItemClicked
 
         ' update the data set to save any new data so that next time we load it has it
         If e.ClickedItem.Name = "csiTaskInfo" OrElse e.ClickedItem.Name = "csiTaskEdit" Then

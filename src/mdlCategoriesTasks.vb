@@ -157,6 +157,7 @@ Module mdlCategoriesTasks
                                        ByVal sHeaderText As String)
         PrePrintListTaskCategories(dgv, taTableAdapter, sHeaderText)
 
+        DraroRel.frmPrintPreview.TabularReport1.PrintController = New Printing.StandardPrintController() ' as in mdlTasks
         DraroRel.frmPrintPreview.TabularReport1.Print()
     End Sub
 #End Region

@@ -732,6 +732,7 @@ LastPlanDateFound:
         PrePrintListTasks(dgv, taTableAdapter, sHeaderText)
         ' Prints from the report on the default frmPrintPreview instance without showing that
         ' form.
+        frmPrintPreview.TabularReport1.PrintController = New Printing.StandardPrintController() ' a preview leaves its own in place
         frmPrintPreview.TabularReport1.Print()
 
     End Sub

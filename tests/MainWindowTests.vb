@@ -53,6 +53,20 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub NextOnAScreenOutsideTheChainsGoesOnToWorkOnTasks()
+        Ui.Run(Sub()
+                   StartMain()
+                   Dim main = Forms.frmMain
+                   main.msiFindTaskCategories.PerformClick()
+                   Dim categories = Forms.frmFindCategoriesTasks
+                   main.tsbNext.PerformClick()
+                   Ui.Pump()
+                   Assert.True(categories.IsDisposed)
+                   Assert.Same(Forms.frmWorkOnTasks, main.ActiveMdiChild)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub CloseAllLeavesTheHomeScreen()
         Ui.Run(Sub()
                    StartMain()

@@ -46,4 +46,29 @@ Public Class OrganizeTests
                    Assert.Equal("2 tasks left", organize.lblCompletionCategories.Text)
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub HubCountsAgainWhenAStepGoesUpToIt()
+        TestDb.AddTask("Pay rent", Sub(r)
+                                       r.PlanDate = Today
+                                       r.TimeAdded = Today.AddDays(-1)
+                                   End Sub)
+        Ui.Run(Sub()
+                   StartMain()
+                   Forms.frmMain.tsbOrganize.PerformClick()
+                   WaitForCounts()
+                   Dim organize = Forms.frmOrganize
+                   Assert.Equal("1 tasks left", organize.lblCompletionRelevance.Text)
+                   ClickLink(organize.lnkCompletionRelevance)
+                   ' As a real run leaves it: the main window's active control still the hub, so
+                   ' Mono raises no Activated for it when it comes back to the front.
+                   Forms.frmMain.ActiveControl = organize
+                   SelectRow(Forms.frmAssignTasksRelevance.dgvTasks, 0)
+                   Forms.frmAssignTasksRelevance.btnTaskDue.PerformClick()
+                   Forms.frmMain.tsbUp.PerformClick()
+                   Ui.Pump()
+                   WaitForCounts()
+                   Assert.Equal("0 tasks left", organize.lblCompletionRelevance.Text)
+               End Sub)
+    End Sub
 End Class

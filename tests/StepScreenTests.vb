@@ -60,4 +60,18 @@ Public Class StepScreenTests
                    Assert.Equal(2, New TasksTableAdapter().GetData().Count)
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub DuplicatesListsOrganizedTitlesWhenNoTitleIsSingle()
+        For Each title In {"Call mom", "Call mom"}
+            TestDb.AddTask(title)
+        Next
+        Ui.Run(Sub()
+                   StartMain()
+                   Forms.frmMain.msiRemoveTaskDuplicates.PerformClick()
+                   Dim duplicates = Forms.frmRemoveTasksDuplicates
+                   duplicates.chkSummaryTasksOrganized.Checked = True
+                   Assert.Equal({"Call mom"}, TestDb.Titles(duplicates.dgvTitles))
+               End Sub)
+    End Sub
 End Class

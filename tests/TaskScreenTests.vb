@@ -49,6 +49,34 @@ Public Class TaskScreenTests
     End Sub
 
     <Fact>
+    Public Sub WorkOnImportanceMenuSetsTheSelectedTaskHigh()
+        TestDb.AddTask("Pay rent", Sub(r) r.PlanDate = Today)
+        Ui.Run(Sub()
+                   Open(Forms.frmMain.msiWorkOnTasks)
+                   SelectRow(Forms.frmWorkOnTasks.dgvTasks, 0)
+                   ClickItem(Forms.frmWorkOnTasks.csiTaskImportanceHigh)
+               End Sub)
+        Assert.Equal(CByte(DraroRel.taskpriorities.High), Saved("Pay rent").Imprtnc)
+    End Sub
+
+    <Fact>
+    Public Sub WorkOnShowsTheRepeatPattern()
+        TestDb.AddTask("Water plants", Sub(r)
+                                           r.PlanDate = Today
+                                           r.RcrngPlan = True
+                                           r.RcrngPlanType = DraroRel.recurtype.Daily
+                                           r.RcrngPlanIntrvl = 2
+                                           r.RcrngPlanStartDate = Today
+                                       End Sub)
+        Dim shown As String = Nothing
+        Ui.Run(Sub()
+                   Open(Forms.frmMain.msiWorkOnTasks)
+                   shown = CStr(Forms.frmWorkOnTasks.dgvTasks(Forms.frmWorkOnTasks.DsplyLngRcrngPlan.Index, 0).FormattedValue)
+               End Sub)
+        Assert.Equal("Every 2 days", shown)
+    End Sub
+
+    <Fact>
     Public Sub WorkOnSavesATitleTypedInTheGridAndListsItInItsNewPlace()
         TestDb.AddTask("Buy milk", Sub(r) r.PlanDate = Today)
         TestDb.AddTask("Call Ann", Sub(r) r.PlanDate = Today)
@@ -334,6 +362,7 @@ Public Class TaskScreenTests
                                       r.Nts = "washer" & vbCrLf & "spanner"
                                   End Sub)
         Dim shown As String = Nothing
+        Dim added As String = Nothing
         Dim editing As String = Nothing
         Ui.Run(Sub()
                    Open(Forms.frmMain.msiWorkOnTasks)
@@ -342,13 +371,17 @@ Public Class TaskScreenTests
                    screen.dgvTasks.CurrentCell = screen.dgvTasks(screen.dgcTaskTtl.Index, row)
                    Ui.OnDialog = Sub(info)
                                      shown = CType(info, DraroRel.frmInfoTask).txtTitle.Text & ", " & CType(info, DraroRel.frmInfoTask).lblNotesCount.Text
+                                     ' The caption names the task, and the System tab shows when it was added.
+                                     shown &= ", " & info.Text
+                                     added = CType(info, DraroRel.frmInfoTask).TextBox1.Text
                                      Ui.OnDialog = Sub(editor) editing = CType(editor, DraroRel.frmEditTask).txtTitle.Text
                                      CType(info, DraroRel.frmInfoTask).btnEdit.PerformClick()
                                  End Sub
                    ClickItem(screen.csiTaskInfo)
                    Assert.True(Forms.frmMain.Enabled AndAlso screen.btnTaskComplete.Enabled)
                End Sub)
-        Assert.Equal("Fix tap, 2 line(s)", shown)
+        Assert.Equal("Fix tap, 2 line(s), Edit Task: Fix tap", shown)
+        Assert.Equal(Today, CDate(added).Date)
         Assert.Equal("Fix tap", editing)
     End Sub
 End Class
