@@ -13,6 +13,14 @@ Namespace My
             If e.PropertyName = "FormBackColor" Then RaiseEvent FormBackColorChanged(Me, EventArgs.Empty)
         End Sub
 
+        ''' <summary>
+        ''' Mono's settings provider saves a setting still at its default as an empty value, which
+        ''' reads back as no colour; set once, the colour is saved as it is.
+        ''' </summary>
+        Private Sub MySettings_SettingsSaving(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.SettingsSaving
+            FormBackColor = FormBackColor
+        End Sub
+
     End Class
 
 End Namespace

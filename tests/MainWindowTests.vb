@@ -95,4 +95,19 @@ Public Class MainWindowTests
             DraroRel.My.MySettings.Default.FormBackColor = original
         End Try
     End Sub
+
+    <Fact>
+    Public Sub BackgroundColorLeftAtItsDefaultIsTheDefaultAfterAPlainExit()
+        Dim settings = DraroRel.My.MySettings.Default
+        ' As at a first start: nothing saved, so the colour is the setting's default.
+        settings.Reload()
+        settings.PropertyValues("FormBackColor").SerializedValue = Nothing
+        Ui.Run(Sub()
+                   StartMain()
+                   ' A plain exit saves the settings, and the next start reads them.
+                   Forms.frmMain.Close()
+               End Sub)
+        settings.Reload()
+        Assert.Equal(Color.Lavender, settings.FormBackColor)
+    End Sub
 End Class
