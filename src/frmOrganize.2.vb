@@ -6,20 +6,17 @@ Partial Public Class frmOrganize
 #Region "Load and counts"
 
     ''' <summary>
-    ''' The designer leaves Tag as "", which If Me.Tag cannot read, so it is set to False first.
     ''' The hub counts again each time it comes to the front, as a step may change tasks without
     ''' calling UpdateForms: Mono raises an MDI child's Activated only now and then, but its
     ''' parent's MdiChildActivate each time.
     ''' </summary>
     Private Sub frmOrganize_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         Call LoadForm(Me)
-        Me.Tag = False
         LoadCounts()
         AddHandler frmMain.MdiChildActivate, Sub() If frmMain.ActiveMdiChild Is Me Then LoadCounts()
     End Sub
 
     Private Sub LoadCounts()
-        Me.Tag = False
         If Not bwCompletion.IsBusy Then bwCompletion.RunWorkerAsync()
         If Not bwPreparation.IsBusy Then bwPreparation.RunWorkerAsync()
         If Not bwPlanning.IsBusy Then bwPlanning.RunWorkerAsync()
