@@ -306,14 +306,16 @@ Public Class frmExportTasks
     End Sub
 
     ''' <summary>
-    ''' Opens Outlook's default Tasks folder and sizes the progress bar from its item count. An
-    ''' Outlook failure here is shown as a message.
+    ''' Opens Outlook's default Tasks folder, sizes the progress bar from its item count and deletes
+    ''' each task that the export table does not hold with the same EntryID and title, clearing that
+    ''' EntryID from the tasks so stage 4 adds them again. An Outlook failure here is shown as a message.
     ''' </summary>
     Private Sub bwExportTasks3_DoWork(sender As System.Object, e As System.ComponentModel.DoWorkEventArgs) Handles bwExportTasks3.DoWork
         'create application & folder variables
         Dim olkApp As Outlook.Application
         Dim olkNmspc As Outlook.NameSpace
         Dim olkFldr As Outlook.MAPIFolder
+        Dim olkTsk As Outlook.TaskItem
         Dim iCount As Integer
 
         'starting a new instance of Outlook and NameSpace object
@@ -333,6 +335,23 @@ Public Class frmExportTasks
             DraroRel.frmMain.sspStatus.Minimum = 0
             DraroRel.frmMain.sspStatus.Maximum = iCount
                    End Sub)
+
+            'delete tasks not in the export list (Outlook items are indexed from 1; going from the last keeps the indexes valid)
+            Dim iRow As Integer
+            For iRow = iCount To 1 Step -1
+                'check if cancel button clicked
+                If bwExportTasks3.CancellationPending Then
+                    e.Cancel = True
+                    Exit Sub
+                End If
+                olkTsk = olkFldr.Items(iRow)
+                If Me.TaskDBDataSet.tTasksExport.Select("TaskIDOutlk='" & Replace(olkTsk.EntryID, "'", "''") & "' AND Ttl='" & Replace(olkTsk.Subject, "'", "''") & "'").Length = 0 Then
+                    ClearTaskOutlookInfo(olkTsk.EntryID)
+                    olkTsk.Delete()
+                End If
+                'report progress percent to user
+                bwExportTasks3.ReportProgress(Math.Round(100 * (iCount - iRow + 1) / iCount, 0))
+            Next
         Catch ex As Exception
             Invoke(Sub() MsgBox("The following error occurred.  Make sure Microsoft Outlook is installed, and try again." & vbNewLine & _
                    vbNewLine & ex.Message, MsgBoxStyle.Critical, "Error While Exporting"))
@@ -564,6 +583,7 @@ Public Class frmExportTasks
     ''' export treats those rows as not in Outlook. Single quotes are doubled for the Select filter.
     ''' </summary>
     Private Sub ClearTaskOutlookInfo(ByVal sEntryID As String)
+        If InvokeRequired Then Invoke(Sub() ClearTaskOutlookInfo(sEntryID)) : Exit Sub ' from the worker: the bound tasks change on the screen's thread
         'clears task information in tasks table to indicate it is not in outlook
         Dim TasksRow As TaskDBDataSet.TasksRow
         'get all rows

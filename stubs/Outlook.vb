@@ -258,6 +258,11 @@ Namespace Microsoft.Office.Interop.Outlook
             TaskStore.Save(Me)
             Saved = True
         End Sub
+
+        ' Takes the task out of the folder file.
+        Public Sub Delete()
+            TaskStore.Delete(Me)
+        End Sub
     End Class
 
     Public Class RecurrencePattern
@@ -371,6 +376,14 @@ Namespace Microsoft.Office.Interop.Outlook
                 row(field.Key) = field.Value
             Next
             Directory.CreateDirectory(Path.GetDirectoryName(Path.GetFullPath(FilePath())))
+            dt.WriteXml(FilePath(), XmlWriteMode.WriteSchema)
+        End Sub
+
+        Public Sub Delete(ByVal task As TaskItem)
+            Dim dt As DataTable = Table()
+            For Each row As DataRow In dt.Select("EntryID='" & task.EntryID & "'")
+                dt.Rows.Remove(row)
+            Next
             dt.WriteXml(FilePath(), XmlWriteMode.WriteSchema)
         End Sub
     End Module

@@ -146,4 +146,28 @@ Public Class OutlookTests
         exportOnce()
         Assert.Equal(3, Folder().Count)
     End Sub
+
+    <Fact>
+    Public Sub ExportDeletesOutlookTasksOutsideTheListAndAddsARenamedTaskAgain()
+        Dim app As New Outlook.Application()
+        Dim errand As Outlook.TaskItem = app.CreateItem(Outlook.OlItemType.olTaskItem)
+        errand.Subject = "Outlook-only errand"
+        errand.Save()
+        Dim report As Outlook.TaskItem = app.CreateItem(Outlook.OlItemType.olTaskItem)
+        report.Subject = "Send weekly report"
+        report.Save()
+        TestDb.AddTask("Send weekly status report", Sub(r)
+                                                        r.PlanDate = Today.AddDays(3)
+                                                        r.TaskIDOutlk = report.EntryID
+                                                    End Sub)
+        Ui.Run(Sub()
+                   StartMain()
+                   Forms.frmMain.tsbExportTasks.PerformClick()
+                   RunChain(Forms.frmExportTasks.btnExport, Forms.frmExportTasks.bwExportTasks4)
+                   Forms.frmExportTasks.Close()
+               End Sub)
+        Dim item As Outlook.TaskItem = Assert.Single(Folder())
+        Assert.Equal("Send weekly status report", item.Subject)
+        Assert.Equal(item.EntryID, New TasksTableAdapter().GetData().Single().TaskIDOutlk)
+    End Sub
 End Class
