@@ -13,7 +13,11 @@ Partial Public Class frmOrganize
     Private Sub frmOrganize_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         Call LoadForm(Me)
         LoadCounts()
-        AddHandler frmMain.MdiChildActivate, Sub() If frmMain.ActiveMdiChild Is Me Then LoadCounts()
+        AddHandler frmMain.MdiChildActivate, AddressOf frmOrganize_Activated
+    End Sub
+
+    Private Sub frmOrganize_Activated(sender As Object, e As System.EventArgs) Handles Me.Activated
+        If frmMain.ActiveMdiChild Is Me Then LoadCounts()
     End Sub
 
     Private Sub LoadCounts()
