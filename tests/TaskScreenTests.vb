@@ -384,4 +384,27 @@ Public Class TaskScreenTests
         Assert.Equal(Today, CDate(added).Date)
         Assert.Equal("Fix tap", editing)
     End Sub
+
+    <Fact>
+    Public Sub ARowClickedAfterASummaryBoxDroppedTheCurrentRowBecomesCurrent()
+        AddOldTask("Water plants", Sub(r) r.PlanDate = Today)
+        For Each title In {"Clean garage", "Fix bike"}
+            AddOldTask(title, Sub(r)
+                                  r.PlanDate = Today
+                                  r.IndpndtFocus = True
+                              End Sub)
+        Next
+        Ui.Run(Sub()
+                   Open(Forms.frmMain.msiAssignTaskRevelance)
+                   Dim relevance = Forms.frmAssignTasksRelevance
+                   ' Water plants, the one task left, is current; unticking Left fills the list without it.
+                   relevance.chkSummaryTasksOrganized.Checked = True
+                   relevance.chkSummaryTasksLeft.Checked = False
+                   Ui.Pump()
+                   Dim title As Integer = relevance.dgvTasks.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.DataPropertyName = "Ttl").Index
+                   Dim cell As Rectangle = relevance.dgvTasks.GetCellDisplayRectangle(title, 1, False)
+                   Press(relevance.dgvTasks, cell.X + 5, cell.Y + 5)
+                   Assert.Equal(1, relevance.dgvTasks.CurrentCell.RowIndex)
+               End Sub)
+    End Sub
 End Class
