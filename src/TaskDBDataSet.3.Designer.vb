@@ -196,12 +196,12 @@ Partial Public Class TaskDBDataSet
 
 
                         Case recurtype.MonthlyNextDay, recurtype.YearlyNextMonth
-                            If .RcrngPlanIntrvl = 1 Then
+                            If .RcrngPlanIntrvl = 1 Or .RcrngPlanIntrvl Mod 12 = 0 Then
                                 If .RcrngPlanIntrvl Mod 12 = 0 Then
                                     If (.RcrngPlanIntrvl / 12) = 1 Then
-                                        .DsplyRcrngPlan = "Yearly on " & Format(.RcrngPlanStartDate, "m/d")
+                                        .DsplyRcrngPlan = "Yearly on " & Format(.RcrngPlanStartDate, "M/d")
                                     Else
-                                        .DsplyRcrngPlan = "Every " & CStr(.RcrngPlanIntrvl / 12) & " years on " & Format(.RcrngPlanStartDate, "m/d")
+                                        .DsplyRcrngPlan = "Every " & CStr(.RcrngPlanIntrvl / 12) & " years on " & Format(.RcrngPlanStartDate, "M/d")
 
                                     End If
 
@@ -214,13 +214,13 @@ Partial Public Class TaskDBDataSet
                             End If
 
                         Case recurtype.YearlyPlaceInMonth, recurtype.MonthlyPlaceInMonth
-                            If .RcrngPlanIntrvl = 1 Then
+                            If .RcrngPlanIntrvl = 1 Or .RcrngPlanIntrvl Mod 12 = 0 Then
                                 If .RcrngPlanIntrvl Mod 12 = 0 Then
                                     If (.RcrngPlanIntrvl / 12) = 1 Then
-                                        .DsplyRcrngPlan = "Yearly in " & Format(.RcrngPlanStartDate, "mmmm") & " in week " & CStr(RepeatMonthWeek(.RcrngPlanStartDate)) & " on " & RepeatWeekdays(.RcrngPlanMo, .RcrngPlanTu, .RcrngPlanWe, .RcrngPlanTh, .RcrngPlanFr, .RcrngPlanSa, .RcrngPlanSu)
+                                        .DsplyRcrngPlan = "Yearly in " & Format(.RcrngPlanStartDate, "MMMM") & " in week " & CStr(RepeatMonthWeek(.RcrngPlanStartDate)) & " on " & RepeatWeekdays(.RcrngPlanMo, .RcrngPlanTu, .RcrngPlanWe, .RcrngPlanTh, .RcrngPlanFr, .RcrngPlanSa, .RcrngPlanSu)
 
                                     Else
-                                        .DsplyRcrngPlan = "Every " & .RcrngPlanIntrvl / 12 & " years in " & Format(.RcrngPlanStartDate, "mmmm") & " in week " & CStr(RepeatMonthWeek(.RcrngPlanStartDate)) & " on " & RepeatWeekdays(.RcrngPlanMo, .RcrngPlanTu, .RcrngPlanWe, .RcrngPlanTh, .RcrngPlanFr, .RcrngPlanSa, .RcrngPlanSu)
+                                        .DsplyRcrngPlan = "Every " & .RcrngPlanIntrvl / 12 & " years in " & Format(.RcrngPlanStartDate, "MMMM") & " in week " & CStr(RepeatMonthWeek(.RcrngPlanStartDate)) & " on " & RepeatWeekdays(.RcrngPlanMo, .RcrngPlanTu, .RcrngPlanWe, .RcrngPlanTh, .RcrngPlanFr, .RcrngPlanSa, .RcrngPlanSu)
                                     End If
                                 Else
 
@@ -308,6 +308,8 @@ Partial Public Class TaskDBDataSet
                     .PlanDateAll = CStr(.PlanDate)
                 ElseIf Not .IsRcrngPlanDateNull Then
                     .PlanDateAll = CStr(.RcrngPlanDate)
+                Else
+                    .SetPlanDateAllNull()
                 End If
 
             End With
