@@ -246,7 +246,7 @@ Public Class frmAssignTasksDurations
             iCol = dgvTasks.CurrentCell.ColumnIndex
         End If
 
-        TasksTableAdapter.Connection.ConnectionString &= ";Pwd='YOUR_DB_PASSWORD'"
+        If Not TasksTableAdapter.Connection.ConnectionString.Contains(";Pwd='YOUR_DB_PASSWORD'") Then TasksTableAdapter.Connection.ConnectionString &= ";Pwd='YOUR_DB_PASSWORD'"
         ' Which tasks are loaded depends on both summary check boxes.
         Me.TasksTableAdapter.FillAssignDurations(Me.TaskDBDataSet.Tasks, Me.chkSummaryTasksLeft.Checked, Me.chkSummaryTasksOrganized.Checked)
 
@@ -286,14 +286,14 @@ Public Class frmAssignTasksDurations
 
         With frmEditTask
             'Add the password to the connection string.
-            .TasksTableAdapter.Connection.ConnectionString &= ";Pwd='YOUR_DB_PASSWORD'"
+            If Not .TasksTableAdapter.Connection.ConnectionString.Contains(";Pwd='YOUR_DB_PASSWORD'") Then .TasksTableAdapter.Connection.ConnectionString &= ";Pwd='YOUR_DB_PASSWORD'"
             ' The same filter flags are used so these forms hold the same rows as this grid.
             .TasksTableAdapter.FillAssignDurations(.TaskDBDataSet.Tasks, Me.chkSummaryTasksLeft.Checked, Me.chkSummaryTasksOrganized.Checked)
         End With
 
         With frmInfoTask
             'Add the password to the connection string.
-            .TasksTableAdapter.Connection.ConnectionString &= ";Pwd='YOUR_DB_PASSWORD'"
+            If Not .TasksTableAdapter.Connection.ConnectionString.Contains(";Pwd='YOUR_DB_PASSWORD'") Then .TasksTableAdapter.Connection.ConnectionString &= ";Pwd='YOUR_DB_PASSWORD'"
             .TasksTableAdapter.FillAssignDurations(.TaskDBDataSet.Tasks, Me.chkSummaryTasksLeft.Checked, Me.chkSummaryTasksOrganized.Checked)
         End With
     End Sub
