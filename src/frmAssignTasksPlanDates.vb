@@ -231,7 +231,7 @@ Public Class frmAssignTasksPlanDates
 
         'Load data for tasks
         With TasksTableAdapter.Connection
-            .ConnectionString &= ";Pwd='<database-password>'"
+            If Not .ConnectionString.Contains(";Pwd='<database-password>'") Then .ConnectionString &= ";Pwd='<database-password>'"
         End With
         Me.TasksTableAdapter.FillAssignPlanDates(Me.TaskDBDataSet.Tasks, chkSummaryTasksLeft.Checked, chkSummaryTasksOrganized.Checked)
 
