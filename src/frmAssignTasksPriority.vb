@@ -192,7 +192,7 @@ Public Class frmAssignTasksPriority
             iCurrentCol = dgvTasks.CurrentCell.ColumnIndex
         End If
 
-        TasksTableAdapter.Connection.ConnectionString &= ";Pwd='<database-password>'"
+        If Not TasksTableAdapter.Connection.ConnectionString.Contains(";Pwd='<database-password>'") Then TasksTableAdapter.Connection.ConnectionString &= ";Pwd='<database-password>'"
         'Load the Update table data
         TasksTableAdapter.FillAssignPriority(Me.TaskDBDataSet.Tasks, chkSummaryTasksLeft.Checked, chkSummaryTasksOrganized.Checked)
 
@@ -231,11 +231,11 @@ Public Class frmAssignTasksPriority
     Private Sub LoadEditInfoForms()
         'Update any forms in an active status that uses the task table data
         With frmEditTask
-            .TasksTableAdapter.Connection.ConnectionString &= ";Pwd='<database-password>'"
+            If Not .TasksTableAdapter.Connection.ConnectionString.Contains(";Pwd='<database-password>'") Then .TasksTableAdapter.Connection.ConnectionString &= ";Pwd='<database-password>'"
             .TasksTableAdapter.FillAssignPriority(.TaskDBDataSet.Tasks, chkSummaryTasksLeft.Checked, chkSummaryTasksOrganized.Checked)
         End With
         With frmInfoTask
-            .TasksTableAdapter.Connection.ConnectionString &= ";Pwd='<database-password>'"
+            If Not .TasksTableAdapter.Connection.ConnectionString.Contains(";Pwd='<database-password>'") Then .TasksTableAdapter.Connection.ConnectionString &= ";Pwd='<database-password>'"
             .TasksTableAdapter.FillAssignPriority(.TaskDBDataSet.Tasks, chkSummaryTasksLeft.Checked, chkSummaryTasksOrganized.Checked)
         End With
     End Sub
