@@ -58,8 +58,9 @@ Public Class frmFindCategoriesTasks
         Dim TaskRow As TaskDBDataSet.TasksRow
         If e.FormattedValue.ToString() = "" Then
             dgvCategories.Rows(e.RowIndex).ErrorText = "Title is required."
+            e.Cancel = True
         ElseIf TaskDBDataSet.tblCategoriesTasks.Compute("Count(CtgryID)", "Ctgry='" & Replace(e.FormattedValue, "'", "''") & "' and CtgryID<>" & SelectRow.CtgryID) > 0 Then
-            If MsgBox("This title already exists so '" & SelectRow.Ctgry & "' will be merged into '" & e.FormattedValue & "'.  Continue?", MsgBoxStyle.Critical + MsgBoxStyle.OkCancel + MsgBoxStyle.Question, "Merge Task Categories") = MsgBoxResult.Ok Then
+            If MsgBox("This title already exists so '" & SelectRow.Ctgry & "' will be merged into '" & e.FormattedValue & "'.  Continue?", MsgBoxStyle.OkCancel + MsgBoxStyle.Question, "Merge Task Categories") = MsgBoxResult.Ok Then
                 ' Set Existing Title in tasks table to the new title
                 frmMain.TasksTableAdapter.Fill(frmMain.TaskDBDataSet.Tasks) ' the tasks as saved now, so no old copy is written back
                 dataRows = frmMain.TaskDBDataSet.Tasks.Select("Ctgry='" & Replace(SelectRow.Ctgry, "'", "''") & "'")
@@ -167,7 +168,7 @@ Public Class frmFindCategoriesTasks
     Private Sub LoadEditInfoForms()
         With DraroRel.frmEditTaskCategory
             With .TblCategoriesTasksTableAdapter.Connection
-                .ConnectionString = .ConnectionString & ";Pwd='YOUR_DB_PASSWORD'"
+                If InStr(.ConnectionString, ";Pwd=") = 0 Then .ConnectionString = .ConnectionString & ";Pwd='YOUR_DB_PASSWORD'"
             End With
             .TblCategoriesTasksTableAdapter.Fill(.TaskDBDataSet.tblCategoriesTasks)
         End With
@@ -177,11 +178,24 @@ Public Class frmFindCategoriesTasks
         If chkContains.Checked Then
             ' * wildcards on both sides match the text anywhere in the name. "home" gives Ctgry
             ' Like '*home*'. Empty text gives '**', which matches every name.
-            CreateFilter = "Ctgry Like '*" & Replace(txtContains.Text, "'", "''") & "*'"
+            CreateFilter = "Ctgry Like '*" & Replace(EscapeLikeText(txtContains.Text), "'", "''") & "*'"
         Else
             ' An empty filter shows every category.
             CreateFilter = ""
         End If
+    End Function
+    ' Wrap characters that have special meaning in a Like pattern in brackets
+    Private Function EscapeLikeText(ByVal sText As String) As String
+        Dim sResult As String = ""
+        For Each ch As Char In sText
+            Select Case ch
+                Case "["c, "]"c, "*"c, "%"c
+                    sResult &= "[" & ch & "]"
+                Case Else
+                    sResult &= ch
+            End Select
+        Next
+        Return sResult
     End Function
 
 End Class
