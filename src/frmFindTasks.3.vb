@@ -509,6 +509,8 @@ Partial Public Class frmFindTasks
     chkCompleted.Checked = False
     chkCategory.Checked = False
     chkDuration.Checked = False
+    chkAdded.Checked = False
+    chkRelevance.Checked = False
   End Sub
 
   Private Sub lnkSimple_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkSimple.LinkClicked
@@ -623,19 +625,19 @@ Partial Public Class frmFindTasks
     If chkPlanned.Checked Then
       strCriteria &= " and PlanDate is not null"
       If dtpPlannedFrom.Checked Then
-        strCriteria &= " and PlanDate>=#" & dtpPlannedFrom.Value & "#"
+        strCriteria &= " and PlanDate>=#" & dtpPlannedFrom.Value.ToString(System.Globalization.CultureInfo.InvariantCulture) & "#"
       End If
       If dtpPlannedTo.Checked Then
-        strCriteria &= " and PlanDate<=#" & dtpPlannedTo.Value & "#"
+        strCriteria &= " and PlanDate<=#" & dtpPlannedTo.Value.ToString(System.Globalization.CultureInfo.InvariantCulture) & "#"
       End If
     End If
     If chkDue.Checked Then
       strCriteria &= " and DueDate is not null"
       If dtpDueFrom.Checked Then
-        strCriteria &= " and DueDate>=#" & dtpDueFrom.Value & "#"
+        strCriteria &= " and DueDate>=#" & dtpDueFrom.Value.ToString(System.Globalization.CultureInfo.InvariantCulture) & "#"
       End If
       If dtpDueTo.Checked Then
-        strCriteria &= " and DueDate<=#" & dtpDueTo.Value & "#"
+        strCriteria &= " and DueDate<=#" & dtpDueTo.Value.ToString(System.Globalization.CultureInfo.InvariantCulture) & "#"
       End If
     End If
     If chkCompleted.Checked Then
@@ -643,18 +645,18 @@ Partial Public Class frmFindTasks
       ' Done=True".
       strCriteria &= " and Done=" & chkCompleted.Checked
       If dtpCompletedFrom.Checked Then
-        strCriteria &= " and DoneDate>=#" & dtpCompletedFrom.Value & "#"
+        strCriteria &= " and DoneDate>=#" & dtpCompletedFrom.Value.ToString(System.Globalization.CultureInfo.InvariantCulture) & "#"
       End If
       If dtpCompletedTo.Checked Then
-        strCriteria &= " and DoneDate<=#" & dtpCompletedTo.Value & "#"
+        strCriteria &= " and DoneDate<=#" & dtpCompletedTo.Value.ToString(System.Globalization.CultureInfo.InvariantCulture) & "#"
       End If
     End If
     If chkAdded.Checked Then
       If dtpAddedFrom.Checked Then
-        strCriteria &= " and TimeAdded>=#" & dtpAddedFrom.Value & "#"
+        strCriteria &= " and TimeAdded>=#" & dtpAddedFrom.Value.ToString(System.Globalization.CultureInfo.InvariantCulture) & "#"
       End If
       If dtpAddedTo.Checked Then
-        strCriteria &= " and TimeAdded<=#" & dtpAddedTo.Value & "#"
+        strCriteria &= " and TimeAdded<=#" & dtpAddedTo.Value.ToString(System.Globalization.CultureInfo.InvariantCulture) & "#"
       End If
     End If
     ' The ticked relevance flags are joined with "or", so a task matches if it has any one of
@@ -718,7 +720,7 @@ Partial Public Class frmFindTasks
 
       Select Case cbxDurationMeasurement.Text
         Case Is = "Minutes"
-          strCriteria &= nudDuration.Value / 60
+          strCriteria &= (nudDuration.Value / 60).ToString(System.Globalization.CultureInfo.InvariantCulture)
         Case Is = "Hours"
           strCriteria &= nudDuration.Value
       End Select
