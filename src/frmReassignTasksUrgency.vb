@@ -194,7 +194,8 @@ Public Class frmReassignTasksUrgency
         End If
 
         ' Set the password to the proper value
-        TasksTableAdapter.Connection.ConnectionString &= ";Pwd='YOUR_DB_PASSWORD'"
+        If Not TasksTableAdapter.Connection.ConnectionString.Contains(";Pwd=") Then _
+            TasksTableAdapter.Connection.ConnectionString &= ";Pwd='YOUR_DB_PASSWORD'"
 
         ' Retrieve all the Tasks from the database
         TasksTableAdapter.FillReassignUrgency(Me.TaskDBDataSet.Tasks, chkSummaryTasksLeft.Checked, _
