@@ -90,7 +90,7 @@ Module mdlCategoriesTasks
         For i = 0 To dgvDataGridView.RowCount - 1 + CType(dgvDataGridView.AllowUserToAddRows, Integer) Step 1
             ' Each ID gets a leading comma, and Mid drops the first one, so ",3,7" becomes
             ' "CtgryID In(3,7)".
-            sReturnString = sReturnString & "," & taTableAdapter.GetData().Item(i).CtgryID
+            sReturnString = sReturnString & "," & CType(CType(dgvDataGridView.Rows(i).DataBoundItem, DataRowView).Row, TaskDBDataSet.tblCategoriesTasksRow).CtgryID
         Next
 
         'Create filter string of category ID numbers in comma delimited format, without the leading comma
