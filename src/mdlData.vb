@@ -105,8 +105,7 @@ Module mdlData
             If MsgBox("These " & dgvDataGridView.SelectedRows.Count & _
                       " selected " & sLower & " will be deleted.  Continue?  " & _
                       "This action cannot be undone.", MsgBoxStyle.Critical Or _
-                      MsgBoxStyle.OkCancel Or MsgBoxStyle.DefaultButton2 Or  _
-                      MsgBoxStyle.Question, _
+                      MsgBoxStyle.OkCancel Or MsgBoxStyle.DefaultButton2, _
                       "Delete " & sDelete) = MsgBoxResult.Ok Then
                 ' Requires frmMain to have an active MDI child to carry the wait cursor.
                 frmMain.ActiveMdiChild.UseWaitCursor = True
