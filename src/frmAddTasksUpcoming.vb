@@ -297,7 +297,7 @@ Partial Public Class frmAddTasksUpcoming
 
         'Update Variables to Database
         With TasksTableAdapter.Connection
-            .ConnectionString = .ConnectionString & ";Pwd='YOUR_DB_PASSWORD'"       'add password to connection string
+            If Not .ConnectionString.Contains(";Pwd=") Then .ConnectionString = .ConnectionString & ";Pwd='YOUR_DB_PASSWORD'"       'add password to connection string
         End With
 
         'Fill TaskTable
@@ -330,13 +330,13 @@ Partial Public Class frmAddTasksUpcoming
 
         With frmEditTask
             With .TasksTableAdapter.Connection
-                .ConnectionString = .ConnectionString & ";Pwd='YOUR_DB_PASSWORD'"     'add pw to connstring
+                If Not .ConnectionString.Contains(";Pwd=") Then .ConnectionString = .ConnectionString & ";Pwd='YOUR_DB_PASSWORD'"     'add pw to connstring
             End With
             .TasksTableAdapter.FillAddedToday(.TaskDBDataSet.Tasks) 'add tasks added today to edit task form
         End With
         With frmInfoTask
             With .TasksTableAdapter.Connection
-                .ConnectionString = .ConnectionString & ";Pwd='YOUR_DB_PASSWORD'"     'add pw to connstring
+                If Not .ConnectionString.Contains(";Pwd=") Then .ConnectionString = .ConnectionString & ";Pwd='YOUR_DB_PASSWORD'"     'add pw to connstring
             End With
             .TasksTableAdapter.FillAddedToday(.TaskDBDataSet.Tasks) 'add tasks added today to info task form
         End With

@@ -138,7 +138,7 @@ Public Class frmAdvanceTasksPlanDates
             iCurColIndex = dgvTasks.CurrentCell.ColumnIndex
         End If
 
-        TasksTableAdapter.Connection.ConnectionString += ";Pwd='YOUR_DB_PASSWORD'"
+        If Not TasksTableAdapter.Connection.ConnectionString.Contains(";Pwd=") Then TasksTableAdapter.Connection.ConnectionString += ";Pwd='YOUR_DB_PASSWORD'"
         TasksTableAdapter.FillAdvancePlanDates(TaskDBDataSet.Tasks, chkSummaryTasksLeft.Checked, chkSummaryTasksOrganized.Checked)
         ' A stored ID of 0 or less, or no current cell, skips reselection. A task no longer in the
         ' filtered list is not reselected either.
@@ -168,12 +168,12 @@ Public Class frmAdvanceTasksPlanDates
 
     Private Sub LoadEditInfoForms()
         With frmEditTask
-            .TasksTableAdapter.Connection.ConnectionString += ";Pwd='YOUR_DB_PASSWORD'"
+            If Not .TasksTableAdapter.Connection.ConnectionString.Contains(";Pwd=") Then .TasksTableAdapter.Connection.ConnectionString += ";Pwd='YOUR_DB_PASSWORD'"
             ' Uses the same filters as this grid so the edit and info forms hold the same rows.
             .TasksTableAdapter.FillAdvancePlanDates(.TaskDBDataSet.Tasks, chkSummaryTasksLeft.Checked, chkSummaryTasksOrganized.Checked)
         End With
         With frmInfoTask
-            .TasksTableAdapter.Connection.ConnectionString += ";Pwd='YOUR_DB_PASSWORD'"
+            If Not .TasksTableAdapter.Connection.ConnectionString.Contains(";Pwd=") Then .TasksTableAdapter.Connection.ConnectionString += ";Pwd='YOUR_DB_PASSWORD'"
             .TasksTableAdapter.FillAdvancePlanDates(.TaskDBDataSet.Tasks, chkSummaryTasksLeft.Checked, chkSummaryTasksOrganized.Checked)
         End With
     End Sub

@@ -167,7 +167,7 @@ Public Class frmApproveTasksPlanDates
             iColIndex = dgvTasks.CurrentCell.ColumnIndex
         End If
         'Set password setting
-        TasksTableAdapter.Connection.ConnectionString &= ";Pwd='<DB_PASSWORD>'"
+        If Not TasksTableAdapter.Connection.ConnectionString.Contains(";Pwd=") Then TasksTableAdapter.Connection.ConnectionString &= ";Pwd='<DB_PASSWORD>'"
         TasksTableAdapter.FillApprovePlanDates(TaskDBDataSet.Tasks, chkSummaryTasksLeft.Checked, _
                                                chkSummaryTasksOrganized.Checked)
         ' An ID of 0 means nothing was selected. Find returns -1 when the task is no longer in the
@@ -205,13 +205,13 @@ Public Class frmApproveTasksPlanDates
     Private Sub LoadEditInfoForms()
         With frmEditTask
             'Set password setting
-            .TasksTableAdapter.Connection.ConnectionString &= ";Pwd='<DB_PASSWORD>'"
+            If Not .TasksTableAdapter.Connection.ConnectionString.Contains(";Pwd=") Then .TasksTableAdapter.Connection.ConnectionString &= ";Pwd='<DB_PASSWORD>'"
             .TasksTableAdapter.FillApprovePlanDates(.TaskDBDataSet.Tasks, chkSummaryTasksLeft.Checked, _
                                                     chkSummaryTasksOrganized.Checked)
         End With
         With frmInfoTask
             'Set password setting
-            .TasksTableAdapter.Connection.ConnectionString &= ";Pwd='<DB_PASSWORD>'"
+            If Not .TasksTableAdapter.Connection.ConnectionString.Contains(";Pwd=") Then .TasksTableAdapter.Connection.ConnectionString &= ";Pwd='<DB_PASSWORD>'"
             .TasksTableAdapter.FillApprovePlanDates(.TaskDBDataSet.Tasks, chkSummaryTasksLeft.Checked, _
                                                     chkSummaryTasksOrganized.Checked)
         End With

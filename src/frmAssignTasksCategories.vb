@@ -163,7 +163,7 @@ Public Class frmAssignTasksCategories
             iColumn = dgvTasks.CurrentCell.ColumnIndex
         End If
         ' Load data (will not clear table)
-        TasksTableAdapter.Connection.ConnectionString &= ";Pwd='<database-password>'"
+        If Not TasksTableAdapter.Connection.ConnectionString.Contains(";Pwd=") Then TasksTableAdapter.Connection.ConnectionString &= ";Pwd='<database-password>'"
         ' The two checkboxes choose which tasks are listed: only those left, only those organized,
         ' or both.
         Me.TasksTableAdapter.FillAssignCategories(Me.TaskDBDataSet.Tasks, chkSummaryTasksLeft.Checked, chkSummaryTasksOrganized.Checked)
@@ -178,7 +178,7 @@ Public Class frmAssignTasksCategories
         ' Resize columns to meet data
         dgvTasks.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.DisplayedCells)
         ' Load categories
-        TblCategoriesTasksTableAdapter.Connection.ConnectionString &= ";Pwd='<database-password>'"
+        If Not TblCategoriesTasksTableAdapter.Connection.ConnectionString.Contains(";Pwd=") Then TblCategoriesTasksTableAdapter.Connection.ConnectionString &= ";Pwd='<database-password>'"
         Me.TblCategoriesTasksTableAdapter.Fill(Me.TaskDBDataSet.tblCategoriesTasks)
         'Load lists and summary
         LoadListSummaryCounts()
@@ -201,14 +201,14 @@ Public Class frmAssignTasksCategories
     Private Sub LoadEditInfoForms()
         With frmEditTask
             ' Load data (will not clear table)
-            .TasksTableAdapter.Connection.ConnectionString &= ";Pwd='<database-password>'"
+            If Not .TasksTableAdapter.Connection.ConnectionString.Contains(";Pwd=") Then .TasksTableAdapter.Connection.ConnectionString &= ";Pwd='<database-password>'"
             ' Both forms are refilled with this form's filter so they hold the same tasks as this
             ' grid.
             .TasksTableAdapter.FillAssignCategories(.TaskDBDataSet.Tasks, chkSummaryTasksLeft.Checked, chkSummaryTasksOrganized.Checked)
         End With
         With frmInfoTask
             ' Load data (will not clear table)
-            .TasksTableAdapter.Connection.ConnectionString &= ";Pwd='<database-password>'"
+            If Not .TasksTableAdapter.Connection.ConnectionString.Contains(";Pwd=") Then .TasksTableAdapter.Connection.ConnectionString &= ";Pwd='<database-password>'"
             .TasksTableAdapter.FillAssignCategories(.TaskDBDataSet.Tasks, chkSummaryTasksLeft.Checked, chkSummaryTasksOrganized.Checked)
         End With
     End Sub

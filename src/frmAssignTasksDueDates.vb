@@ -245,7 +245,7 @@ Public Class frmAssignTasksDueDates
 
         'Add sql pwd to connection string
         With TasksTableAdapter.Connection
-            .ConnectionString &= ";Pwd='YOUR_DB_PASSWORD'"
+            If Not .ConnectionString.Contains(";Pwd=") Then .ConnectionString &= ";Pwd='YOUR_DB_PASSWORD'"
         End With
 
         'Fill data
@@ -299,7 +299,7 @@ Public Class frmAssignTasksDueDates
         With frmEditTask
             'Add sql pwd to connection string
             With .TasksTableAdapter.Connection
-                .ConnectionString &= ";Pwd='YOUR_DB_PASSWORD'"
+                If Not .ConnectionString.Contains(";Pwd=") Then .ConnectionString &= ";Pwd='YOUR_DB_PASSWORD'"
             End With
             .TasksTableAdapter.FillAssignDueDates(.TaskDBDataSet.Tasks, chkSummaryTasksLeft.Checked, chkSummaryTasksOrganized.Checked)
         End With
@@ -308,7 +308,7 @@ Public Class frmAssignTasksDueDates
         With frmInfoTask
             'Add sql pwd to connection string
             With .TasksTableAdapter.Connection
-                .ConnectionString &= ";Pwd='YOUR_DB_PASSWORD'"
+                If Not .ConnectionString.Contains(";Pwd=") Then .ConnectionString &= ";Pwd='YOUR_DB_PASSWORD'"
             End With
             .TasksTableAdapter.FillAssignDueDates(.TaskDBDataSet.Tasks, chkSummaryTasksLeft.Checked, chkSummaryTasksOrganized.Checked)
         End With

@@ -187,7 +187,7 @@ Public Class frmAssignTasksFocus
             End If
         End With
         Dim cn As SqlServerCe.SqlCeConnection = TasksTableAdapter.Connection
-        cn.ConnectionString &= ";Pwd='<database-password>'"
+        If Not cn.ConnectionString.Contains(";Pwd=") Then cn.ConnectionString &= ";Pwd='<database-password>'"
         TasksTableAdapter.FillAssignFocus(TaskDBDataSet.Tasks, chkSummaryTasksShort.Checked, chkSummaryTasksMid.Checked, chkSummaryTasksLong.Checked)
         If iRowId > 0 And iColIndx >= 0 Then
             If Not TasksBindingSource.Find("TaskID", iRowId) < 0 Then
@@ -197,7 +197,7 @@ Public Class frmAssignTasksFocus
         dgvTasks.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.DisplayedCells)
 
         cn = TasksTableAdapterFocus.Connection
-        cn.ConnectionString &= ";Pwd='<database-password>'"
+        If Not cn.ConnectionString.Contains(";Pwd=") Then cn.ConnectionString &= ";Pwd='<database-password>'"
         TasksTableAdapterFocus.FillFocus(TaskDBDataSetFocus.Tasks)
         dgvTasksFocus.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.DisplayedCells)
         LoadListSummaryCounts()
@@ -221,14 +221,14 @@ Public Class frmAssignTasksFocus
 #Region "Edit Task"
         With frmEditTask
             Dim cn As SqlServerCe.SqlCeConnection = .TasksTableAdapter.Connection
-            cn.ConnectionString &= ";Pwd='<database-password>'"
+            If Not cn.ConnectionString.Contains(";Pwd=") Then cn.ConnectionString &= ";Pwd='<database-password>'"
             .TasksTableAdapter.FillAssignFocus(.TaskDBDataSet.Tasks, chkSummaryTasksShort.Checked, chkSummaryTasksMid.Checked, chkSummaryTasksLong.Checked)
         End With
 #End Region
 #Region "Info Task"
         With frmInfoTask
             Dim cn As SqlServerCe.SqlCeConnection = .TasksTableAdapter.Connection
-            cn.ConnectionString &= ";Pwd='<database-password>'"
+            If Not cn.ConnectionString.Contains(";Pwd=") Then cn.ConnectionString &= ";Pwd='<database-password>'"
             .TasksTableAdapter.FillAssignFocus(.TaskDBDataSet.Tasks, chkSummaryTasksShort.Checked, chkSummaryTasksMid.Checked, chkSummaryTasksLong.Checked)
         End With
 #End Region
@@ -237,14 +237,14 @@ Public Class frmAssignTasksFocus
 #Region "Edit Task"
         With frmEditTask
             Dim cn As SqlServerCe.SqlCeConnection = .TasksTableAdapter.Connection
-            cn.ConnectionString &= ";Pwd='<database-password>'"
+            If Not cn.ConnectionString.Contains(";Pwd=") Then cn.ConnectionString &= ";Pwd='<database-password>'"
             .TasksTableAdapter.FillFocus(.TaskDBDataSet.Tasks)
         End With
 #End Region
 #Region "Info Task"
         With frmInfoTask
             Dim cn As SqlServerCe.SqlCeConnection = .TasksTableAdapter.Connection
-            cn.ConnectionString &= ";Pwd='<database-password>'"
+            If Not cn.ConnectionString.Contains(";Pwd=") Then cn.ConnectionString &= ";Pwd='<database-password>'"
             .TasksTableAdapter.FillFocus(.TaskDBDataSet.Tasks)
         End With
 #End Region

@@ -277,7 +277,7 @@ Public Class frmAssignTasksPlanDates
 
         With My.Forms.frmEditTask
             With .TasksTableAdapter.Connection
-                .ConnectionString &= ";Pwd='<database-password>'"
+                If Not .ConnectionString.Contains(";Pwd=") Then .ConnectionString &= ";Pwd='<database-password>'"
             End With
 
             .TasksTableAdapter.FillAssignPlanDates(.TaskDBDataSet.Tasks, chkSummaryTasksLeft.Checked, chkSummaryTasksOrganized.Checked)
@@ -285,7 +285,7 @@ Public Class frmAssignTasksPlanDates
 
         With My.Forms.frmInfoTask
             With .TasksTableAdapter.Connection
-                .ConnectionString &= ";Pwd='<database-password>'"
+                If Not .ConnectionString.Contains(";Pwd=") Then .ConnectionString &= ";Pwd='<database-password>'"
             End With
 
             .TasksTableAdapter.FillAssignPlanDates(.TaskDBDataSet.Tasks, chkSummaryTasksLeft.Checked, chkSummaryTasksOrganized.Checked)

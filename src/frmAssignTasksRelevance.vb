@@ -165,7 +165,7 @@ Public Class frmAssignTasksRelevance
         End If
 
         With TasksTableAdapter.Connection 'Workaround so that designer changes are not necessary
-            .ConnectionString &= ";Pwd='YOUR_DB_PASSWORD'"
+            If Not .ConnectionString.Contains(";Pwd=") Then .ConnectionString &= ";Pwd='YOUR_DB_PASSWORD'"
         End With
 
         Me.TasksTableAdapter.FillAssignRelevance(Me.TaskDBDataSet.Tasks, chkSummaryTasksLeft.Checked, chkSummaryTasksOrganized.Checked)
@@ -202,14 +202,14 @@ Public Class frmAssignTasksRelevance
     Private Sub LoadEditInfoForms()
         With frmEditTask
             With .TasksTableAdapter.Connection 'Workaround so that designer changes are not necessary
-                .ConnectionString &= ";Pwd='YOUR_DB_PASSWORD'"
+                If Not .ConnectionString.Contains(";Pwd=") Then .ConnectionString &= ";Pwd='YOUR_DB_PASSWORD'"
             End With
             .TasksTableAdapter.FillAssignRelevance(.TaskDBDataSet.Tasks, chkSummaryTasksLeft.Checked, chkSummaryTasksOrganized.Checked)
         End With
 
         With frmInfoTask
             With .TasksTableAdapter.Connection 'Workaround so that designer changes are not necessary
-                .ConnectionString &= ";Pwd='YOUR_DB_PASSWORD'"
+                If Not .ConnectionString.Contains(";Pwd=") Then .ConnectionString &= ";Pwd='YOUR_DB_PASSWORD'"
             End With
             .TasksTableAdapter.FillAssignRelevance(.TaskDBDataSet.Tasks, chkSummaryTasksLeft.Checked, chkSummaryTasksOrganized.Checked)
         End With

@@ -162,7 +162,7 @@ Public Class frmAssignTasksRepeats
         End If
 
         'Add sql pwd to connection string
-        TasksTableAdapter.Connection.ConnectionString &= sPswd
+        If Not TasksTableAdapter.Connection.ConnectionString.Contains(";Pwd=") Then TasksTableAdapter.Connection.ConnectionString &= sPswd
 
         'Fill data
         Me.TasksTableAdapter.FillAssignRepeats(Me.TaskDBDataSet.Tasks, chkSummaryTasksLeft.Checked, chkSummaryTasksOrganized.Checked)
@@ -199,12 +199,12 @@ Public Class frmAssignTasksRepeats
     Private Sub LoadEditInfoForms()
 
         With frmEditTask
-            .TasksTableAdapter.Connection.ConnectionString &= sPswd
+            If Not .TasksTableAdapter.Connection.ConnectionString.Contains(";Pwd=") Then .TasksTableAdapter.Connection.ConnectionString &= sPswd
             .TasksTableAdapter.FillAssignRepeats(.TaskDBDataSet.Tasks, chkSummaryTasksLeft.Checked, chkSummaryTasksOrganized.Checked)
         End With
 
         With frmInfoTask
-            .TasksTableAdapter.Connection.ConnectionString &= sPswd
+            If Not .TasksTableAdapter.Connection.ConnectionString.Contains(";Pwd=") Then .TasksTableAdapter.Connection.ConnectionString &= sPswd
             .TasksTableAdapter.FillAssignRepeats(.TaskDBDataSet.Tasks, chkSummaryTasksLeft.Checked, chkSummaryTasksOrganized.Checked)
         End With
 

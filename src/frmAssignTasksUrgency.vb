@@ -183,7 +183,7 @@ Public Class frmAssignTasksUrgency
         End If
 
         ' Refresh tasks table with data from database
-        TasksTableAdapter.Connection.ConnectionString &= ";Pwd='YourDbPassword'"
+        If Not TasksTableAdapter.Connection.ConnectionString.Contains(";Pwd=") Then TasksTableAdapter.Connection.ConnectionString &= ";Pwd='YourDbPassword'"
         ' ClearBeforeFill is True, so this replaces the table contents with the rows matching the
         ' checkbox states.
         TasksTableAdapter.FillAssignUrgency(Me.TaskDBDataSet.Tasks, chkSummaryTasksLeft.Checked, chkSummaryTasksOrganized.Checked)
@@ -222,7 +222,7 @@ Public Class frmAssignTasksUrgency
         ' Refresh edit form
         With frmEditTask
             ' Set form to the active list tasks
-            .TasksTableAdapter.Connection.ConnectionString &= ";Pwd='YourDbPassword'"
+            If Not .TasksTableAdapter.Connection.ConnectionString.Contains(";Pwd=") Then .TasksTableAdapter.Connection.ConnectionString &= ";Pwd='YourDbPassword'"
             ' The edit form is filled with the same filter as this grid, so it works on the same
             ' set of tasks.
             .TasksTableAdapter.FillAssignUrgency(.TaskDBDataSet.Tasks, chkSummaryTasksLeft.Checked, chkSummaryTasksOrganized.Checked)
@@ -231,7 +231,7 @@ Public Class frmAssignTasksUrgency
         ' Refresh info form
         With frmInfoTask
             ' Set form to the active list tasks
-            .TasksTableAdapter.Connection.ConnectionString &= ";Pwd='YourDbPassword'"
+            If Not .TasksTableAdapter.Connection.ConnectionString.Contains(";Pwd=") Then .TasksTableAdapter.Connection.ConnectionString &= ";Pwd='YourDbPassword'"
             ' The info form gets the same filter, for the same reason.
             .TasksTableAdapter.FillAssignUrgency(.TaskDBDataSet.Tasks, chkSummaryTasksLeft.Checked, chkSummaryTasksOrganized.Checked)
         End With

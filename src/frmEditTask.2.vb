@@ -313,7 +313,7 @@ Partial Public Class frmEditTask
         ' connection string cannot be changed on an open connection.
         If TasksTableAdapter.Connection.State <> ConnectionState.Open Then
             AdoConnection = TasksTableAdapter.Connection
-            AdoConnection.ConnectionString += ";Pwd='YOUR_DB_PASSWORD'"
+            If Not AdoConnection.ConnectionString.Contains(";Pwd=") Then AdoConnection.ConnectionString += ";Pwd='YOUR_DB_PASSWORD'"
         End If
 
         ' For example, with Count = 5 and Position = 4, Next and Last are disabled while First and

@@ -49,7 +49,7 @@ Public Class frmEditTaskCategory
     Private Sub tblCategoriesTasksBindingSource_PositionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TblCategoriesTasksBindingSource.PositionChanged
         If TblCategoriesTasksTableAdapter.Connection.State <> ConnectionState.Open Then
             With TblCategoriesTasksTableAdapter.Connection
-                .ConnectionString = .ConnectionString + ";Pwd='YOUR_DB_PASSWORD'"
+                If Not .ConnectionString.Contains(";Pwd=") Then .ConnectionString = .ConnectionString + ";Pwd='YOUR_DB_PASSWORD'"
             End With
         End If
         If TblCategoriesTasksTableAdapter.GetData().Count >= 1 And TblCategoriesTasksBindingSource.Position >= 0 Then
@@ -248,7 +248,7 @@ Public Class frmEditTaskCategory
         If CtgryID.Trim.Length > 0 Then
             'fill db
             With Me.TblCategoriesTasksTableAdapter.Connection
-                .ConnectionString = .ConnectionString + ";Pwd='YOUR_DB_PASSWORD'"
+                If Not .ConnectionString.Contains(";Pwd=") Then .ConnectionString = .ConnectionString + ";Pwd='YOUR_DB_PASSWORD'"
             End With
             Me.TblCategoriesTasksTableAdapter.Fill(Me.TaskDBDataSet.tblCategoriesTasks)
             'filter record

@@ -163,7 +163,7 @@ Public Class frmEnterTasksNotes
         End If
 
         ' Load incomplete and complete tasks
-        Me.TasksTableAdapter.Connection.ConnectionString &= ";Pwd='DB_PASSWORD_PLACEHOLDER'"
+        If Not Me.TasksTableAdapter.Connection.ConnectionString.Contains(";Pwd=") Then Me.TasksTableAdapter.Connection.ConnectionString &= ";Pwd='DB_PASSWORD_PLACEHOLDER'"
         ' The two summary checkboxes choose which tasks are loaded.
         Me.TasksTableAdapter.FillApproveNotes(Me.TaskDBDataSet.Tasks, chkSummaryTasksLeft.Checked, chkSummaryTasksOrganized.Checked)
 
@@ -197,13 +197,13 @@ Public Class frmEnterTasksNotes
 
     Private Sub LoadEditInfoForms()
         With frmEditTask
-            .TasksTableAdapter.Connection.ConnectionString &= ";Pwd='DB_PASSWORD_PLACEHOLDER'"
+            If Not .TasksTableAdapter.Connection.ConnectionString.Contains(";Pwd=") Then .TasksTableAdapter.Connection.ConnectionString &= ";Pwd='DB_PASSWORD_PLACEHOLDER'"
             ' Uses the same filter as this grid so the edit and info forms hold the same rows.
             .TasksTableAdapter.FillApproveNotes(.TaskDBDataSet.Tasks, chkSummaryTasksLeft.Checked, chkSummaryTasksOrganized.Checked)
         End With
 
         With frmInfoTask
-            .TasksTableAdapter.Connection.ConnectionString &= ";Pwd='DB_PASSWORD_PLACEHOLDER'"
+            If Not .TasksTableAdapter.Connection.ConnectionString.Contains(";Pwd=") Then .TasksTableAdapter.Connection.ConnectionString &= ";Pwd='DB_PASSWORD_PLACEHOLDER'"
             .TasksTableAdapter.FillApproveNotes(.TaskDBDataSet.Tasks, chkSummaryTasksLeft.Checked, chkSummaryTasksOrganized.Checked)
         End With
     End Sub

@@ -182,7 +182,7 @@ Public Class frmExportTasks
                 TTasksExportTableAdapter.Update(Me.TaskDBDataSet)
                 'disable database password
                 Dim cn As SqlCeConnection = TTasksExportTableAdapter.Connection
-                cn.ConnectionString &= ";Pwd='DB_PASSWORD'"
+                If Not cn.ConnectionString.Contains(";Pwd=") Then cn.ConnectionString &= ";Pwd='DB_PASSWORD'"
                 'load all records
                 TTasksExportTableAdapter.Fill(Me.TaskDBDataSet.tTasksExport)
             Catch ex As Exception
@@ -260,7 +260,7 @@ Public Class frmExportTasks
             TTasksExportTableAdapter.Update(Me.TaskDBDataSet)
             'disable database password
             Dim cn As SqlCeConnection = TTasksExportTableAdapter.Connection
-            cn.ConnectionString &= ";Pwd='DB_PASSWORD'"
+            If Not cn.ConnectionString.Contains(";Pwd=") Then cn.ConnectionString &= ";Pwd='DB_PASSWORD'"
             'load all records
             TTasksExportTableAdapter.Fill(Me.TaskDBDataSet.tTasksExport)
         Catch ex As Exception
@@ -488,7 +488,7 @@ Public Class frmExportTasks
 
         'turn off password
         Dim cn As SqlCeConnection = Me.TTasksExportTableAdapter.Connection
-        cn.ConnectionString &= ";Pwd='DB_PASSWORD'"
+        If Not cn.ConnectionString.Contains(";Pwd=") Then cn.ConnectionString &= ";Pwd='DB_PASSWORD'"
         'fill export table
         Me.TTasksExportTableAdapter.Fill(Me.TaskDBDataSet.tTasksExport)
 
@@ -502,7 +502,7 @@ Public Class frmExportTasks
 
         'turn off password
         cn = Me.TasksTableAdapter.Connection
-        cn.ConnectionString &= ";Pwd='DB_PASSWORD'"
+        If Not cn.ConnectionString.Contains(";Pwd=") Then cn.ConnectionString &= ";Pwd='DB_PASSWORD'"
         'fill tasks table
         Me.TasksTableAdapter.FillExport(Me.TaskDBDataSet.Tasks)
 
@@ -550,14 +550,14 @@ Public Class frmExportTasks
         With frmEditTask
             'turn off password validation
             Dim cn As SqlCeConnection = .TasksTableAdapter.Connection
-            cn.ConnectionString &= ";Pwd='DB_PASSWORD'"
+            If Not cn.ConnectionString.Contains(";Pwd=") Then cn.ConnectionString &= ";Pwd='DB_PASSWORD'"
             'fill table
             .TasksTableAdapter.FillExport(.TaskDBDataSet.Tasks)
         End With
         With frmInfoTask
             'turn off password validation
             Dim cn As SqlCeConnection = .TasksTableAdapter.Connection
-            cn.ConnectionString &= ";Pwd='DB_PASSWORD'"
+            If Not cn.ConnectionString.Contains(";Pwd=") Then cn.ConnectionString &= ";Pwd='DB_PASSWORD'"
             'fill table
             .TasksTableAdapter.FillExport(.TaskDBDataSet.Tasks)
         End With

@@ -556,7 +556,7 @@ Partial Public Class frmFindTasks
     End If
 
     'Add password for Information 
-    TasksTableAdapter.Connection.ConnectionString = TasksTableAdapter.Connection.ConnectionString & ";Pwd='YOUR_DB_PASSWORD'"
+    If Not TasksTableAdapter.Connection.ConnectionString.Contains(";Pwd=") Then TasksTableAdapter.Connection.ConnectionString = TasksTableAdapter.Connection.ConnectionString & ";Pwd='YOUR_DB_PASSWORD'"
     TasksTableAdapter.Fill(Me.TaskDBDataSet.Tasks)
 
     If lTaskID > 0 And iColumn >= 0 Then
@@ -586,14 +586,14 @@ Partial Public Class frmFindTasks
     'Load frmEditTask
     With (frmEditTask)
       'Add password for Information 
-      .TasksTableAdapter.Connection.ConnectionString = .TasksTableAdapter.Connection.ConnectionString & ";Pwd='YOUR_DB_PASSWORD'"
+      If Not .TasksTableAdapter.Connection.ConnectionString.Contains(";Pwd=") Then .TasksTableAdapter.Connection.ConnectionString = .TasksTableAdapter.Connection.ConnectionString & ";Pwd='YOUR_DB_PASSWORD'"
       .TasksTableAdapter.Fill(.TaskDBDataSet.Tasks)
     End With
 
     'Load frmInfoTask
     With (frmInfoTask)
       'Add password for Information 
-      .TasksTableAdapter.Connection.ConnectionString = .TasksTableAdapter.Connection.ConnectionString & ";Pwd='YOUR_DB_PASSWORD'"
+      If Not .TasksTableAdapter.Connection.ConnectionString.Contains(";Pwd=") Then .TasksTableAdapter.Connection.ConnectionString = .TasksTableAdapter.Connection.ConnectionString & ";Pwd='YOUR_DB_PASSWORD'"
       .TasksTableAdapter.Fill(.TaskDBDataSet.Tasks)
     End With
   End Sub

@@ -586,7 +586,7 @@ Public Class frmImportTasks
         'connect to the databases
         Dim cnTTasksImport As SqlServerCe.SqlCeConnection
         cnTTasksImport = TTasksImportTableAdapter.Connection
-        cnTTasksImport.ConnectionString &= ";Pwd='<database-password>'"
+        If Not cnTTasksImport.ConnectionString.Contains(";Pwd=") Then cnTTasksImport.ConnectionString &= ";Pwd='<database-password>'"
         TTasksImportTableAdapter.Fill(Me.TaskDBDataSet.tTasksImport)
 
         'record current row and column
@@ -599,7 +599,7 @@ Public Class frmImportTasks
 
         Dim cnTasks As SqlServerCe.SqlCeConnection
         cnTasks = TasksTableAdapter.Connection
-        cnTasks.ConnectionString &= ";Pwd='<database-password>'"
+        If Not cnTasks.ConnectionString.Contains(";Pwd=") Then cnTasks.ConnectionString &= ";Pwd='<database-password>'"
         TasksTableAdapter.FillImport(Me.TaskDBDataSet.Tasks)
 
         'if tasks table exists, then
@@ -647,7 +647,7 @@ Public Class frmImportTasks
         'ensure tasks data is connected (since the currently-connected editTasks Form is likely not the one showing)
         Dim c As SqlServerCe.SqlCeConnection
         c = frmDefault.TasksTableAdapter.Connection
-        c.ConnectionString &= ";Pwd='<database-password>'"
+        If Not c.ConnectionString.Contains(";Pwd=") Then c.ConnectionString &= ";Pwd='<database-password>'"
         frmDefault.TasksTableAdapter.FillImport(frmDefault.TaskDBDataSet.Tasks)
 
         frmDefault = Nothing
@@ -658,7 +658,7 @@ Public Class frmImportTasks
         'ensure tasks data is connected (since the currently-connected editTasks Form is likely not the one showing)
 
         c = frmAlt.TasksTableAdapter.Connection
-        c.ConnectionString &= ";Pwd='<database-password>'"
+        If Not c.ConnectionString.Contains(";Pwd=") Then c.ConnectionString &= ";Pwd='<database-password>'"
         frmAlt.TasksTableAdapter.FillImport(frmAlt.TaskDBDataSet.Tasks)
 
         frmAlt = Nothing

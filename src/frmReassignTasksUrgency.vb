@@ -245,13 +245,13 @@ Public Class frmReassignTasksUrgency
     Private Sub LoadEditInfoForms()
         ' Refresh the Edit and Info forms
         Dim frmEdit As frmEditTask = frmEditTask
-        frmEdit.TasksTableAdapter.Connection.ConnectionString &= ";Pwd='YOUR_DB_PASSWORD'"
+        If Not frmEdit.TasksTableAdapter.Connection.ConnectionString.Contains(";Pwd=") Then frmEdit.TasksTableAdapter.Connection.ConnectionString &= ";Pwd='YOUR_DB_PASSWORD'"
         frmEdit.TasksTableAdapter.FillReassignUrgency(frmEdit.TaskDBDataSet.Tasks, chkSummaryTasksLeft.Checked, _
                 chkSummaryTasksOrganized.Checked)
         frmEdit = Nothing
 
         Dim frmInfo As frmInfoTask = frmInfoTask
-        frmInfo.TasksTableAdapter.Connection.ConnectionString &= ";Pwd='YOUR_DB_PASSWORD'"
+        If Not frmInfo.TasksTableAdapter.Connection.ConnectionString.Contains(";Pwd=") Then frmInfo.TasksTableAdapter.Connection.ConnectionString &= ";Pwd='YOUR_DB_PASSWORD'"
         frmInfo.TasksTableAdapter.FillReassignUrgency(frmInfo.TaskDBDataSet.Tasks, chkSummaryTasksLeft.Checked, _
                 chkSummaryTasksOrganized.Checked)
         frmInfo = Nothing

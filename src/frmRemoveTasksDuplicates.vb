@@ -135,8 +135,8 @@ Public Class frmRemoveTasksDuplicates
         If TasksTitlesBindingSource.Position >= 0 Then sOriginalTitle = CType(TasksTitlesBindingSource.Current, DataRowView)("Ttl")
 
         'Add sql pwd to connection string
-        TasksTableAdapter.Connection.ConnectionString &= sPswd
-        TasksTitlesTableAdapter.Connection.ConnectionString &= sPswd
+        If Not TasksTableAdapter.Connection.ConnectionString.Contains(";Pwd=") Then TasksTableAdapter.Connection.ConnectionString &= sPswd
+        If Not TasksTitlesTableAdapter.Connection.ConnectionString.Contains(";Pwd=") Then TasksTitlesTableAdapter.Connection.ConnectionString &= sPswd
 
         'Fill data
         Me.TasksTableAdapter.FillActive(Me.TaskDBDataSet.Tasks)
@@ -177,12 +177,12 @@ Public Class frmRemoveTasksDuplicates
     Private Sub LoadEditInfoForms()
 
         With frmEditTask
-            .TasksTableAdapter.Connection.ConnectionString &= sPswd
+            If Not .TasksTableAdapter.Connection.ConnectionString.Contains(";Pwd=") Then .TasksTableAdapter.Connection.ConnectionString &= sPswd
             .TasksTableAdapter.FillActive(.TaskDBDataSet.Tasks)
         End With
 
         With frmInfoTask
-            .TasksTableAdapter.Connection.ConnectionString &= sPswd
+            If Not .TasksTableAdapter.Connection.ConnectionString.Contains(";Pwd=") Then .TasksTableAdapter.Connection.ConnectionString &= sPswd
             .TasksTableAdapter.FillActive(.TaskDBDataSet.Tasks)
         End With
 

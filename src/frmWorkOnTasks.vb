@@ -208,7 +208,7 @@ Public Class frmWorkOnTasks
             taskID = rowTasksRow.TaskID
             columnIndex = dgvTasks.CurrentCell.ColumnIndex
         End If
-        TasksTableAdapter.Connection.ConnectionString &= ";Pwd='<password>'"
+        If Not TasksTableAdapter.Connection.ConnectionString.Contains(";Pwd=") Then TasksTableAdapter.Connection.ConnectionString &= ";Pwd='<password>'"
         ' The two summary check boxes decide whether open tasks, completed tasks or both are
         ' loaded.
         Me.TasksTableAdapter.FillWorkOn(Me.TaskDBDataSet.Tasks, Me.chkSummaryTasksLeft.Checked, Me.chkSummaryTasksCompleted.Checked)
@@ -259,13 +259,13 @@ Public Class frmWorkOnTasks
     Private Sub LoadEditInfoForms()
         ' The edit and info forms are filled with this form's filter so their rows match the grid.
         With frmEditTask
-            .TasksTableAdapter.Connection.ConnectionString &= ";Pwd='<password>'"
+            If Not .TasksTableAdapter.Connection.ConnectionString.Contains(";Pwd=") Then .TasksTableAdapter.Connection.ConnectionString &= ";Pwd='<password>'"
             .TasksTableAdapter.FillWorkOn(.TaskDBDataSet.Tasks, Me.chkSummaryTasksLeft.Checked, Me.chkSummaryTasksCompleted.Checked)
         End With
 
 
         With frmInfoTask
-            .TasksTableAdapter.Connection.ConnectionString &= ";Pwd='<password>'"
+            If Not .TasksTableAdapter.Connection.ConnectionString.Contains(";Pwd=") Then .TasksTableAdapter.Connection.ConnectionString &= ";Pwd='<password>'"
             .TasksTableAdapter.FillWorkOn(.TaskDBDataSet.Tasks, Me.chkSummaryTasksLeft.Checked, Me.chkSummaryTasksCompleted.Checked)
         End With
     End Sub

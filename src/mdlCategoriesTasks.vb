@@ -53,7 +53,7 @@ Module mdlCategoriesTasks
         With taTableAdapter
 
             'Set the sql connection to use a password.
-            .Connection.ConnectionString = .Connection.ConnectionString + ";Pwd='YOUR_DB_PASSWORD'"
+            If Not .Connection.ConnectionString.Contains(";Pwd=") Then .Connection.ConnectionString = .Connection.ConnectionString + ";Pwd='YOUR_DB_PASSWORD'"
 
             .Fill(tCategoriesTable)
         End With
