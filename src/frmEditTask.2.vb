@@ -42,7 +42,7 @@ Partial Public Class frmEditTask
         If DialogResult <> Windows.Forms.DialogResult.OK Then
             If btnSave.Enabled = True Then
                 response = MsgBox("Do you want to save your changes?",
-                            MsgBoxStyle.YesNoCancel Or MsgBoxStyle.Critical Or MsgBoxStyle.Question,
+                            MsgBoxStyle.YesNoCancel Or MsgBoxStyle.Question,
                             "Save Changes")
 
                 If response = MsgBoxResult.Cancel Then

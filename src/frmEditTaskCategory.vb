@@ -10,7 +10,7 @@ Public Class frmEditTaskCategory
     Private Sub frmEdit_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If Me.DialogResult <> Windows.Forms.DialogResult.OK Then
             If btnSave.Enabled = True Then
-                Select Case MsgBox("Do you want to save your changes?", MsgBoxStyle.Question + MsgBoxStyle.YesNoCancel + MsgBoxStyle.Critical, "Save Changes")
+                Select Case MsgBox("Do you want to save your changes?", MsgBoxStyle.Question + MsgBoxStyle.YesNoCancel, "Save Changes")
                     Case MsgBoxResult.Cancel
                         e.Cancel = True
                         Exit Sub
