@@ -184,18 +184,5 @@ Public Class frmFindCategoriesTasks
             CreateFilter = ""
         End If
     End Function
-    ' Wrap characters that have special meaning in a Like pattern in brackets
-    Private Function EscapeLikeText(ByVal sText As String) As String
-        Dim sResult As String = ""
-        For Each ch As Char In sText
-            Select Case ch
-                Case "["c, "]"c, "*"c, "%"c
-                    sResult &= "[" & ch & "]"
-                Case Else
-                    sResult &= ch
-            End Select
-        Next
-        Return sResult
-    End Function
 
 End Class

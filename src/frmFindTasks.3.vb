@@ -616,10 +616,10 @@ Partial Public Class frmFindTasks
     If chkContains.Checked Then
       If chkNotes.Checked Then
         'Reference:  http://forums.mysql.com/read.php?11,49958,50000#msg-50000
-        strCriteria &= " and (Ttl Like '*" & Replace(txtContains.Text, "'", "''") &
-                         "*' or Nts Like '*" & Replace(txtContains.Text, "'", "''") & "*')"
+        strCriteria &= " and (Ttl Like '*" & Replace(EscapeLikeText(txtContains.Text), "'", "''") &
+                         "*' or Nts Like '*" & Replace(EscapeLikeText(txtContains.Text), "'", "''") & "*')"
       Else
-        strCriteria &= " and Ttl Like '*" & Replace(txtContains.Text, "'", "''") & "*'"
+        strCriteria &= " and Ttl Like '*" & Replace(EscapeLikeText(txtContains.Text), "'", "''") & "*'"
       End If
     End If
     If chkPlanned.Checked Then

@@ -256,4 +256,17 @@ Module mdlData
                                           AddHandler Application.Idle, release
                                       End Sub
     End Sub
+    ' Wrap characters that have special meaning in a Like pattern in brackets
+    Public Function EscapeLikeText(ByVal sText As String) As String
+        Dim sResult As String = ""
+        For Each ch As Char In sText
+            Select Case ch
+                Case "["c, "]"c, "*"c, "%"c
+                    sResult &= "[" & ch & "]"
+                Case Else
+                    sResult &= ch
+            End Select
+        Next
+        Return sResult
+    End Function
 End Module
