@@ -48,9 +48,11 @@ Public Class DataLayerTests
         Assert.Equal("30m", row.DsplyDrtnHrs)
         Assert.Equal(CStr(Today), row.PlanDateAll)
 
-        ' Reopening a task clears its done date; deleting removes it.
+        ' Reopening a task clears its done date, and removing its plan date clears the date shown; deleting removes it.
         row.Done = False
+        row.SetPlanDateNull()
         adapter.Update(table)
+        Assert.True(row.IsPlanDateAllNull)
         row = adapter.GetData().FindByTaskID(id)
         Assert.True(row.IsDoneDateNull)
         Assert.Equal("Active", row.DsplyLngSts)

@@ -42,6 +42,14 @@ Public Class EditingTests
                                                           r.RcrngPlanFr = True
                                                       End Sub)
         Assert.Equal("Monthly in week 1 on Friday", ta.GetData().FindByTaskID(firstFriday).DsplyRcrngPlan)
+        ' Twelve months are shown as a year.
+        Dim yearly = TestDb.AddTask("Renew passport", Sub(r)
+                                                          r.RcrngPlan = True
+                                                          r.RcrngPlanType = DraroRel.recurtype.YearlyNextMonth
+                                                          r.RcrngPlanIntrvl = 12
+                                                          r.RcrngPlanStartDate = #3/5/2024#
+                                                      End Sub)
+        Assert.Equal("Yearly on 3/5", ta.GetData().FindByTaskID(yearly).DsplyRcrngPlan)
 
         TestDb.AddTask("Clean the gutters", Sub(r)
                                                 r.RcrngPlan = True

@@ -290,11 +290,16 @@ Public Class TaskScreenTests
 
     <Fact>
     Public Sub FindTasksLinksAndCriteriaSearchAndTheTextIsKept()
-        TestDb.AddTask("Call Ann", Sub(r) r.DrtnHrs = 0.25)
+        TestDb.AddTask("Call Ann", Sub(r)
+                                       r.DrtnHrs = 0.25
+                                       r.PlanDate = Today
+                                   End Sub)
         TestDb.AddTask("Paint fence", Sub(r)
                                           r.DrtnHrs = 2
                                           r.IndpndtMid = True
                                       End Sub)
+        TestDb.AddTask("Sort [old] files", Sub(r) r.DrtnHrs = 0.5)
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
         Ui.Run(Sub()
                    Open(Forms.frmMain.msiFindTasks)
                    Dim screen = Forms.frmFindTasks
@@ -305,6 +310,21 @@ Public Class TaskScreenTests
                    screen.chkRelevanceMid.Checked = True
                    screen.btnSearch.PerformClick()
                    Assert.Equal({"Paint fence"}, TestDb.Titles(screen.dgvTasks))
+                   ' A link searches with its own criteria only, and day-first dates and decimal commas
+                   ' do not change what it finds.
+                   Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+                   Try
+                       ClickLink(screen.lnkDurationBrief)
+                       Assert.Equal({"Call Ann"}, TestDb.Titles(screen.dgvTasks))
+                       ClickLink(screen.lnkPlannedWeek)
+                       Assert.Equal({"Call Ann"}, TestDb.Titles(screen.dgvTasks))
+                   Finally
+                       Threading.Thread.CurrentThread.CurrentCulture = culture
+                   End Try
+                   screen.btnClear.PerformClick()
+                   screen.txtContains.Text = "[old]"
+                   screen.btnSearch.PerformClick()
+                   Assert.Equal({"Sort [old] files"}, TestDb.Titles(screen.dgvTasks))
                    screen.txtContains.Text = "fence"
                    screen.Close()
                End Sub)
@@ -333,6 +353,10 @@ Public Class TaskScreenTests
                    screen.dgvCategories.CurrentCell = screen.dgvCategories(screen.dgcCategoryCtgry.Index, garden)
                    SelectRow(screen.dgvCategories, garden)
                    ClickItem(screen.csiCategoryDelete)
+                   ' A bracket is searched for as typed.
+                   screen.txtContains.Text = "[old]"
+                   screen.btnSearch.PerformClick()
+                   Assert.Equal(0, screen.TblCategoriesTasksBindingSource.Count)
                End Sub)
         Assert.Equal({"Home"}, TestDb.Categories())
         Assert.DoesNotContain(Ui.Messages, Function(m) m.StartsWith("Any changes were not saved"))
@@ -346,6 +370,9 @@ Public Class TaskScreenTests
                    Open(Forms.frmMain.msiFindTaskCategories)
                    Dim screen = Forms.frmFindCategoriesTasks
                    screen.btnSearch.PerformClick()
+                   ' A name cleared in the grid is refused, and the cell stays to be typed in again.
+                   TypeInCell(screen.dgvCategories, screen.dgcCategoryCtgry, 1, "")
+                   Assert.Equal("Title is required.", screen.dgvCategories.Rows(1).ErrorText)
                    TypeInCell(screen.dgvCategories, screen.dgcCategoryCtgry, 1, "Chores")
                    TypeInCell(screen.dgvCategories, screen.dgcCategoryCtgry, 1, "Work")
                End Sub)
