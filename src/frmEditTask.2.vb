@@ -145,30 +145,30 @@ Partial Public Class frmEditTask
             ' With no selection none of the cases match, and the interval label and increment keep
             ' their previous values.
             Select Case cbxFrequency.SelectedValue
-                Case 1  'weekly
+                Case recurtype.WeeklyOnWeekdays  'weekly
                     lblInterval.Text = "weeks"
                     nudInterval.Increment = 1
-                Case 2 'monthly by date
+                Case recurtype.MonthlyNextDay 'monthly by date
                     CheckWeekdays(False, False)
                     gbxWeekdays.Enabled = False
                     lblInterval.Text = "months"
                     nudInterval.Increment = 1
-                Case 3 'monthly by weekdays
+                Case recurtype.MonthlyPlaceInMonth 'monthly by weekdays
                     lblInterval.Text = "months"
                     nudInterval.Increment = 1
-                Case 4 'daily
+                Case recurtype.Daily 'daily
                     CheckWeekdays(False, False)
                     gbxWeekdays.Enabled = False
                     lblInterval.Text = "days"
                     nudInterval.Increment = 1
                 ' Yearly patterns are counted in months, stepping by 12, and
                 ' nudInterval_Validating rejects values that are not whole years.
-                Case 5 'yearly on a given date
+                Case recurtype.YearlyNextMonth 'yearly on a given date
                     CheckWeekdays(False, False)
                     gbxWeekdays.Enabled = False
                     lblInterval.Text = "months"
                     nudInterval.Increment = 12
-                Case 6
+                Case recurtype.YearlyPlaceInMonth
                     lblInterval.Text = "months"
                     nudInterval.Increment = 12
             End Select

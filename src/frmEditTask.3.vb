@@ -145,7 +145,7 @@ Partial Public Class frmEditTask
                 ' start date unchanged.
                 If dtEndDateTime < dtFinishDate Then
                     Select Case cbxFrequency.SelectedValue
-                        Case 1  ' Weekly
+                        Case recurtype.WeeklyOnWeekdays  ' Weekly
                             ' The first pass covers the rest of the start week only. A Saturday
                             ' start has no later days in its week, so it skips straight to the
                             ' next interval.
@@ -187,7 +187,7 @@ Partial Public Class frmEditTask
                             End If
                         Next
                       Loop
-              Case 2, 5
+              Case recurtype.MonthlyNextDay, recurtype.YearlyNextMonth
                 Do
                   dtRepeatDateTime = dtEndDateTime
                   ' Each step adds months to the previous result, so day-of-month clamping carries
@@ -195,7 +195,7 @@ Partial Public Class frmEditTask
                   dtEndDateTime = dtEndDateTime.AddMonths(nudInterval.Value)
                   If dtEndDateTime >= dtFinishDate Then Exit Select
                 Loop
-                        Case 3, 6
+                        Case recurtype.MonthlyPlaceInMonth, recurtype.YearlyPlaceInMonth
                             ' This is false when the day is 7, 14, 21 or 28, and then the first
                             ' pass is skipped.
                             If dtEndDateTime.Day Mod 7 >= vbSunday Then
@@ -236,7 +236,7 @@ Partial Public Class frmEditTask
                                     End If
                                 Next
                             Loop
-                        Case 4
+                        Case recurtype.Daily
                             Do
                                 dtRepeatDateTime = dtEndDateTime
                                 dtEndDateTime = dtEndDateTime.AddDays(nudInterval.Value)
@@ -407,15 +407,15 @@ Partial Public Class frmEditTask
             ' Frequencies 1, 3 and 6 are the ones that walk the weekday check boxes when a repeat
             ' date is computed, so they need at least one day checked.
             Select Case cbxFrequency.SelectedValue
-                Case 1
+                Case recurtype.WeeklyOnWeekdays
                     If RepeatWeekdaysChecked(chkRepeatMo.Checked, chkRepeatTu.Checked, chkRepeatWe.Checked, chkRepeatTh.Checked, chkRepeatFr.Checked, chkRepeatSa.Checked, chkRepeatSu.Checked) = 0 Then
                         ErrorProvider1.SetError(gbxWeekdays, "Weekdays are required while Repeat Frequency is weekly")
                     End If
-                Case 3
+                Case recurtype.MonthlyPlaceInMonth
                     If RepeatWeekdaysChecked(chkRepeatMo.Checked, chkRepeatTu.Checked, chkRepeatWe.Checked, chkRepeatTh.Checked, chkRepeatFr.Checked, chkRepeatSa.Checked, chkRepeatSu.Checked) = 0 Then
                         ErrorProvider1.SetError(gbxWeekdays, "Weekdays are required while Repeat is monthly by weekday")
                     End If
-                Case 6
+                Case recurtype.YearlyPlaceInMonth
                     If RepeatWeekdaysChecked(chkRepeatMo.Checked, chkRepeatTu.Checked, chkRepeatWe.Checked, chkRepeatTh.Checked, chkRepeatFr.Checked, chkRepeatSa.Checked, chkRepeatSu.Checked) = 0 Then
                         ErrorProvider1.SetError(gbxWeekdays, "Weekdays are required while Repeat is yearly by weekday")
                     End If

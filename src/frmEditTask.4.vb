@@ -23,7 +23,7 @@ Partial Public Class frmEditTask
             ' empty.
             Select Case cbxFrequency.SelectedValue
 
-                Case 1  'Week
+                Case recurtype.WeeklyOnWeekdays  'Week
                     If nudInterval.Value = 1 Then
                         txtRepeatPattern.Text = "Weekly on " & mdlTasks.RepeatWeekdays(chkRepeatMo.Checked, chkRepeatTu.Checked, chkRepeatWe.Checked, chkRepeatTh.Checked, chkRepeatFr.Checked, chkRepeatSa.Checked, chkRepeatSu.Checked)
                     Else
@@ -33,7 +33,7 @@ Partial Public Class frmEditTask
 
                 ' Quarter shares the month wording, so the interval is always read as a count of
                 ' months.
-                Case 2, 5  'Month, Quarter; same day
+                Case recurtype.MonthlyNextDay, recurtype.YearlyNextMonth  'Month, Quarter; same day
                     ' Month intervals that are whole multiples of 12 are shown as years. For
                     ' example, 24 gives "Every 2 years", and 12 gives "Yearly".
                     If nudInterval.Value Mod 12 = 0 Then  'If repeates every twelfth month
@@ -52,7 +52,7 @@ Partial Public Class frmEditTask
 
                 ' The week of the month comes from the start date, but the weekdays come from the
                 ' checkboxes, not from the start date's own weekday.
-                Case 3, 6  'Monthly, Quarter; same weekday 
+                Case recurtype.MonthlyPlaceInMonth, recurtype.YearlyPlaceInMonth  'Monthly, Quarter; same weekday 
                     If nudInterval.Value Mod 12 = 0 Then  'If repeates every twelfth month
                         If nudInterval.Value / 12 = 1 Then
                             txtRepeatPattern.Text = "Yearly in " & Format(dtpRepeatStartDate.Value, "MMMM") & " in week " & mdlTasks.RepeatMonthWeek(dtpRepeatStartDate.Value) & " on " & mdlTasks.RepeatWeekdays(chkRepeatMo.Checked, chkRepeatTu.Checked, chkRepeatWe.Checked, chkRepeatTh.Checked, chkRepeatFr.Checked, chkRepeatSa.Checked, chkRepeatSu.Checked)
@@ -65,7 +65,7 @@ Partial Public Class frmEditTask
                         txtRepeatPattern.Text = "Every " & nudInterval.Value & " months in week " & mdlTasks.RepeatMonthWeek(dtpRepeatStartDate.Value) & " on " & mdlTasks.RepeatWeekdays(chkRepeatMo.Checked, chkRepeatTu.Checked, chkRepeatWe.Checked, chkRepeatTh.Checked, chkRepeatFr.Checked, chkRepeatSa.Checked, chkRepeatSu.Checked)
                     End If
 
-                Case 4  'Daily
+                Case recurtype.Daily  'Daily
                     If nudInterval.Value = 1 Then
                         txtRepeatPattern.Text = "Daily"
                     Else

@@ -408,7 +408,7 @@ Module mdlTasks
                         ' Sa checks below. This pass covers the days left in the start week after
                         ' the start date; a Wednesday start (4) tries Thursday, Friday and
                         ' Saturday.
-                        Case 1
+                        Case recurtype.WeeklyOnWeekdays
                             If Weekday(dPlan) <= 6 Then
                                 For j As Byte = Weekday(dPlan) + 1 To 7
                                     dNext = dPlan.AddDays(-Weekday(dPlan) + j)
@@ -436,7 +436,7 @@ Module mdlTasks
                         ' These types search the same seven-day block of each month for a checked
                         ' weekday. For a start on day 10, Day Mod 7 is 3, so days 11 to 14 are
                         ' tried in the start month and days 8 to 14 in later months.
-                        Case 3, 6
+                        Case recurtype.MonthlyPlaceInMonth, recurtype.YearlyPlaceInMonth
                             If dPlan.Day Mod 7 >= 1 Then
                                 For j As Byte = dPlan.Day Mod 7 + 1 To 7
                                     dNext = dPlan.AddDays(-(dPlan.Day Mod 7) + j)
@@ -463,7 +463,7 @@ Module mdlTasks
                         ' Each step adds months to the previous result, and AddMonths clamps to
                         ' the last day of the month, so a clamped day carries forward: 31 Jan, 28
                         ' Feb, 28 Mar.
-                        Case 2, 5
+                        Case recurtype.MonthlyNextDay, recurtype.YearlyNextMonth
                             Do
                                 dLastPlanDate = dPlan
                                 dPlan = dPlan.AddMonths(.RcrngPlanIntrvl)
@@ -471,7 +471,7 @@ Module mdlTasks
                             Loop
                         ' A plain day interval: with interval 3 from the 1st, the dates are the
                         ' 4th, 7th and 10th.
-                        Case 4
+                        Case recurtype.Daily
                             Do
                                 dLastPlanDate = dPlan
                                 dPlan = dPlan.AddDays(.RcrngPlanIntrvl)
