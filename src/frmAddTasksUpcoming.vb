@@ -12,14 +12,14 @@ Partial Public Class frmAddTasksUpcoming
         End If
     End Sub
 
-    Private Sub frmHome_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmAddTasksUpcoming_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         'Show Initial Items
         LoadData()                      'load data
         LoadForm(Me)                    'load form settings
         frmOrganize.lnkQuickTasks.LinkVisited = True 'set link to lnkQuickTasks that was clicked to take user to this form to visited (black instead of blue)
     End Sub
 
-    Private Sub frmHome_ResizeEnd(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.ResizeEnd
+    Private Sub frmAddTasksUpcoming_ResizeEnd(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.ResizeEnd
         dgvTasks.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.DisplayedCells)  'Expand columns to fit displayed cell data only
     End Sub
 
@@ -162,7 +162,7 @@ Partial Public Class frmAddTasksUpcoming
         End If
     End Sub
 
-    Private Sub dgvTasksActive_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgvTasks.DataError
+    Private Sub dgvTasks_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgvTasks.DataError
         'Display error message from a datagridview (ex. string too long for column or invalid date)
         DisplayDataGridErrorMessage(e.Exception, "Task")
     End Sub
@@ -188,7 +188,7 @@ Partial Public Class frmAddTasksUpcoming
         sender.Rows(e.RowIndex).ErrorText = ""   'clear errortext ToolTip when value entry is valid
     End Sub
 
-    Private Sub dgvTasksActive_UserDeletingRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles dgvTasks.UserDeletingRow
+    Private Sub dgvTasks_UserDeletingRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles dgvTasks.UserDeletingRow
         ' UserDeletingRow fires once per selected row, so the counter is counted down across the
         ' rows of a single delete.
         e.Cancel = CancelDeleteDataGridRows(iRowsToDelete, dgvTasks, "tasks")

@@ -16,7 +16,7 @@ Public Class frmAdvanceTasksPlanDates
         End If
     End Sub
 
-    Private Sub frmHome_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmAdvanceTasksPlanDates_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         TblNumbersTableAdapter.Connection.ConnectionString += ";Pwd='YOUR_DB_PASSWORD'"
         TblNumbersTableAdapter.FillByDays(TaskDBDataSet.tblNumbers, 7)
         LoadData()
@@ -27,7 +27,7 @@ Public Class frmAdvanceTasksPlanDates
         End With
     End Sub
 
-    Private Sub frmHome_ResizeEnd(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ResizeEnd
+    Private Sub frmAdvanceTasksPlanDates_ResizeEnd(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ResizeEnd
         dgvTasks.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.DisplayedCells)
     End Sub
 
@@ -56,7 +56,7 @@ Public Class frmAdvanceTasksPlanDates
         UpdateTasksTable(TasksBindingSource, TasksTableAdapter, TaskDBDataSet) : LoadEditInfoForms() : EditTask(TasksBindingSource, TasksTableAdapter)
     End Sub
 
-    Private Sub dgvTasksActive_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgvTasks.DataError
+    Private Sub dgvTasks_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgvTasks.DataError
         DisplayDataGridErrorMessage(e.Exception, "Task")
     End Sub
 
@@ -74,7 +74,7 @@ Public Class frmAdvanceTasksPlanDates
         sender.Rows(e.RowIndex).ErrorText = ""
     End Sub
 
-    Private Sub dgvTasksActive_UserDeletingRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles dgvTasks.UserDeletingRow
+    Private Sub dgvTasks_UserDeletingRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles dgvTasks.UserDeletingRow
         e.Cancel = CancelDeleteDataGridRows(iRowsToDelete, dgvTasks, "tasks")
         ' UserDeletingRow fires once per selected row, so the counter drops by one for each row of
         ' a multi-row delete.

@@ -25,7 +25,7 @@ Public Class frmApproveTasksPlanDates
     End Sub
 
 
-    Private Sub frmHome_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmApproveTasksPlanDates_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'Set password setting
         TblNumbersTableAdapter.Connection.ConnectionString &= ";Pwd='<DB_PASSWORD>'"
         ' The designer filter Num>=1 drops any row numbered below 1 from the date list.
@@ -37,7 +37,7 @@ Public Class frmApproveTasksPlanDates
     End Sub
 
 
-    Private Sub frmHome_ResizeEnd(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ResizeEnd
+    Private Sub frmApproveTasksPlanDates_ResizeEnd(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ResizeEnd
         dgvTasks.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.DisplayedCells)
     End Sub
 
@@ -73,7 +73,7 @@ Public Class frmApproveTasksPlanDates
         EditTask(TasksBindingSource, TasksTableAdapter)
     End Sub
 
-    Private Sub dgvTasksActive_DataError(ByVal sender As Object, ByVal e As DataGridViewDataErrorEventArgs) _
+    Private Sub dgvTasks_DataError(ByVal sender As Object, ByVal e As DataGridViewDataErrorEventArgs) _
             Handles dgvTasks.DataError
         DisplayDataGridErrorMessage(e.Exception, "Task")
     End Sub
@@ -94,7 +94,7 @@ Public Class frmApproveTasksPlanDates
             Handles dgvTasks.CellValidated
         sender.Rows(e.RowIndex).ErrorText = ""
     End Sub
-    Private Sub dgvTasksActive_UserDeletingRow(ByVal sender As Object, ByVal e As DataGridViewRowCancelEventArgs) _
+    Private Sub dgvTasks_UserDeletingRow(ByVal sender As Object, ByVal e As DataGridViewRowCancelEventArgs) _
         Handles dgvTasks.UserDeletingRow
         e.Cancel = CancelDeleteDataGridRows(iRowsToDelete, dgvTasks, "tasks")
         ' The counter drops by one for every row the user deletes, whether or not that delete was

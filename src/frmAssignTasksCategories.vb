@@ -7,13 +7,13 @@ Public Class frmAssignTasksCategories
         If Me.Tag Then LoadData()
     End Sub
 
-    Private Sub frmHome_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmAssignTasksCategories_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         LoadData()
         LoadForm(Me)
         frmOrganize.lnkCompletionCategories.LinkVisited = True
     End Sub
 
-    Private Sub frmHome_ResizeEnd(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ResizeEnd
+    Private Sub frmAssignTasksCategories_ResizeEnd(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ResizeEnd
         dgvTasks.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.DisplayedCells)
     End Sub
 
@@ -53,7 +53,7 @@ Public Class frmAssignTasksCategories
         EditTask(TasksBindingSource, TasksTableAdapter)
     End Sub
 
-    Private Sub dgvTasksActive_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgvTasks.DataError
+    Private Sub dgvTasks_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgvTasks.DataError
         DisplayDataGridErrorMessage(e.Exception, "Task")
     End Sub
 
@@ -71,7 +71,7 @@ Public Class frmAssignTasksCategories
         sender.Rows(e.RowIndex).ErrorText = ""
     End Sub
 
-    Private Sub dgvTasksActive_UserDeletingRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles dgvTasks.UserDeletingRow
+    Private Sub dgvTasks_UserDeletingRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles dgvTasks.UserDeletingRow
         ' This runs once for each row being deleted, and the counter drops by one each time.
         e.Cancel = CancelDeleteDataGridRows(iRowsToDelete, dgvTasks, "tasks")
         iRowsToDelete -= 1
@@ -97,7 +97,7 @@ Public Class frmAssignTasksCategories
         If rowIndex >= 0 Then dgvTasks.CurrentCell = dgvTasks.Item(dgvTasks.CurrentCell.ColumnIndex, rowIndex)
     End Sub
 
-    Private Sub dgvCategories_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lbxCategories.SelectedIndexChanged
+    Private Sub lbxCategories_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lbxCategories.SelectedIndexChanged
         Try
             ' With nothing selected, SelectedIndex is -1 and the label reads "(0/n)".
             lblGridCategories.Text = "Categories (" & Me.lbxCategories.SelectedIndex + 1 & "/" & _

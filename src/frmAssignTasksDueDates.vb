@@ -13,7 +13,7 @@ Public Class frmAssignTasksDueDates
 
     End Sub
 
-    Private Sub frmHome_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmAssignTasksDueDates_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         'Load data in grid and tally summary numbers
         LoadData()
@@ -24,7 +24,7 @@ Public Class frmAssignTasksDueDates
 
     End Sub
 
-    Private Sub frmHome_ResizeEnd(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ResizeEnd
+    Private Sub frmAssignTasksDueDates_ResizeEnd(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ResizeEnd
 
         ' DisplayedCells sizes columns from the visible rows only, not from every row.
         dgvTasks.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.DisplayedCells)
@@ -78,7 +78,7 @@ Public Class frmAssignTasksDueDates
 
     End Sub
 
-    Private Sub dgvTasksActive_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgvTasks.DataError
+    Private Sub dgvTasks_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgvTasks.DataError
 
         'Handles the grid error particularly when saving to a dataset
         'Just display a message but keep the edit in a pending state on the form
@@ -115,7 +115,7 @@ Public Class frmAssignTasksDueDates
 
     End Sub
 
-    Private Sub dgvTasksActive_UserDeletingRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles dgvTasks.UserDeletingRow
+    Private Sub dgvTasks_UserDeletingRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles dgvTasks.UserDeletingRow
 
         'Warn user about deleting entire tasks
         e.Cancel = CancelDeleteDataGridRows(iRowsToDelete, dgvTasks, "tasks")

@@ -18,7 +18,7 @@ Public Class frmAssignTasksDurations
 
 #Region " Button events "
 
-    Private Sub TaskAssignCategory_Click(sender As Object, e As EventArgs) Handles btnTaskAssignDuration.Click, lbxDurations.DoubleClick
+    Private Sub btnTaskAssignDuration_Click(sender As Object, e As EventArgs) Handles btnTaskAssignDuration.Click, lbxDurations.DoubleClick
         'Only allow button to perform if a row is selected.
         If lbxDurations.SelectedIndex >= 0 Then
             ' SelectedValue is the DrtnHrs column of the chosen duration. Data is saved and forms
@@ -38,7 +38,7 @@ Public Class frmAssignTasksDurations
 
 #Region " Form load "
 
-    Private Sub frmHome_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub frmAssignTasksDurations_Load(sender As Object, e As EventArgs) Handles Me.Load
         'Add the password to the connection string.
         TblNumbersTableAdapter.Connection.ConnectionString &= ";Pwd='YOUR_DB_PASSWORD'"
 
@@ -57,7 +57,7 @@ Public Class frmAssignTasksDurations
 
 #Region " Form resize "
 
-    Private Sub frmHome_ResizeEnd(sender As Object, e As EventArgs) Handles Me.ResizeEnd
+    Private Sub frmAssignTasksDurations_ResizeEnd(sender As Object, e As EventArgs) Handles Me.ResizeEnd
         Me.dgvTasks.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.DisplayedCells)
     End Sub
 
@@ -104,7 +104,7 @@ Public Class frmAssignTasksDurations
         Call EditTask(TasksBindingSource, TasksTableAdapter)
     End Sub
 
-    Private Sub dgvTasksActive_DataError(sender As Object, e As DataGridViewDataErrorEventArgs) Handles dgvTasks.DataError
+    Private Sub dgvTasks_DataError(sender As Object, e As DataGridViewDataErrorEventArgs) Handles dgvTasks.DataError
         Call DisplayDataGridErrorMessage(e.Exception, "Task")
     End Sub
 
@@ -134,7 +134,7 @@ Public Class frmAssignTasksDurations
 
 #Region " Datagrid deleted rows "
 
-    Private Sub dgvTasksActive_UserDeletingRow(sender As Object, e As DataGridViewRowCancelEventArgs) Handles dgvTasks.UserDeletingRow
+    Private Sub dgvTasks_UserDeletingRow(sender As Object, e As DataGridViewRowCancelEventArgs) Handles dgvTasks.UserDeletingRow
         e.Cancel = CancelDeleteDataGridRows(iRowsToDelete, dgvTasks, "tasks")
 
         ' This event fires once for each selected row, so the counter goes down once per row.

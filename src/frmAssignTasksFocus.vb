@@ -5,13 +5,13 @@ Public Class frmAssignTasksFocus
         End If
     End Sub
 
-    Private Sub frmHome_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmAssignTasksFocus_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         LoadData()
         LoadForm(Me)
         frmOrganize.lnkPlanningFocus.LinkVisited = True
     End Sub
 
-    Private Sub frmHome_ResizeEnd(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.ResizeEnd
+    Private Sub frmAssignTasksFocus_ResizeEnd(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.ResizeEnd
         dgvTasks.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.DisplayedCells)
     End Sub
     Private Sub chkSummaryTasks_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkSummaryTasksShort.CheckedChanged, chkSummaryTasksMid.CheckedChanged, chkSummaryTasksLong.CheckedChanged
@@ -34,7 +34,7 @@ Public Class frmAssignTasksFocus
     Private Sub dgvTasks_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvTasks.CurrentCellChanged
         Try : lblGridTasks.Text = "Tasks (" & dgvTasks.CurrentRow.Index + 1 & "/" & dgvTasks.Rows.Count + CType(dgvTasks.AllowUserToAddRows, Integer) & ")" : Catch ex As Exception : lblGridTasks.Text = "Tasks" : End Try
     End Sub
-    Private Sub dgvTasksActive_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgvTasks.DataError
+    Private Sub dgvTasks_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgvTasks.DataError
         DisplayDataGridErrorMessage(e.Exception, "Task")
     End Sub
     Private Sub dgvTasks_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles dgvTasks.CellFormatting
@@ -47,7 +47,7 @@ Public Class frmAssignTasksFocus
         sender.Rows(e.RowIndex).ErrorText = ""
     End Sub
     Private iRowsToDelete As Int16
-    Private Sub dgvTasksActive_UserDeletingRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles dgvTasks.UserDeletingRow
+    Private Sub dgvTasks_UserDeletingRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles dgvTasks.UserDeletingRow
         e.Cancel = CancelDeleteDataGridRows(iRowsToDelete, dgvTasks, "tasks")
         iRowsToDelete -= 1
     End Sub
@@ -83,7 +83,7 @@ Public Class frmAssignTasksFocus
     Private Sub dgvTasksFocus_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvTasksFocus.CurrentCellChanged
         Try : lblGridTasksFocus.Text = "Focus Tasks (" & dgvTasksFocus.CurrentRow.Index + 1 & "/" & dgvTasksFocus.Rows.Count + CType(dgvTasksFocus.AllowUserToAddRows, Integer) & ")" : Catch ex As Exception : lblGridTasksFocus.Text = "Focus Tasks" : End Try
     End Sub
-    Private Sub dgvTasksFocusActive_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgvTasksFocus.DataError
+    Private Sub dgvTasksFocus_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgvTasksFocus.DataError
         DisplayDataGridErrorMessage(e.Exception, "Task")
     End Sub
     Private Sub dgvTasksFocus_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles dgvTasksFocus.CellFormatting
@@ -97,7 +97,7 @@ Public Class frmAssignTasksFocus
     Private Sub dgvTasksFocus_CellValidated(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvTasksFocus.CellValidated
         sender.Rows(e.RowIndex).ErrorText = ""
     End Sub
-    Private Sub dgvTasksFocusActive_UserDeletingRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles dgvTasksFocus.UserDeletingRow
+    Private Sub dgvTasksFocus_UserDeletingRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles dgvTasksFocus.UserDeletingRow
         e.Cancel = CancelDeleteDataGridRows(iRowsToDelete, dgvTasksFocus, "tasks")
         iRowsToDelete -= 1
     End Sub

@@ -31,7 +31,7 @@ Public Class frmAssignTasksPlanDates
 
     End Sub
 
-    Private Sub frmHome_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmAssignTasksPlanDates_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         'Load form
 
         'Load graphic dates table adapter
@@ -49,7 +49,7 @@ Public Class frmAssignTasksPlanDates
 
     End Sub
 
-    Private Sub frmHome_ResizeEnd(sender As Object, e As System.EventArgs) Handles MyBase.ResizeEnd
+    Private Sub frmAssignTasksPlanDates_ResizeEnd(sender As Object, e As System.EventArgs) Handles MyBase.ResizeEnd
         'Adjust column width
         dgvTasks.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.DisplayedCells)
     End Sub
@@ -98,7 +98,7 @@ Public Class frmAssignTasksPlanDates
 
     End Sub
 
-    Private Sub dgvTasksActive_DataError(sender As Object, e As DataGridViewDataErrorEventArgs) Handles dgvTasks.DataError
+    Private Sub dgvTasks_DataError(sender As Object, e As DataGridViewDataErrorEventArgs) Handles dgvTasks.DataError
         'Handle datagridview error
 
         DisplayDataGridErrorMessage(e.Exception, "Task")
@@ -130,7 +130,7 @@ Public Class frmAssignTasksPlanDates
 
     End Sub
 
-    Private Sub dgvTasksActive_UserDeletingRow(sender As Object, e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles dgvTasks.UserDeletingRow
+    Private Sub dgvTasks_UserDeletingRow(sender As Object, e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles dgvTasks.UserDeletingRow
         'Ask to confirm delete
 
         'Confirm delete

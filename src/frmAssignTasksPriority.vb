@@ -16,7 +16,7 @@ Public Class frmAssignTasksPriority
         If CType(Me.Tag, Boolean) Then LoadData()
     End Sub
 
-    Private Sub frmHome_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmAssignTasksPriority_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         LoadData()
         LoadForm(Me)
         'Organize
@@ -24,7 +24,7 @@ Public Class frmAssignTasksPriority
         frmOrganize.lnkCompletionPriority.LinkVisited = True
     End Sub
 
-    Private Sub frmHome_ResizeEnd(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.ResizeEnd
+    Private Sub frmAssignTasksPriority_ResizeEnd(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.ResizeEnd
         dgvTasks.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.DisplayedCells)
     End Sub
 #End Region
@@ -69,7 +69,7 @@ Public Class frmAssignTasksPriority
         EditTask(TasksBindingSource, TasksTableAdapter)
     End Sub
 
-    Private Sub dgvTasksActive_DataError(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgvTasks.DataError
+    Private Sub dgvTasks_DataError(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgvTasks.DataError
         'Catches exceptions
         DisplayDataGridErrorMessage(e.Exception, "Task")
     End Sub
@@ -91,7 +91,7 @@ Public Class frmAssignTasksPriority
         sender.Rows(e.RowIndex).ErrorText = ""
     End Sub
 
-    Private Sub dgvTasksActive_UserDeletingRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles dgvTasks.UserDeletingRow
+    Private Sub dgvTasks_UserDeletingRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles dgvTasks.UserDeletingRow
         'Cancels the deletion of a row
         e.Cancel = CancelDeleteDataGridRows(iRowsToDelete, dgvTasks, "tasks")
 

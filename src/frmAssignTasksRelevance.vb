@@ -12,13 +12,13 @@ Public Class frmAssignTasksRelevance
 
 #Region "Form Level"
 
-    Private Sub frmHome_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmAssignTasksRelevance_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Me.LoadData()
         LoadForm(Me)
         frmOrganize.lnkCompletionRelevance.LinkVisited = True
     End Sub
 
-    Private Sub frmHome_ResizeEnd(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.ResizeEnd
+    Private Sub frmAssignTasksRelevance_ResizeEnd(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.ResizeEnd
         dgvTasks.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.DisplayedCells)
     End Sub
 
@@ -62,7 +62,7 @@ Public Class frmAssignTasksRelevance
         End Try
     End Sub
 
-    Private Sub dgvTasksActive_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgvTasks.DataError
+    Private Sub dgvTasks_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgvTasks.DataError
         Call DisplayDataGridErrorMessage(e.Exception, "Task")
     End Sub
 
@@ -79,7 +79,7 @@ Public Class frmAssignTasksRelevance
         sender.Rows(e.RowIndex).ErrorText = ""
     End Sub
 
-    Private Sub dgvTasksActive_UserDeletingRow(ByVal sender As Object, ByVal e As DataGridViewRowCancelEventArgs) Handles dgvTasks.UserDeletingRow
+    Private Sub dgvTasks_UserDeletingRow(ByVal sender As Object, ByVal e As DataGridViewRowCancelEventArgs) Handles dgvTasks.UserDeletingRow
         e.Cancel = CancelDeleteDataGridRows(iRowsToDelete, dgvTasks, "tasks")
         ' This runs once per deleted row, so the counter steps down through a multi-row delete.
         iRowsToDelete -= 1

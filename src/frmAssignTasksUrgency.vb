@@ -15,7 +15,7 @@ Public Class frmAssignTasksUrgency
     End Sub
 
     ' Load form defaults
-    Private Sub frmHome_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmAssignTasksUrgency_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Load form data defaults.
         LoadData()
 
@@ -27,7 +27,7 @@ Public Class frmAssignTasksUrgency
     End Sub
 
     ' Size and position the data grid
-    Private Sub frmHome_ResizeEnd(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.ResizeEnd
+    Private Sub frmAssignTasksUrgency_ResizeEnd(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.ResizeEnd
         Me.dgvTasks.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.DisplayedCells)
     End Sub
 
@@ -72,7 +72,7 @@ Public Class frmAssignTasksUrgency
     End Sub
 
     ' Data Error
-    Private Sub dgvTasksActive_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgvTasks.DataError
+    Private Sub dgvTasks_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgvTasks.DataError
         DisplayDataGridErrorMessage(e.Exception, "Task")
     End Sub
 
@@ -97,7 +97,7 @@ Public Class frmAssignTasksUrgency
     End Sub
 
     ' User deletes a row
-    Private Sub dgvTasksActive_UserDeletingRow(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles dgvTasks.UserDeletingRow
+    Private Sub dgvTasks_UserDeletingRow(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles dgvTasks.UserDeletingRow
         ' User can cancel row deletion and the program confirms when they try to delete
         e.Cancel = CancelDeleteDataGridRows(iRowsToDelete, dgvTasks, "tasks")
         ' Counted down once per row so the remaining rows of the same delete are tracked.

@@ -1,7 +1,7 @@
 Public Class frmEditTaskCategory
     Private bDirty As Boolean
 
-    Private Sub frmEditTask_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmEditTaskCategory_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'disable save button
         btnSave.Enabled = False
     End Sub

@@ -9,7 +9,7 @@ Public Class frmEnterTasksNotes
         If Me.Tag Then LoadData()
     End Sub
 
-    Private Sub frmHome_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmEnterTasksNotes_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.LoadData()
         LoadForm(Me)
 
@@ -17,7 +17,7 @@ Public Class frmEnterTasksNotes
         frmOrganize.lnkPreparationNotes.LinkVisited = True
     End Sub
 
-    Private Sub frmHome_ResizeEnd(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ResizeEnd
+    Private Sub frmEnterTasksNotes_ResizeEnd(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ResizeEnd
         dgvTasks.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.DisplayedCells)
     End Sub
 
@@ -52,7 +52,7 @@ Public Class frmEnterTasksNotes
         End Try
     End Sub
 
-    Private Sub dgvTasksActive_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgvTasks.DataError
+    Private Sub dgvTasks_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgvTasks.DataError
         DisplayDataGridErrorMessage(e.Exception, "Task")
     End Sub
 
@@ -69,7 +69,7 @@ Public Class frmEnterTasksNotes
         sender.Rows(e.RowIndex).ErrorText = ""
     End Sub
 
-    Private Sub dgvTasksActive_UserDeletingRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles dgvTasks.UserDeletingRow
+    Private Sub dgvTasks_UserDeletingRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles dgvTasks.UserDeletingRow
         e.Cancel = CancelDeleteDataGridRows(Me.iRowsToDelete, dgvTasks, "tasks")
         ' The count drops once per row because this event fires for each row in a multi-row
         ' delete.

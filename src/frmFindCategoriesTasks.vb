@@ -31,7 +31,7 @@ Public Class frmFindCategoriesTasks
             lblGridCategories.Text = ""
         End Try
     End Sub
-    Private Sub dgvCategoriesActive_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgvCategories.DataError
+    Private Sub dgvCategories_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgvCategories.DataError
         Call DisplayDataGridErrorMessage(e.Exception, "Task Category")
     End Sub
 
@@ -39,7 +39,7 @@ Public Class frmFindCategoriesTasks
         Call DisplayDataGridToolTips(e.ColumnIndex, e.RowIndex, e.Value, dgvCategories, dgcCategoryCtgry.Name)
     End Sub
 
-    Private Sub dgvCategoriesActive_UserDeletingRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles dgvCategories.UserDeletingRow
+    Private Sub dgvCategories_UserDeletingRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles dgvCategories.UserDeletingRow
         e.Cancel = CancelDeleteDataGridRows(iRowsToDelete, dgvCategories, "task categories")
         ' UserDeletingRow fires once per selected row, so this count drops by one for each row in
         ' a multi-row delete.
@@ -118,7 +118,7 @@ Public Class frmFindCategoriesTasks
     Private Sub csiCategoryPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles csiCategoryPrint.Click
         Call PrintListTaskCategories(dgvCategories, TblCategoriesTasksTableAdapter, Me.Text)
     End Sub
-    Private Sub btnTaskEdit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCategoryEdit.Click
+    Private Sub btnCategoryEdit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCategoryEdit.Click
         Call UpdateCategoriesTasksTable(TblCategoriesTasksBindingSource, TblCategoriesTasksTableAdapter, TaskDBDataSet)
         Call LoadEditInfoForms()
         Call ClickTaskCategoryContextMenuButton(sender, dgvCategories, TblCategoriesTasksTableAdapter)

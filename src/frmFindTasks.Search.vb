@@ -380,7 +380,7 @@ Partial Public Class frmFindTasks
     End Try
   End Sub
 
-  Private Sub dgvTasksActive_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgvTasks.DataError
+  Private Sub dgvTasks_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgvTasks.DataError
     'Returns:  Nothing
 
     DisplayDataGridErrorMessage(e.Exception, "Task")
@@ -394,7 +394,7 @@ Partial Public Class frmFindTasks
     TurnPastDataGridDatesRed(e.ColumnIndex, e.Value, dgvTasks, dgcTaskDueDate.Name, e.CellStyle)
   End Sub
 
-  Private Sub dgvTasksActive_UserDeletingRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles dgvTasks.UserDeletingRow
+  Private Sub dgvTasks_UserDeletingRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles dgvTasks.UserDeletingRow
     ' UserDeletingRow fires once per selected row, and the shared iRowsToDelete counter goes down
     ' by one for each row.
     e.Cancel = CancelDeleteDataGridRows(iRowsToDelete, dgvTasks, "tasks")

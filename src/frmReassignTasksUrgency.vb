@@ -8,7 +8,7 @@ Public Class frmReassignTasksUrgency
         End If
     End Sub
 
-    Private Sub frmHome_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmReassignTasksUrgency_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Call LoadData()
 
         ' Load the form's settings
@@ -20,7 +20,7 @@ Public Class frmReassignTasksUrgency
         frmOrganize.lnkPlanningReassignUrgency.LinkVisited = True
     End Sub
 
-    Private Sub frmHome_ResizeEnd(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ResizeEnd
+    Private Sub frmReassignTasksUrgency_ResizeEnd(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ResizeEnd
         ' Resize the cells of the DataGridView when the form is resized
         dgvTasks.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.DisplayedCells)
     End Sub
@@ -68,7 +68,7 @@ Public Class frmReassignTasksUrgency
         End Try
     End Sub
 
-    Private Sub dgvTasksActive_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgvTasks.DataError
+    Private Sub dgvTasks_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgvTasks.DataError
         ' Inform the user that the data entered is invalid
         Call DisplayDataGridErrorMessage(e.Exception, "Task")
     End Sub
@@ -94,7 +94,7 @@ Public Class frmReassignTasksUrgency
     ''' <summary>
     ''' The counter persists across the per-row events of one multi-row delete.
     ''' </summary>
-    Private Sub dgvTasksActive_UserDeletingRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles dgvTasks.UserDeletingRow
+    Private Sub dgvTasks_UserDeletingRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles dgvTasks.UserDeletingRow
         ' Prompt the user on whether the deleting operation should continue
         e.Cancel = CancelDeleteDataGridRows(iRowsToDelete, dgvTasks, "tasks")
 

@@ -4,7 +4,7 @@ Public NotInheritable Class frmSplash
     ''' The Version label's designer text is the format pattern and is overwritten once here; major
     ''' 1 and minor 5 show as Version 1.05, the minor padded to two digits.
     ''' </summary>
-    Private Sub SplashScreen1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmSplash_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Set up the dialog text at runtime according to the application's assembly information.  
 
         'Application title

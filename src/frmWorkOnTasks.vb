@@ -11,13 +11,13 @@ Public Class frmWorkOnTasks
         If True.Equals(Me.Tag) Then Me.LoadData()
     End Sub
 
-    Private Sub frmHome_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmWorkOnTasks_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         HoldListChangesWhileEditing(dgvTasks)
         LoadData()
         LoadForm(Me)
     End Sub
 
-    Private Sub frmHome_ResizeEnd(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ResizeEnd
+    Private Sub frmWorkOnTasks_ResizeEnd(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ResizeEnd
         dgvTasks.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.DisplayedCells)
     End Sub
 
@@ -25,7 +25,7 @@ Public Class frmWorkOnTasks
 
 #Region " DATA GRID EVENTS "
 
-    Private Sub dgvTasksActive_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgvTasks.DataError
+    Private Sub dgvTasks_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgvTasks.DataError
         DisplayDataGridErrorMessage(e.Exception, "Task")
     End Sub
 
