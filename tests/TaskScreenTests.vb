@@ -299,7 +299,6 @@ Public Class TaskScreenTests
                                           r.IndpndtMid = True
                                       End Sub)
         TestDb.AddTask("Sort [old] files", Sub(r) r.DrtnHrs = 0.5)
-        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
         Ui.Run(Sub()
                    Open(Forms.frmMain.msiFindTasks)
                    Dim screen = Forms.frmFindTasks
@@ -312,6 +311,7 @@ Public Class TaskScreenTests
                    Assert.Equal({"Paint fence"}, TestDb.Titles(screen.dgvTasks))
                    ' A link searches with its own criteria only, and day-first dates and decimal commas
                    ' do not change what it finds.
+                   Dim culture = Threading.Thread.CurrentThread.CurrentCulture
                    Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
                    Try
                        ClickLink(screen.lnkDurationBrief)
