@@ -129,7 +129,7 @@ Public Class frmAssignTasksFocus
                 Select Case e.ClickedItem.Name
                     Case "csiTaskInfo", "csiTaskEdit"
                         'Loads data into the Tasks table
-                        UpdateTasksTable(TasksBindingSourceFocus, TasksTableAdapter, TaskDBDataSet)
+                        UpdateTasksTable(TasksBindingSourceFocus, TasksTableAdapterFocus, TaskDBDataSetFocus)
                         'Reloads the info and edit fields
                         LoadEditInfoFormsFocus()
                 End Select
