@@ -368,9 +368,14 @@ Partial Public Class frmEditTask
     End Sub
 
     Private Sub bniUndo_Click(sender As System.Object, e As System.EventArgs) Handles bniUndo.Click
-        ' Refreshes the bound controls from the current item and clears the unsaved flag.
+        ' Drops the row's pending edit (a new row stays), shows the row again in every control and
+        ' clears the unsaved flag.
+        Dim drvShown As DataRowView = TasksBindingSource.Current
+        If drvShown IsNot Nothing AndAlso Not drvShown.IsNew Then drvShown.CancelEdit()
+        TasksBindingSource_PositionChanged(sender, e) ' the pickers and radios, and the row held in edit again
         TasksBindingSource.ResetCurrentItem()
         PushBoundControls(Me, TasksBindingSource, True)
+        UnmodifyControls() ' so that the next typing sets the unsaved flag again
         btnSave.Enabled = False
     End Sub
 

@@ -69,8 +69,12 @@ Public Class frmEditTaskCategory
 
 
     Private Sub bniUndo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bniUndo.Click
+        Dim drvShown As DataRowView = TblCategoriesTasksBindingSource.Current ' its pending edit is dropped, as in frmEditTask
+        If drvShown IsNot Nothing AndAlso Not drvShown.IsNew Then drvShown.CancelEdit()
+        tblCategoriesTasksBindingSource_PositionChanged(sender, e) ' held in edit again
         TblCategoriesTasksBindingSource.ResetCurrentItem()
         PushBoundControls(Me, TblCategoriesTasksBindingSource, True)
+        UnmodifyControls() ' so that the next typing sets the unsaved flag again
         btnSave.Enabled = False
     End Sub
 

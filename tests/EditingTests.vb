@@ -127,10 +127,21 @@ Public Class EditingTests
                    Dim find = Forms.frmFindCategoriesTasks
                    find.txtContains.Text = "Gar"
                    find.btnSearch.PerformClick()
-                   Ui.OnDialog = Sub(f) edited = CType(f, DraroRel.frmEditTaskCategory).txtCategory.Text
+                   Ui.OnDialog = Sub(f)
+                                     Dim edit = CType(f, DraroRel.frmEditTaskCategory)
+                                     edited = edit.txtCategory.Text
+                                     ' Undo after the focus leaving the box has written it into the row.
+                                     edit.txtCategory.Text = "Gardening"
+                                     edit.txtCategory.Modified = True
+                                     edit.txtCategory.DataBindings("Text").WriteValue()
+                                     ClickItem(edit.bniUndo)
+                                     edited &= " " & edit.txtCategory.Text
+                                     edit.txtCategory.Modified = True ' typing again marks it unsaved again
+                                     edited &= " " & edit.btnSave.Enabled
+                                 End Sub
                    find.btnCategoryEdit.PerformClick()
                End Sub)
-        Assert.Equal("Garden", edited)
+        Assert.Equal("Garden Garden True", edited)
     End Sub
 
     ''' <summary>The screens sort on the title, which the editor must not lose hold of while it saves.</summary>
