@@ -105,11 +105,14 @@ Partial Public Class frmEditTask
             Else
                 .SetRcrngPlanStartDateNull()
             End If
-            ' Each of these four values must be set, otherwise the links leave the text box
-            ' unchanged.
+            ' Each of these four values must be set, the interval above 0 and, for the frequencies
+            ' that walk the weekday boxes, a day checked (else no walk reaches the finish date);
+            ' otherwise the links leave the text box unchanged.
             If .RcrngPlan And Not .IsRcrngPlanTypeNull And _
               Not .IsRcrngPlanStartDateNull And _
-              Not .IsRcrngPlanIntrvlNull Then
+              Not .IsRcrngPlanIntrvlNull AndAlso nudInterval.Value > 0 AndAlso _
+              (RepeatWeekdaysChecked(chkRepeatMo.Checked, chkRepeatTu.Checked, chkRepeatWe.Checked, chkRepeatTh.Checked, chkRepeatFr.Checked, chkRepeatSa.Checked, chkRepeatSu.Checked) > 0 OrElse _
+               Not {recurtype.WeeklyOnWeekdays, recurtype.MonthlyPlaceInMonth, recurtype.YearlyPlaceInMonth}.Contains(cbxFrequency.SelectedValue)) Then
                 Dim index As Integer
                 dtFinishDate = Today
                 If Not .IsRcrngPlanStartDateNull AndAlso _
@@ -271,6 +274,7 @@ Partial Public Class frmEditTask
       Try
         ' Pushes pending bound edits into the row. Without this, Update would miss them.
         PushBoundControls(Me, TasksBindingSource)
+        If txtRepeatDate.Text = "" Then DirectCast(drvShown.Row, TaskDBDataSet.TasksRow).SetRcrngPlanDateNull() ' an empty box is no date (its binding parses it as the first date)
         TasksBindingSource.EndEdit()
         TasksTableAdapter.Update(Me.TaskDBDataSet)
         ' EndEdit can re-sort the list; the task shown stays current, so no later save writes into another.
@@ -344,7 +348,7 @@ Partial Public Class frmEditTask
           .SetRmdrDateNull()
         End If
         If dtpReminderTime.Checked Then
-          .RmdrTime = dtpReminderTime.Value.Date
+          .RmdrTime = dtpReminderTime.Value
         Else
           .SetRmdrTimeNull()
         End If

@@ -374,7 +374,7 @@ Module mdlTasks
     ''' <summary>
     ''' Stores in RcrngPlanDate the first occurrence of the repeat pattern that falls on or after a
     ''' lower bound d. The row is left unchanged unless it is repeating and has a type, a start date
-    ''' and an interval set.
+    ''' and an interval above 0 set, and, for the types that walk the weekdays, a weekday.
     ''' </summary>
     Private Sub AdvanceRepeatPlanDate(ByRef row As TaskDBDataSet.TasksRow)
 
@@ -385,7 +385,9 @@ Module mdlTasks
         Dim i As Integer
 
         With row
-            If .RcrngPlan = True And .IsRcrngPlanTypeNull = False And .IsRcrngPlanStartDateNull = False And .IsRcrngPlanIntrvlNull = False Then
+            If .RcrngPlan = True And .IsRcrngPlanTypeNull = False And .IsRcrngPlanStartDateNull = False And .IsRcrngPlanIntrvlNull = False AndAlso .RcrngPlanIntrvl > 0 AndAlso _
+               (RepeatWeekdaysChecked(.RcrngPlanMo, .RcrngPlanTu, .RcrngPlanWe, .RcrngPlanTh, .RcrngPlanFr, .RcrngPlanSa, .RcrngPlanSu) > 0 OrElse _
+                Not {recurtype.WeeklyOnWeekdays, recurtype.MonthlyPlaceInMonth, recurtype.YearlyPlaceInMonth}.Contains(.RcrngPlanType)) Then
                 ' d is the latest of today, the start date, the current plan date, the day after
                 ' the last done date, and the day after the previous repeat date, so an occurrence
                 ' already completed is not scheduled again.

@@ -105,15 +105,70 @@ Public Class EditorSaveTests
 
     <Fact>
     Public Sub UndoShowsTheSavedTitleAgain()
-        TestDb.AddTask("Team report")
+        Dim id = TestDb.AddTask("Team report")
         Dim shown As String = Nothing
         Ui.Run(Sub() InEditor("Team report", Sub(edit)
                                                  edit.txtTitle.Text = "Team report Q4"
                                                  edit.txtTitle.Modified = True
                                                  ClickItem(edit.bniUndo)
                                                  shown = edit.txtTitle.Text
+                                                 ' The focus leaving the box has written it into the row, and a due date is ticked.
+                                                 edit.txtTitle.Text = "Team report Q4"
+                                                 edit.txtTitle.DataBindings("Text").WriteValue()
+                                                 Press(edit.dtpDueDate, 8, 10)
+                                                 ClickItem(edit.bniUndo)
+                                                 shown &= ", " & edit.txtTitle.Text & " " & edit.dtpDueDate.Checked
+                                                 edit.txtTitle.Modified = True ' typing again marks the task unsaved again
+                                                 shown &= " " & edit.btnSave.Enabled
                                              End Sub))
-        Assert.Equal("Team report", shown)
+        Assert.Equal("Team report, Team report False True", shown)
+        Assert.Equal("Team report", Saved(id).Ttl)
+        Assert.True(Saved(id).IsDueDateNull)
+    End Sub
+
+    <Fact>
+    Public Sub ReminderTimeIsSavedWithItsTimeOfDay()
+        Dim id = TestDb.AddTask("Call the bank")
+        Ui.Run(Sub() InEditor("Call the bank", Sub(edit)
+                                                   Press(edit.dtpReminderTime, 8, 10)
+                                                   edit.dtpReminderTime.Value = #12/20/2026 2:30:00 PM#
+                                                   edit.btnSave.PerformClick()
+                                               End Sub))
+        Assert.Equal(New TimeSpan(14, 30, 0), Saved(id).RmdrTime.TimeOfDay)
+    End Sub
+
+    ''' <summary>
+    ''' With its weekdays unticked the weekly walk runs past the calendar's end, and with an
+    ''' interval of 0 the daily one never ends: the save goes on, the cleared repeat date stays clear.
+    ''' </summary>
+    <Fact>
+    Public Sub RepeatThatReachesNoDaySavesWithNoRepeatDate()
+        Dim weekly = TestDb.AddTask("Water plants", Sub(r)
+                                                        WeeklyOnTuesdays(r)
+                                                        r.RcrngPlanDate = #12/8/2026#
+                                                    End Sub)
+        Dim daily = TestDb.AddTask("Feed the cat", Sub(r)
+                                                       WeeklyOnTuesdays(r)
+                                                       r.RcrngPlanDate = #12/8/2026#
+                                                       r.RcrngPlanType = DraroRel.recurtype.Daily
+                                                       r.RcrngPlanIntrvl = 0
+                                                   End Sub)
+        Dim saves = Threading.Tasks.Task.Run(Sub()
+                                                 For Each title In {"Water plants", "Feed the cat"}
+                                                     Ui.Run(Sub() InEditor(title, Sub(edit)
+                                                                                      edit.TabControl1.SelectedTab = edit.tpRepeat
+                                                                                      ClickLink(edit.lnkNone) ' unticks the days and clears the repeat date
+                                                                                      edit.txtTitle.Text = title & ", checked"
+                                                                                      edit.txtTitle.DataBindings("Text").WriteValue()
+                                                                                      edit.btnSave.PerformClick()
+                                                                                  End Sub))
+                                                 Next
+                                             End Sub)
+        Assert.True(saves.Wait(60000), "The save did not finish.")
+        For Each id In {weekly, daily}
+            Assert.EndsWith(", checked", Saved(id).Ttl)
+            Assert.True(Saved(id).IsRcrngPlanDateNull)
+        Next
     End Sub
 
     <Fact>

@@ -48,6 +48,30 @@ Public Class TaskScreenTests
         Assert.True(Saved("Pay rent").Done)
     End Sub
 
+    ''' <summary>A repeat whose walk reaches no day (no weekday ticked, an interval of 0) is completed with no next date.</summary>
+    <Fact>
+    Public Sub WorkOnCompletesARepeatThatReachesNoDay()
+        For Each repeat In {DraroRel.recurtype.WeeklyOnWeekdays, DraroRel.recurtype.Daily}
+            TestDb.AddTask(repeat.ToString(), Sub(r)
+                                                  r.PlanDate = Today
+                                                  r.RcrngPlan = True
+                                                  r.RcrngPlanType = repeat
+                                                  r.RcrngPlanIntrvl = If(repeat = DraroRel.recurtype.Daily, 0, 1)
+                                                  r.RcrngPlanStartDate = Today.AddDays(-20)
+                                              End Sub)
+        Next
+        Dim completes = Threading.Tasks.Task.Run(Sub() Ui.Run(Sub()
+                                                                  Open(Forms.frmMain.msiWorkOnTasks)
+                                                                  Forms.frmWorkOnTasks.dgvTasks.SelectAll()
+                                                                  Forms.frmWorkOnTasks.btnTaskComplete.PerformClick()
+                                                              End Sub))
+        Assert.True(completes.Wait(60000), "Completing did not finish.")
+        For Each title In {"WeeklyOnWeekdays", "Daily"}
+            Assert.Equal(Today, Saved(title).DoneDate)
+            Assert.True(Saved(title).IsRcrngPlanDateNull)
+        Next
+    End Sub
+
     <Fact>
     Public Sub WorkOnImportanceMenuSetsTheSelectedTaskHigh()
         TestDb.AddTask("Pay rent", Sub(r) r.PlanDate = Today)
