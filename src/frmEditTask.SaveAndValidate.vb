@@ -110,9 +110,8 @@ Partial Public Class frmEditTask
             ' otherwise the links leave the text box unchanged.
             If .RcrngPlan And Not .IsRcrngPlanTypeNull And _
               Not .IsRcrngPlanStartDateNull And _
-              Not .IsRcrngPlanIntrvlNull AndAlso nudInterval.Value > 0 AndAlso _
-              (RepeatWeekdaysChecked(chkRepeatMo.Checked, chkRepeatTu.Checked, chkRepeatWe.Checked, chkRepeatTh.Checked, chkRepeatFr.Checked, chkRepeatSa.Checked, chkRepeatSu.Checked) > 0 OrElse _
-               Not {recurtype.WeeklyOnWeekdays, recurtype.MonthlyPlaceInMonth, recurtype.YearlyPlaceInMonth}.Contains(cbxFrequency.SelectedValue)) Then
+              Not .IsRcrngPlanIntrvlNull AndAlso _
+              RepeatReachesADay(cbxFrequency.SelectedValue, nudInterval.Value, chkRepeatMo.Checked, chkRepeatTu.Checked, chkRepeatWe.Checked, chkRepeatTh.Checked, chkRepeatFr.Checked, chkRepeatSa.Checked, chkRepeatSu.Checked) Then
                 Dim index As Integer
                 dtFinishDate = Today
                 If Not .IsRcrngPlanStartDateNull AndAlso _

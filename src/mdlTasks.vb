@@ -142,6 +142,18 @@ Module mdlTasks
     End Function
 
     ''' <summary>
+    ''' Whether a repeat's walk can reach a day: its interval is above 0 and, for the types that walk
+    ''' the weekdays, a day is checked. Else the walk never ends, or runs past the calendar's end.
+    ''' </summary>
+    Public Function RepeatReachesADay(ByVal bType As recurtype, ByVal iInterval As Integer, ByVal bMo As Boolean, ByVal bTu As Boolean, ByVal bWe As Boolean, ByVal bTh As Boolean, ByVal bFr As Boolean, ByVal bSa As Boolean, ByVal bSu As Boolean) As Boolean
+
+        Return iInterval > 0 AndAlso _
+               (RepeatWeekdaysChecked(bMo, bTu, bWe, bTh, bFr, bSa, bSu) > 0 OrElse _
+                Not {recurtype.WeeklyOnWeekdays, recurtype.MonthlyPlaceInMonth, recurtype.YearlyPlaceInMonth}.Contains(bType))
+
+    End Function
+
+    ''' <summary>
     ''' Builds a short label. Sat and Sun alone give "Weekends", Mon to Fri alone give "Weekdays",
     ''' and a single day gives its full name. Any other mix gives a Monday-first list such as
     ''' "Mon,Wed,Fri". No day checked gives "".
@@ -385,9 +397,8 @@ Module mdlTasks
         Dim i As Integer
 
         With row
-            If .RcrngPlan = True And .IsRcrngPlanTypeNull = False And .IsRcrngPlanStartDateNull = False And .IsRcrngPlanIntrvlNull = False AndAlso .RcrngPlanIntrvl > 0 AndAlso _
-               (RepeatWeekdaysChecked(.RcrngPlanMo, .RcrngPlanTu, .RcrngPlanWe, .RcrngPlanTh, .RcrngPlanFr, .RcrngPlanSa, .RcrngPlanSu) > 0 OrElse _
-                Not {recurtype.WeeklyOnWeekdays, recurtype.MonthlyPlaceInMonth, recurtype.YearlyPlaceInMonth}.Contains(.RcrngPlanType)) Then
+            If .RcrngPlan = True And .IsRcrngPlanTypeNull = False And .IsRcrngPlanStartDateNull = False And .IsRcrngPlanIntrvlNull = False AndAlso _
+               RepeatReachesADay(.RcrngPlanType, .RcrngPlanIntrvl, .RcrngPlanMo, .RcrngPlanTu, .RcrngPlanWe, .RcrngPlanTh, .RcrngPlanFr, .RcrngPlanSa, .RcrngPlanSu) Then
                 ' d is the latest of today, the start date, the current plan date, the day after
                 ' the last done date, and the day after the previous repeat date, so an occurrence
                 ' already completed is not scheduled again.
